@@ -1,0 +1,4 @@
+Partial Class frm_teklif_maliyet
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

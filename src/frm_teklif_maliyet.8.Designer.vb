@@ -1,0 +1,6 @@
+Imports DevExpress.XtraGrid.Columns
+
+Partial Class frm_teklif_maliyet
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class
