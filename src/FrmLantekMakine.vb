@@ -96,7 +96,7 @@ Public Class FrmLantekMakine
             Dim Command As New SqlClient.SqlCommand
             Command.Connection = conn
 
-            If Msg.Sor(Msg.AskSave, False) Then
+            If Msg.Sor(Msg.AskSave, False) = DialogResult.OK Then
 
             Else
                 Exit Sub

@@ -238,7 +238,7 @@ Partial Public Class FrmLantekTeklif
             FisKom.Connection = Baglan
             ' Rebinding GridControl3 raises GridView3_DataSourceChanged, which updates the note
             ' count badge.
-            FisKom.CommandText = "Select * from " & Lantek.LantekName & "..CARDETAY With(NOLOCK) WHERE CARDETKOD=@carkod"
+            FisKom.CommandText = "Select * from " & ObredexCommon.Islemler.Lantek.LantekName & "..CARDETAY With(NOLOCK) WHERE CARDETKOD=@carkod"
             FisKom.Parameters.AddWithValue("@carkod", txtcarkod.Text.Trim)
             Dim fdahd As New SqlDataAdapter(FisKom)
             Dim ftable As New DataTable()
@@ -329,7 +329,7 @@ Partial Public Class FrmLantekTeklif
             Baglan.Open()
             Dim FisKom As New SqlCommand
             FisKom.Connection = Baglan
-            FisKom.CommandText = "SELECT * FROM " & Lantek.LantekName & "..TSACLANTEKFIS WITH(NOLOCK) WHERE LANTEKFISID='" & id & "'"
+            FisKom.CommandText = "SELECT * FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKFIS WITH(NOLOCK) WHERE LANTEKFISID='" & id & "'"
             Dim reader As SqlDataReader
             reader = FisKom.ExecuteReader
             ' Only the first matching header row is used. If no row matches, the form is left
@@ -360,13 +360,13 @@ Partial Public Class FrmLantekTeklif
                 reader.Close()
                 ' These SELECTs embed the Integer id directly and have no parameters. Only the
                 ' CARDETAY query below adds @carkod.
-                FisKom.CommandText = "SELECT * FROM " & Lantek.LantekName & "..TSACLANTEKHAR WITH(NOLOCK) WHERE LANTEKHARFISID='" & id & "'"
+                FisKom.CommandText = "SELECT * FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKHAR WITH(NOLOCK) WHERE LANTEKHARFISID='" & id & "'"
                 Dim temp As New SqlDataAdapter(FisKom)
                 Dim datat As New DataTable()
                 temp.Fill(datat)
                 GridControl2.DataSource = datat
 
-                FisKom.CommandText = "select * from " & Lantek.LantekName & "..TSACLANTEKPARHAR WITH(NOLOCK) WHERE LANTEKPARHARFISID='" & id & "' ORDER BY LANTEKPARHARID"
+                FisKom.CommandText = "select * from " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKPARHAR WITH(NOLOCK) WHERE LANTEKPARHARFISID='" & id & "' ORDER BY LANTEKPARHARID"
                 Dim tempn As New SqlDataAdapter(FisKom)
                 Dim datan As New DataTable()
                 tempn.Fill(datan)
@@ -375,7 +375,7 @@ Partial Public Class FrmLantekTeklif
                 ' is seen by both.
                 PivotGridControl1.DataSource = datan
 
-                FisKom.CommandText = "Select * from " & Lantek.LantekName & "..CARDETAY With(NOLOCK)  WHERE CARDETKOD=@carkod"
+                FisKom.CommandText = "Select * from " & ObredexCommon.Islemler.Lantek.LantekName & "..CARDETAY With(NOLOCK)  WHERE CARDETKOD=@carkod"
                 FisKom.Parameters.AddWithValue("@carkod", txtcarkod.Text.Trim)
                 Dim temd As New SqlDataAdapter(FisKom)
                 Dim datad As New DataTable()
@@ -386,7 +386,7 @@ Partial Public Class FrmLantekTeklif
                 ' number, then the full request number. For example, "ABCD0012" gives
                 ' ...\ABCD\ABCD0012. A request number shorter than four characters throws here,
                 ' and the outer Catch reports it.
-                Dim klasyol As String = Lantek.CustomerFilePath & "\" & txttalepno.Text.Trim.Substring(0, 4) & "\" & txttalepno.Text.Trim
+                Dim klasyol As String = ObredexCommon.Islemler.Lantek.CustomerFilePath & "\" & txttalepno.Text.Trim.Substring(0, 4) & "\" & txttalepno.Text.Trim
                 GridControl1.DataSource = Islemler.klasoryukle(klasyol)
                 ' Assigning txtyol raises txtyol_TextChanged. That handler creates the folder if
                 ' it is missing and points FileSystemWatcher1 at it.
@@ -407,7 +407,7 @@ Partial Public Class FrmLantekTeklif
             Baglan.Open()
             Dim FisKom As New SqlCommand
             FisKom.Connection = Baglan
-            FisKom.CommandText = "select * from " & Lantek.LantekName & "..TSACLANTEKFIS WITH(NOLOCK) WHERE LANTEKFISID=@id"
+            FisKom.CommandText = "select * from " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKFIS WITH(NOLOCK) WHERE LANTEKFISID=@id"
             FisKom.Parameters.AddWithValue("@id", txtid.Text.Trim)
             Dim reader As SqlDataReader
             reader = FisKom.ExecuteReader
@@ -440,6 +440,15 @@ Partial Public Class FrmLantekTeklif
             Process.Start(txtyol.Text.Trim)
         Catch ex As Exception
 
+        End Try
+    End Sub
+
+    Private Sub btnanaekran_Click(sender As Object, e As EventArgs) Handles btnanaekran.Click
+        Try
+            ' Back to the request's folder kept in the tag; an empty tag lists nothing.
+            GridControl1.DataSource = Islemler.klasoryukle(btnanaekran.Tag.ToString.Trim())
+            txtyol.Text = btnanaekran.Tag.ToString.Trim()
+        Catch ex As Exception
         End Try
     End Sub
 

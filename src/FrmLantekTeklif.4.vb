@@ -46,16 +46,16 @@ Partial Public Class FrmLantekTeklif
             Try
                 ' One batch removes the header, its lines and its part lines; all three statements
                 ' share the one id parameter.
-                komut.CommandText = "delete from " & Lantek.LantekName & "..TSACLANTEKFIS WHERE LANTEKFISID=@LANTEKFISID
-delete from " & Lantek.LantekName & "..TSACLANTEKHAR WHERE LANTEKHARFISID=@LANTEKFISID
-DELETE FROM " & Lantek.LantekName & "..TSACLANTEKPARHAR WHERE LANTEKPARHARFISID=@LANTEKFISID"
+                komut.CommandText = "delete from " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKFIS WHERE LANTEKFISID=@LANTEKFISID
+delete from " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKHAR WHERE LANTEKHARFISID=@LANTEKFISID
+DELETE FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKPARHAR WHERE LANTEKPARHARFISID=@LANTEKFISID"
                 komut.Parameters.Clear()
                 komut.Parameters.AddWithValue("@LANTEKFISID", CStr(LANTEKFISID))
                 komut.ExecuteNonQuery()
 
                 ' Only a request line still in the 'Talep Termin Bekliyor' status is removed; a
                 ' line in any other status stays.
-                komut.CommandText = "DELETE FROM " & Lantek.LantekName & "..TSACMUSTALHAR WHERE MUSTALHARNO=@MUSTALHARNO AND MUSTALHARDURUM='Talep Termin Bekliyor'"
+                komut.CommandText = "DELETE FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACMUSTALHAR WHERE MUSTALHARNO=@MUSTALHARNO AND MUSTALHARDURUM='Talep Termin Bekliyor'"
                 komut.Parameters.Clear()
                 komut.Parameters.AddWithValue("@MUSTALHARNO", txttalepno.Text.Trim)
                 komut.ExecuteNonQuery()
@@ -143,7 +143,7 @@ DELETE FROM " & Lantek.LantekName & "..TSACLANTEKPARHAR WHERE LANTEKPARHARFISID=
     Private Sub FrmLantekTeklif_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' The list shows KULADI but stores KULKOD as the value.
-            txtsatkod.Properties.DataSource = Islemler.DtKullanicilar
+            txtsatkod.Properties.DataSource = ObredexCommon.Islemler.DtKullanicilar
             txtsatkod.Properties.ValueMember = "KULKOD"
             txtsatkod.Properties.DisplayMember = "KULADI"
 

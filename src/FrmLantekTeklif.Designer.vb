@@ -865,6 +865,7 @@ Partial Class FrmLantekTeklif
         Me.GridControl1.Size = New System.Drawing.Size(1784, 697)
         Me.GridControl1.TabIndex = 13
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        Me.RibbonControl1.SetPopupContextMenu(Me.GridControl1, Me.PopupMenu1)
         '
         'GridView1
         '

@@ -32,24 +32,24 @@ Partial Public Class FrmListTeklifDuz
             ' as 'Bekliyor'. GridView1_RowStyle compares against these exact labels, so keep the
             ' two in step.
             komut.CommandText = "SELECT 
-(SELECT TOP 1 TEKAKTEKLEMETAR FROM " + Islemler.Taldelor.TaldelorName + "..TEKAKT WITH(NOLOCK) WHERE TEKAKTREFNO=TEKFISREFNO AND TEKAKTMODUL=101 ORDER BY TEKAKTEKLEMETAR desc) AS TEKAKTEKLEMETAR,
+(SELECT TOP 1 TEKAKTEKLEMETAR FROM " + ObredexCommon.Islemler.Taldelor.TaldelorName + "..TEKAKT WITH(NOLOCK) WHERE TEKAKTREFNO=TEKFISREFNO AND TEKAKTMODUL=101 ORDER BY TEKAKTEKLEMETAR desc) AS TEKAKTEKLEMETAR,
 CASE WHEN ISNULL(DURUMU,'')='Oluşturuldu' THEN '' else 
-(SELECT TOP 1 TEKAKTNOT FROM " + Islemler.Taldelor.TaldelorName + "..TEKAKT WITH(NOLOCK) WHERE TEKAKTMODUL=101 AND TEKAKTREFNO=TEKFISREFNO ORDER BY TEKAKTSIRANO DESC) END AKTNOT, 
+(SELECT TOP 1 TEKAKTNOT FROM " + ObredexCommon.Islemler.Taldelor.TaldelorName + "..TEKAKT WITH(NOLOCK) WHERE TEKAKTMODUL=101 AND TEKAKTREFNO=TEKFISREFNO ORDER BY TEKAKTSIRANO DESC) END AKTNOT, 
 CASE WHEN ISNULL(DURUMU,'')='Kazanıldı' then 'Kazanıldı' when ISNULL(DURUMU,'')='Kaybedildi' then 'Kaybedildi' WHEN ISNULL(DURUMU,'')='Oluşturuldu' THEN 'Hazırlanıyor'  else 'Bekliyor' end Durumu,TEKFISTAR,
 TEKFISREFNO,TEKFISIPTALFLAG,TEKFISEVRAKNO,convert(varchar(10),TEKFISTERMINTAR,104) as TEKFISTERMINTAR,convert(varchar(10),TEKFISTALEPTAR,104) as TEKFISTALEPTAR,TEKFISODEMETIPI,
 TEKFISGECERLILIKSURESI,convert(varchar(10),TEKFISVADETAR,104) as TEKFISVADETAR,TEKFISTESLIMATTIPI,
-TEKFISSATKOD,TEKFISTALEPNO,(SELECT TOP 1 TEKAKTEKLEYEN FROM " + Islemler.Taldelor.TaldelorName + "..TEKAKT WITH(NOLOCK) 
+TEKFISSATKOD,TEKFISTALEPNO,(SELECT TOP 1 TEKAKTEKLEYEN FROM " + ObredexCommon.Islemler.Taldelor.TaldelorName + "..TEKAKT WITH(NOLOCK) 
 WHERE TEKAKTMODUL=101 AND TEKAKTSIRANO=1 AND TEKAKTREFNO=TEKFISREFNO) AS EKLEYEN,
-(SELECT TEKIPTLNDBASLIK FROM " + Islemler.SirketName + "..TEKIPTLND WITH(NOLOCK) 
-WHERE TEKIPTLNDID=(SELECT TOP 1 TEKAKTNEDEN FROM " + Islemler.Taldelor.TaldelorName + "..TEKAKT WITH(NOLOCK) WHERE TEKAKTREFNO=TEKFISREFNO AND TEKAKTNEDEN>0)) AS NEDEN,
+(SELECT TEKIPTLNDBASLIK FROM " + ObredexCommon.Islemler.SirketName + "..TEKIPTLND WITH(NOLOCK) 
+WHERE TEKIPTLNDID=(SELECT TOP 1 TEKAKTNEDEN FROM " + ObredexCommon.Islemler.Taldelor.TaldelorName + "..TEKAKT WITH(NOLOCK) WHERE TEKAKTREFNO=TEKFISREFNO AND TEKAKTNEDEN>0)) AS NEDEN,
 TEKFISKARTTIPI,TEKFISCARKOD,TEKFISUNVAN,TEKFISCARYETKILI,TEKFISGCFLAG,TEKFISDEPOKOD,TEKFISNOT,
 case WHEN TEKFISFIYTIP='Firesiz' THEN CASE WHEN TEKFISDOVKOD='TL' THEN TEKFISTOPTUTAR ELSE TEKFISTOPTUTAR*TEKFISDOVKURU END ELSE CASE WHEN TEKFISDOVKOD='TL' THEN TEKFISTOPTUTAR2 ELSE TEKFISTOPTUTAR2*TEKFISDOVKURU END END AS TEKFISTOPTUTAR,
 case WHEN TEKFISFIYTIP='Firesiz'  THEN CASE WHEN TEKFISDOVKOD='TL' THEN TEKFISTOPKDV ELSE  TEKFISTOPKDV*TEKFISDOVKURU  END  ELSE TEKFISTOPKDV2 END AS TEKFISTOPKDV,
 case WHEN TEKFISFIYTIP='Firesiz'  THEN  CASE WHEN TEKFISDOVKOD='TL' THEN TEKFISGENTOPLAM ELSE  TEKFISGENTOPLAM*TEKFISDOVKURU END ELSE CASE WHEN  TEKFISDOVKOD='TL' THEN TEKFISGENTOPLAM2 ELSE TEKFISGENTOPLAM2*TEKFISDOVKURU END END AS TEKFISGENTOPLAM,
 case WHEN TEKFISFIYTIP='Firesiz'  THEN  CASE WHEN TEKFISDOVKOD='TL' THEN 0 ELSE  TEKFISGENTOPLAM END ELSE CASE WHEN  TEKFISDOVKOD='TL' THEN 0 ELSE TEKFISGENTOPLAM2 END END AS TEKFISDOVGENTOPLAM,TEKFISDOVKOD,
-case when TEKFISTIP=1 then 'Düz Teklif' else 'Prosesli Teklif' end as TEKFISTIP FROM (select (SELECT TOP 1 TEKAKTDURUMU FROM " + Islemler.Taldelor.TaldelorName + "..TEKAKT WITH(NOLOCK) WHERE TEKAKTREFNO=TEKFISREFNO 
-AND TEKAKTSIRANO=(SELECT MAX(TEKAKTSIRANO) FROM " + Islemler.Taldelor.TaldelorName + "..TEKAKT WITH(NOLOCK) WHERE TEKAKTREFNO=TEKFISREFNO)) AS DURUMU,
-* from " + Islemler.Taldelor.TaldelorName + "..TSACTEKFIS WITH(NOLOCK) WHERE YEAR(TEKFISTAR) NOT IN (2017,2018,2019))SS ORDER BY  TEKFISTAR desc"
+case when TEKFISTIP=1 then 'Düz Teklif' else 'Prosesli Teklif' end as TEKFISTIP FROM (select (SELECT TOP 1 TEKAKTDURUMU FROM " + ObredexCommon.Islemler.Taldelor.TaldelorName + "..TEKAKT WITH(NOLOCK) WHERE TEKAKTREFNO=TEKFISREFNO 
+AND TEKAKTSIRANO=(SELECT MAX(TEKAKTSIRANO) FROM " + ObredexCommon.Islemler.Taldelor.TaldelorName + "..TEKAKT WITH(NOLOCK) WHERE TEKAKTREFNO=TEKFISREFNO)) AS DURUMU,
+* from " + ObredexCommon.Islemler.Taldelor.TaldelorName + "..TSACTEKFIS WITH(NOLOCK) WHERE YEAR(TEKFISTAR) NOT IN (2017,2018,2019))SS ORDER BY  TEKFISTAR desc"
 
 
             Dim da As New SqlDataAdapter(komut)
@@ -209,7 +209,7 @@ AND TEKAKTSIRANO=(SELECT MAX(TEKAKTSIRANO) FROM " + Islemler.Taldelor.TaldelorNa
 
             Dim komut As New SqlCommand
             komut.Connection = Baglanti
-            komut.CommandText = "select * from " + Islemler.Taldelor.TaldelorName + "..TSACTEKHAR INNER JOIN " + Islemler.Taldelor.TaldelorName + "..TSACTEKFIS
+            komut.CommandText = "select * from " + ObredexCommon.Islemler.Taldelor.TaldelorName + "..TSACTEKHAR INNER JOIN " + ObredexCommon.Islemler.Taldelor.TaldelorName + "..TSACTEKFIS
 ON TEKHARREFNO=TEKFISREFNO WHERE TEKFISREFNO=@RefNo"
             komut.Parameters.AddWithValue("@RefNo", GridView1.GetFocusedRowCellValue("TEKFISREFNO").ToString.Trim)
 
@@ -255,7 +255,7 @@ ON TEKHARREFNO=TEKFISREFNO WHERE TEKFISREFNO=@RefNo"
             Dim OdemeTuru As String = dt.Rows(0)("TEKFISODEMETIPI").ToString.Trim
 
             ' JASPER DATASET YÖNTEMİ
-            komut.CommandText = "select top " + Eklenecek.ToString + "  * from " + Islemler.Taldelor.TaldelorName + "..TSACTEKHAR2 A INNER JOIN " + Islemler.Taldelor.TaldelorName + "..TTSACEKFIS2 B 
+            komut.CommandText = "select top " + Eklenecek.ToString + "  * from " + ObredexCommon.Islemler.Taldelor.TaldelorName + "..TSACTEKHAR2 A INNER JOIN " + ObredexCommon.Islemler.Taldelor.TaldelorName + "..TTSACEKFIS2 B 
 ON A.TEKHARREFNO=B.TEKFISREFNO WHERE B.TEKFISREFNO=1"
             ' Eklenecek sets the TOP count of the query text built just above.
             Dim dt2 As New SqlDataAdapter(komut)
@@ -309,7 +309,7 @@ ON A.TEKHARREFNO=B.TEKFISREFNO WHERE B.TEKFISREFNO=1"
             komut.Connection = Baglanti
             ' The history is ordered by TEKAKTSIRANO, and it uses the same TEKAKTMODUL value as
             ' the list query.
-            komut.CommandText = "select * from " + Islemler.Taldelor.TaldelorName + "..TEKAKT WITH(NOLOCK) WHERE TEKAKTREFNO=@RefNo AND TEKAKTMODUL=101
+            komut.CommandText = "select * from " + ObredexCommon.Islemler.Taldelor.TaldelorName + "..TEKAKT WITH(NOLOCK) WHERE TEKAKTREFNO=@RefNo AND TEKAKTMODUL=101
             ORDER BY TEKAKTSIRANO"
             komut.Parameters.AddWithValue("@RefNo", GridView1.GetFocusedRowCellValue("TEKFISREFNO").ToString.Trim)
             da.SelectCommand = komut
@@ -330,7 +330,7 @@ ON A.TEKHARREFNO=B.TEKFISREFNO WHERE B.TEKFISREFNO=1"
         Try
             ' The layout is saved per user code under a users folder relative to the working
             ' directory. It is written each time an auto-hide container is destroyed.
-            DockManager1.SaveLayoutToXml(".\users\" & Islemler.KulKod & "_teklif_dockpanel2")
+            DockManager1.SaveLayoutToXml(".\users\" & ObredexCommon.Islemler.KulKod & "_teklif_dockpanel2")
         Catch ex As Exception
         End Try
     End Sub
@@ -350,7 +350,7 @@ ON A.TEKHARREFNO=B.TEKFISREFNO WHERE B.TEKFISREFNO=1"
             Dim komut As New SqlCommand
             Dim da As New SqlDataAdapter(komut)
             komut.Connection = SrvBaglanti
-            komut.CommandText = "SELECT TEKAKTILGSATKOD FROM " + Islemler.Taldelor.TaldelorName + "..TEKAKTILG
+            komut.CommandText = "SELECT TEKAKTILGSATKOD FROM " + ObredexCommon.Islemler.Taldelor.TaldelorName + "..TEKAKTILG
 WHERE TEKAKTILGREFNO=@RefNo
 AND TEKAKTILGSIRANO=@SiraNo
 AND TEKAKTILGMODUL='" & 101 & "'"

@@ -82,7 +82,7 @@ Partial Public Class FrmMusteriTalep
     ''' At class level, Dim declares a Private field, so only this class's partial files can reach
     ''' it. It stays Nothing until code assigns it, so any use before that throws.
     ''' </summary>
-    Dim Baglanti As System.Data.SqlClient.SqlConnection
+    Dim Baglanti As System.Data.SqlClient.SqlConnection = New System.Data.SqlClient.SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
     ''' <summary>
     ''' This is a Private field that starts as False on every new instance of the form.
     ''' </summary>

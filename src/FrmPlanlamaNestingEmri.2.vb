@@ -121,7 +121,7 @@ Partial Public Class FrmPlanlamaNestingEmri
                 ' customer order lines.
                 If FisTip = 5 Then
                     For i = 0 To GridView1.DataRowCount - 1
-                        Dim ReceteKod As String = GridView1.GetRowCellValue(i, "SIPHAROZELKOD").ToString()
+                        Dim ReceteKod As String = GridView1.GetRowCellValue(i, "SIPHAROZKOD").ToString()
                         sqlComm.Parameters.Clear()
                         sqlComm.Parameters.AddWithValue("@ReceteKod", ReceteKod)
                         sqlComm.Parameters.AddWithValue("@SiraNo", GridView1.GetRowCellValue(i, "SIPHARSIRANO").ToString.Trim)

@@ -46,8 +46,8 @@ Partial Public Class FrmPlanlamaNestingEmri
     Private FisTip As Integer
     Dim OprList As New System.Data.DataTable
     Private RecDetayBekle As Boolean = False
-    Dim Baglan As New SqlConnection(Islemler.Command.Connection.ConnectionString)
-    Dim Msg As New Messages(Islemler.ApplicationName)
+    Dim Baglan As New SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
+    Dim Msg As New Messages(ObredexCommon.Islemler.ApplicationName)
     Public Sub New(ByVal _SipFisRefNo As Integer)
         ' Bu çağrı Windows Form Tasarımcısı için gereklidir.
         InitializeComponent()
@@ -60,7 +60,7 @@ Partial Public Class FrmPlanlamaNestingEmri
             sCmd.Connection = Baglan
             ' Only the command text is set here; this query is never executed, so secOperasyon
             ' stays empty.
-            sCmd.CommandText = "SELECT URTROTAKOD,URTROTAACIKLAMA,URTROTAKISAKOD FROM " & Islemler.SirketName & "..URTROTA WITH(NOLOCK)"
+            sCmd.CommandText = "SELECT URTROTAKOD,URTROTAACIKLAMA,URTROTAKISAKOD FROM " & ObredexCommon.Islemler.SirketName & "..URTROTA WITH(NOLOCK)"
             Dim Adaptor As New SqlDataAdapter(sCmd)
             Dim DtTable As New DataTable
             secOperasyon.Items.Clear()
@@ -109,7 +109,7 @@ SUM(TOPLAMNET) NSTHARMIKTAR2,
 SUM(TOPLAMBRUT) NSTHARMIKTAR3,
 DIS_Length NSTHARBOY,
 DIS_Width NSTHAREN,'' as NSTHARRECKOD
-from " & Islemler.Lantek.LantekName & "..TSACLANTEKPARHAR," & Islemler.Lantek.LantekName & "..TSACLANTEKFIS WITH(NOLOCK) 
+from " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKPARHAR," & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKFIS WITH(NOLOCK) 
 WHERE LANTEKFISID=LANTEKPARHARFISID AND LANTEKFISTALEPNO=@TalepNo
 group by LANTEKFISID,PrdRef,DIS_MatRef,DIS_Thickness,WrkRef,DIS_Length,DIS_Width
 ORDER BY PrdRef"
@@ -124,7 +124,7 @@ ORDER BY PrdRef"
                 End If
                 'Nesting Altındaki Parçaları Getiriyor
                 Dim FisId As Integer = DtTable4(0)("LANTEKFISID").ToString.Trim
-                sCmd.CommandText = "SELECT LANTEKHARFISID,Kalite,LANTEKHARTALEPNO,JobRef,Kalınlık,sum(Quantity) as MIKTAR,Uzunluk,Genişlik,SUM(SWeight) as BRUT FROM " & Islemler.Lantek.LantekName & "..TSACLANTEKHAR WITH(NOLOCK)
+                sCmd.CommandText = "SELECT LANTEKHARFISID,Kalite,LANTEKHARTALEPNO,JobRef,Kalınlık,sum(Quantity) as MIKTAR,Uzunluk,Genişlik,SUM(SWeight) as BRUT FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKHAR WITH(NOLOCK)
 WHERE LANTEKHARFISID=@FisId
 group by Kalite,LANTEKHARTALEPNO,JobRef,Kalınlık,LANTEKHARFISID,Uzunluk,Genişlik"
                 sCmd.Parameters.AddWithValue("@FisId", FisId)
@@ -135,8 +135,8 @@ group by Kalite,LANTEKHARTALEPNO,JobRef,Kalınlık,LANTEKHARFISID,Uzunluk,Geniş
                 sCmd.CommandText = "SELECT  PLNSURETEZGAH as NSTSURTEZGAH,
 PLNSUREZAMAN NSTSURSURE,
 PLNSUREBASLANGIC NSTSURBASLANGIC,
-PLNSUREBITIS NSTSURBITIS FROM " & Islemler.Lantek.LantekName & "..TSACPLNSURE WITH(NOLOCK) 
-WHERE PLNSUREREFNO IN (SELECT TOP 1 PLNTEKREFNO FROM " & Islemler.Lantek.LantekName & "..TSACPLNTEK WITH(NOLOCK) WHERE PLNTEKMUSTALNO=@TalepNo)"
+PLNSUREBITIS NSTSURBITIS FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACPLNSURE WITH(NOLOCK) 
+WHERE PLNSUREREFNO IN (SELECT TOP 1 PLNTEKREFNO FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACPLNTEK WITH(NOLOCK) WHERE PLNTEKMUSTALNO=@TalepNo)"
                 Dim DtTable6 As New DataTable
                 Adaptor3.Fill(DtTable6)
                 GridControl4.DataSource = DtTable6

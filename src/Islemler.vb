@@ -177,7 +177,7 @@ Module Islemler
                         ePosta.CC.Add(dt.Rows(i)("POSTILGEPOSTA").ToString.Trim)
                     Next
                 End If
-                ePosta.From = New MailAddress(maikadres, mailadi, Text.Encoding.Default)
+                ePosta.From = New MailAddress(maikadres, mailadi, System.Text.Encoding.Default)
                 ePosta.Subject = konu
                 ePosta.Body = ""
                 ePosta.IsBodyHtml = True
@@ -197,7 +197,7 @@ Module Islemler
                 Using PicStream As New MemoryStream(rawData)
                     Try
                         Dim enc As System.Text.Encoding = Nothing
-                        Dim Alternate As AlternateView = AlternateView.CreateAlternateViewFromString(Message, Text.Encoding.Default, "text/html")
+                        Dim Alternate As AlternateView = AlternateView.CreateAlternateViewFromString(Message, System.Text.Encoding.Default, "text/html")
                         Dim LinkedImage As New LinkedResource(PicStream, "image/jpeg")
                         ' This ContentId must match the cid in the img tag of Message, or the
                         ' signature does not show inline.

@@ -11,13 +11,13 @@ Imports System.Drawing
 ''' constructor, then closes this form.
 ''' </summary>
 Public Class frm_lantek_list
-    Dim Msg As New Obredex.Editors.Messages(Islemler.ApplicationName)
+    Dim Msg As New Obredex.Editors.Messages(ObredexCommon.Islemler.ApplicationName)
     Public Result As New List(Of Integer)
     ''' <summary>
     ''' Every query on this form shares one connection. Each method closes it first if it is open,
     ''' so a connection left open by an earlier failed call does not block the next query.
     ''' </summary>
-    Dim Baglan As SqlClient.SqlConnection = New SqlClient.SqlConnection(Islemler.Command.Connection.ConnectionString)
+    Dim Baglan As SqlClient.SqlConnection = New SqlClient.SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
     ''' <summary>
     ''' The constructor replaces this with the caller's instance. All copy handlers write into this
     ''' form's grids and fields, so it must be the form that opened this list.
@@ -35,7 +35,7 @@ Public Class frm_lantek_list
 
     Private Sub frm_lantek_list_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Dim Layout As New Obredex.Editors.SaveRestore(Islemler.LayoutPath, Islemler.KulKod)
+            Dim Layout As New Obredex.Editors.SaveRestore(ObredexCommon.Islemler.LayoutPath, ObredexCommon.Islemler.KulKod)
             Layout.EventObject(GridView1, Me.Name) : Layout.EventObject(GridView2, Me.Name)
             Layout.EventObject(SplitContainerControl1, Me.Name) : Layout.EventObject(SplitContainerControl2, Me.Name)
 
@@ -76,13 +76,13 @@ Public Class frm_lantek_list
                 If lantek_type = "Normal Teklif" Then
                     komut.CommandText = "
                     SELECT '' PrdRefNo,SUM(TOPLAMBRUT) BrutAgirlik,SUM(TOPLAMNET) [NET KG],DIS_MatRef Kalite,DIS_Thickness Kalinlik,WrkRef Makine,SUM(ADET) Quantity,
-                    '' TALEPNO,SURE FROM " & Islemler.Lantek.LantekName & "..TSACLANTEKPARHAR HAREKET WITH(NOLOCK)  
+                    '' TALEPNO,SURE FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKPARHAR HAREKET WITH(NOLOCK)  
                     where HAREKET.LANTEKPARHARFISID='" & lantekfisid & "' 
                     group by DIS_MatRef,DIS_Thickness,WrkRef,SURE
                     ORDER BY Kalinlik,Makine"
                 Else
                     'padding işlemlerinde SUM(TOPLAMNET) nette kutuk olmasına göre alındı ve ADET alanı pade sayısı oldugu için SUM uyguladım
-                    komut.CommandText = "SELECT PrdRefNo,DIS_Width,DIS_Length,SUM(TOPLAMBRUT) BrutAgirlik,SUM(TOPLAMNET) [NET KG],max(DIS_MatRef) Kalite,MAX(DIS_Thickness) Kalinlik,MAX(WrkRef) Makine,SUM(ADET) Quantity,SURE,'' TALEPNO FROM " & Islemler.Lantek.LantekName & "..TSACLANTEKPARHAR HAREKET WITH(NOLOCK)  
+                    komut.CommandText = "SELECT PrdRefNo,DIS_Width,DIS_Length,SUM(TOPLAMBRUT) BrutAgirlik,SUM(TOPLAMNET) [NET KG],max(DIS_MatRef) Kalite,MAX(DIS_Thickness) Kalinlik,MAX(WrkRef) Makine,SUM(ADET) Quantity,SURE,'' TALEPNO FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKPARHAR HAREKET WITH(NOLOCK)  
 where HAREKET.LANTEKPARHARFISID='" & lantekfisid & "' 
 group by PrdRefNo,DIS_Width,DIS_Length,SURE
 ORDER BY Kalinlik,Makine"
@@ -94,7 +94,7 @@ ORDER BY Kalinlik,Makine"
 
                 ' This reuses komut on the still-open connection. It is not grouped, so one row
                 ' comes back per movement row and the same drawing path can repeat.
-                komut.CommandText = "select Image ImagePath,'' as Dosya from " & Islemler.Lantek.LantekName & "..TSACLANTEKPARHAR with(nolock) where LANTEKPARHARFISID='" & lantekfisid & "'"
+                komut.CommandText = "select Image ImagePath,'' as Dosya from " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKPARHAR with(nolock) where LANTEKPARHARFISID='" & lantekfisid & "'"
 
                 Dim da2 As New SqlClient.SqlDataAdapter(komut)
                 Dim dt2 As New DataTable
@@ -118,7 +118,7 @@ ORDER BY Kalinlik,Makine"
                 ' The folder is CustomerFilePath\first four characters\full request number, so
                 ' "ABCD123" gives ...\ABCD\ABCD123. A request number shorter than four characters
                 ' throws, and the catch then clears all three detail grids.
-                Dim path As String = Islemler.Lantek.CustomerFilePath & "\" & lantek_jobrefno.Trim().Substring(0, 4) & "\" & lantek_jobrefno.Trim
+                Dim path As String = ObredexCommon.Islemler.Lantek.CustomerFilePath & "\" & lantek_jobrefno.Trim().Substring(0, 4) & "\" & lantek_jobrefno.Trim
                 GridControl4.DataSource = Islemler.klasoryukle(path)
                 txtyol.Text = path
                 ' The tag keeps the record's root folder so btnanaekran can return to it after
@@ -174,7 +174,7 @@ ORDER BY Kalinlik,Makine"
 
             ' Filters combine with AND, and each is a contains-match on its column. Values go in
             ' as parameters, not into the SQL text.
-            komut.CommandText = "select * from " & Islemler.Lantek.LantekName & "..TSACLANTEKFIS WITH(NOLOCK) 
+            komut.CommandText = "select * from " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKFIS WITH(NOLOCK) 
 WHERE LANTEKFISDURUM LIKE '%' + @durum + '%' 
 AND LANTEKFISCARKOD LIKE '%' + @carkod + '%' 
 AND LANTEKFISCARUNVAN LIKE '%' + @carunvan + '%' 
@@ -359,7 +359,7 @@ where TeklifNo=@refno"
                 Dim komut As New SqlClient.SqlCommand
                 komut.Connection = Baglan
                 komut.CommandText = "select Image ImagePath,'' as Dosya,DIS_Thickness Kalinlik,DIS_MatRef AS Matref,
-WrkRef AS Islem,ADET AS Adet from " & Islemler.Lantek.LantekName & "..TSACLANTEKPARHAR 
+WrkRef AS Islem,ADET AS Adet from " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKPARHAR 
 where LANTEKPARHARFISID=@fisid"
                 ' The second query below reuses this command, so @fisid stays bound for it too.
                 komut.Parameters.AddWithValue("@fisid", GridView1.GetFocusedRowCellValue("LANTEKFISID").ToString.Trim())
@@ -371,7 +371,7 @@ where LANTEKPARHARFISID=@fisid"
                 ' Movement lines are summed by Quantity within each quality, request number, job,
                 ' thickness, length and width group.
                 komut.CommandText = "SELECT LANTEKHARFISID,Kalite,LANTEKHARTALEPNO,JobRef,Kalınlık,sum(Quantity) as MIKTAR,
-Uzunluk,Genişlik FROM " & Islemler.Lantek.LantekName & "..TSACLANTEKHAR WITH(NOLOCK)
+Uzunluk,Genişlik FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKHAR WITH(NOLOCK)
 WHERE LANTEKHARFISID=@fisid
 group by Kalite,LANTEKHARTALEPNO,JobRef,Kalınlık,LANTEKHARFISID,Uzunluk,Genişlik"
                 Dim da22 As New SqlClient.SqlDataAdapter(komut)

@@ -30,8 +30,8 @@ Partial Public Class frm_planlama_teklif
     ''' This connection uses LantekCommand's connection string and is kept separate from Baglanti,
     ''' which uses the common application connection.
     ''' </summary>
-    Public lantek As New SqlConnection(Islemler.Lantek.LantekCommand.ConnectionString)
-    Dim Msg As New Messages(Islemler.ApplicationName)
+    Public lantek As New SqlConnection(ObredexCommon.Islemler.Lantek.LantekCommand.ConnectionString)
+    Dim Msg As New Messages(ObredexCommon.Islemler.ApplicationName)
     Dim surebekle As Boolean = False
     Public Sub New()
         InitializeComponent()
@@ -136,7 +136,7 @@ Partial Public Class frm_planlama_teklif
             ' Layouts are stored under the layout path and the user's code, and each grid view and
             ' the splitter is keyed by this form's Name. Renaming the form separates it from
             ' layouts saved earlier.
-            Dim sl As New SaveRestore(Islemler.LayoutPath, Islemler.KulKod)
+            Dim sl As New SaveRestore(ObredexCommon.Islemler.LayoutPath, ObredexCommon.Islemler.KulKod)
             sl.EventObject(GridView1, Name)
             sl.EventObject(GridView2, Name)
             sl.EventObject(GridView3, Name)

@@ -63,7 +63,7 @@ Partial Public Class frm_planlama_teklif
 
     Private Sub BarButtonItem3_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem3.ItemClick
         Try
-            Dim con As New SqlConnection(Islemler.Command.Connection.ConnectionString)
+            Dim con As New SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
             If con.State = ConnectionState.Open Then
                 con.Close()
             End If
@@ -75,7 +75,7 @@ Partial Public Class frm_planlama_teklif
             cmd.Parameters.AddWithValue("@kulkod", KulKod)
             ' A plan with a non-zero quote number is locked. A null quote number is treated as 0,
             ' which means no quote yet.
-            cmd.CommandText = "select TOP 1 PLNTEKREFNO from " & Islemler.Lantek.LantekName & "..TSACPLNTEK WHERE PLNTEKREFNO=@refno and ISNULL(PLNTEKTEKLIFNO,0)<>0"
+            cmd.CommandText = "select TOP 1 PLNTEKREFNO from " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACPLNTEK WHERE PLNTEKREFNO=@refno and ISNULL(PLNTEKTEKLIFNO,0)<>0"
 			Dim dr As SqlDataReader
 			dr = cmd.ExecuteReader()
             If dr.Read = True Then
@@ -95,9 +95,9 @@ Partial Public Class frm_planlama_teklif
             Try
                 ' The update time is built as text in the format yyyyMMdd HH:mm:ss from the client
                 ' clock.
-                cmd.CommandText = "UPDATE " & Islemler.Lantek.LantekName & "..TSACPLNTEK SET PLNTEKDURUM='Termin Verildi',PLNTEKGUNCELLEYEN=@kulkod,PLNTEKGUNCELLEMETAR='" & Now.ToString("yyyyMMdd HH:mm:ss") & "' where PLNTEKREFNO=@refno"
+                cmd.CommandText = "UPDATE " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACPLNTEK SET PLNTEKDURUM='Termin Verildi',PLNTEKGUNCELLEYEN=@kulkod,PLNTEKGUNCELLEMETAR='" & Now.ToString("yyyyMMdd HH:mm:ss") & "' where PLNTEKREFNO=@refno"
                 cmd.ExecuteNonQuery()
-                cmd.CommandText = "UPDATE " & Islemler.Lantek.LantekName & "..TSACLANTEKFIS SET LANTEKFISDURUM='Termin Verildi'" & vbCrLf &
+                cmd.CommandText = "UPDATE " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKFIS SET LANTEKFISDURUM='Termin Verildi'" & vbCrLf &
                                   "where LANTEKFISID=@lantekid"
                 cmd.ExecuteNonQuery()
                 SqlTransc.Commit()
@@ -147,7 +147,7 @@ Partial Public Class frm_planlama_teklif
     End Sub
 
     Private Sub BarButtonItem7_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem7.ItemClick
-        Dim con As New SqlConnection(Islemler.Command.Connection.ConnectionString)
+        Dim con As New SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
         Try
             If con.State = ConnectionState.Open Then
                 con.Close()
@@ -157,7 +157,7 @@ Partial Public Class frm_planlama_teklif
             cmd.Connection = con
             cmd.Parameters.AddWithValue("@refno", txtrefno.Text.Trim)
             cmd.Parameters.AddWithValue("@lantekid", txtlantekid.Text.Trim)
-            cmd.CommandText = "select TOP 1 PLNTEKREFNO from " & Islemler.Lantek.LantekName & "..TSACPLNTEK WHERE PLNTEKREFNO=@refno and ISNULL(PLNTEKTEKLIFNO,0)<>0"
+            cmd.CommandText = "select TOP 1 PLNTEKREFNO from " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACPLNTEK WHERE PLNTEKREFNO=@refno and ISNULL(PLNTEKTEKLIFNO,0)<>0"
 			Dim dr As SqlDataReader = cmd.ExecuteReader()
             If dr.Read = True Then
                 dr.Close()
@@ -170,7 +170,7 @@ Partial Public Class frm_planlama_teklif
             dr.Close()
             ' 'Termin Bekliyor' means the plan has been sent to sales. Such plans cannot be
             ' deleted either.
-            cmd.CommandText = "select TOP 1 PLNTEKREFNO from " & Islemler.Lantek.LantekName & "..TSACPLNTEK WHERE PLNTEKREFNO=@refno and  PLNTEKDURUM='Termin Bekliyor'"
+            cmd.CommandText = "select TOP 1 PLNTEKREFNO from " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACPLNTEK WHERE PLNTEKREFNO=@refno and  PLNTEKDURUM='Termin Bekliyor'"
 			dr = cmd.ExecuteReader()
             If dr.Read = True Then
                 dr.Close()
@@ -198,13 +198,13 @@ Partial Public Class frm_planlama_teklif
 
                 ' The delete must run before the lookup that follows, or the lookup would always
                 ' find this plan and the Lantek status would never be reset.
-                cmd.CommandText = "delete from " & Islemler.Lantek.LantekName & "..TSACPLNTEK WHERE PLNTEKREFNO=@refno"
+                cmd.CommandText = "delete from " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACPLNTEK WHERE PLNTEKREFNO=@refno"
                 cmd.ExecuteNonQuery()
 
                 ' The plan row was already deleted above in this transaction, so a hit here means
                 ' another plan still uses the same Lantek record. In that case the record keeps
                 ' its status and only this plan is gone.
-                cmd.CommandText = "select TOP 1 PLNTEKLANTEKID from  " & Islemler.Lantek.LantekName & "..TSACPLNTEK WHERE PLNTEKLANTEKID=@lantekid"
+                cmd.CommandText = "select TOP 1 PLNTEKLANTEKID from  " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACPLNTEK WHERE PLNTEKLANTEKID=@lantekid"
 				dr = cmd.ExecuteReader()
                 If dr.Read = True Then
                     dr.Close()
@@ -220,7 +220,7 @@ Partial Public Class frm_planlama_teklif
 
                 ' This step is reached only when no plan is left on the Lantek record, which then
                 ' goes back to 'Termin Bekliyor'.
-                cmd.CommandText = "UPDATE " & Islemler.Lantek.LantekName & "..TSACLANTEKFIS SET LANTEKFISDURUM='Termin Bekliyor'" & vbCrLf &
+                cmd.CommandText = "UPDATE " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKFIS SET LANTEKFISDURUM='Termin Bekliyor'" & vbCrLf &
                                   "where LANTEKFISID=@lantekid"
                 cmd.ExecuteNonQuery()
 
@@ -270,7 +270,7 @@ Partial Public Class frm_planlama_teklif
             ' number, then the full request number. For example, ABCD123 gives root\ABCD\ABCD123.
             ' A request number shorter than four characters throws here, and the grid and path
             ' keep their previous values.
-            Dim cariyol = Islemler.Lantek.CustomerFilePath & "\" & txttalepno.Text.Trim.Substring(0, 4) & "\" & txttalepno.Text.Trim
+            Dim cariyol = ObredexCommon.Islemler.Lantek.CustomerFilePath & "\" & txttalepno.Text.Trim.Substring(0, 4) & "\" & txttalepno.Text.Trim
             GridControl1.DataSource = klasoryukle(cariyol)
             txtyol.Text = cariyol
             ' The tag keeps the request's root folder so the home button can return to it after
@@ -390,7 +390,7 @@ Partial Public Class frm_planlama_teklif
                 cmd.Parameters.AddWithValue("@carkod", txtcarkod.Text.Trim)
                 ' WITH(NOLOCK) reads the customer detail rows without waiting for locks, so
                 ' uncommitted rows may appear.
-                cmd.CommandText = "select *  from " & Islemler.SirketName & "..CARDETAY WITH(NOLOCK) WHERE CARDETKOD=@carkod"
+                cmd.CommandText = "select *  from " & ObredexCommon.Islemler.SirketName & "..CARDETAY WITH(NOLOCK) WHERE CARDETKOD=@carkod"
 
                 Dim da As New SqlDataAdapter(cmd)
                 Dim dt As New DataTable

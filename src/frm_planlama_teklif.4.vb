@@ -33,7 +33,7 @@ Partial Public Class frm_planlama_teklif
             Komut.CommandText = "select  PLNTEKPARCANO,PLNTEKREFNO,PLNTEKTAR,PLNTEKDURUM,PLNTEKCARKOD,PLNTEKCARUNVAN,PLNTEKLANTEKNAME," & vbCrLf &
                                 "PLNTEKLANTEKID,PLNTEKNOT,PLNTEKSIRANO,PLNTEKMARKA,PLNTEKISLEM,PLNTEKKALINLIK,PLNTEKKALITE,PLNTEKMIKTAR,PLNTEKMIKTAR2," & vbCrLf &
                                 "PLNTEKMIKTAR3,PLNTEKTERMINTAR,PLNTEKSURE,PLNTEKEKLEYEN,PLNTEKGUNCELLEYEN,PLNTEKEKLEMETAR,PLNTEKGUNCELLEMETAR,PLNTEKDOSYAADI,PLNTEKGENISLIK,PLNTEKUZUNLUK," & vbCrLf &
-                                "PLNTEKKARTTIPI,PLNTEKTEKLIFNO,PLNTEKMUSTALNO,PLNTEKCIZIMTAR FROM " & Islemler.Lantek.LantekName & "..TSACPLNTEK " & vbCrLf &
+                                "PLNTEKKARTTIPI,PLNTEKTEKLIFNO,PLNTEKMUSTALNO,PLNTEKCIZIMTAR FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACPLNTEK " & vbCrLf &
                                 "WHERE PLNTEKREFNO='" & refno & "' order by PLNTEKSIRANO asc"
             Adaptor = New SqlDataAdapter(Komut)
             Adaptor.Fill(Tablo)
@@ -49,7 +49,7 @@ Partial Public Class frm_planlama_teklif
                 Cnn1 = New SqlConnection(Cnn.ConnectionString)
                 If Cnn1.State = ConnectionState.Open Then Cnn1.Close()
                 Komut.Connection = Cnn1
-                Komut.CommandText = "SELECT * FROM " & Islemler.SirketName & "..MAKTIP order by MAKTIPID ASC"
+                Komut.CommandText = "SELECT * FROM " & ObredexCommon.Islemler.SirketName & "..MAKTIP order by MAKTIPID ASC"
                 Adaptor1 = New SqlDataAdapter(Komut)
                 Tablo1 = New DataTable
                 Adaptor1.Fill(Tablo1)
@@ -64,20 +64,20 @@ Partial Public Class frm_planlama_teklif
             ' refno and machine, or SQL Server raises an error. A missing row shows as 0 or ''. A
             ' start date in year 1900 (the empty datetime value) shows as blank text.
             Komut.CommandText = "SELECT  MAKTIPID AS MAKTIPACIKLAMA," & vbCrLf &
-                                "ISNULL((SELECT PLNSUREZAMAN FROM " & Islemler.Lantek.LantekName & "..TSACPLNSURE with(nolock) WHERE PLNSUREREFNO='" & refno & "' AND PLNSURETEZGAH=MAKTIPID),0) PLNSUREZAMAN," & vbCrLf &
-                                "ISNULL((SELECT PLNSUREFIYAT FROM " & Islemler.Lantek.LantekName & "..TSACPLNSURE with(nolock) WHERE PLNSUREREFNO='" & refno & "' AND PLNSURETEZGAH=MAKTIPID),0) PLNSUREFIYAT," & vbCrLf &
-                                "ISNULL((SELECT PLNSURETUTAR FROM " & Islemler.Lantek.LantekName & "..TSACPLNSURE with(nolock) WHERE PLNSUREREFNO='" & refno & "' AND PLNSURETEZGAH=MAKTIPID),0) PLNSURETUTAR," & vbCrLf &
-                                "ISNULL((SELECT PLNMAKKOD FROM " & Islemler.Lantek.LantekName & "..TSACPLNSURE with(nolock) WHERE PLNSUREREFNO='" & refno & "' AND PLNSURETEZGAH=MAKTIPID),'') PLNMAKKOD," & vbCrLf &
-                                "CASE WHEN YEAR(CONVERT(VARCHAR(16),(SELECT PLNSUREBASLANGIC FROM " & Islemler.Lantek.LantekName & "..TSACPLNSURE with(nolock) WHERE PLNSUREREFNO='" & refno & "' AND PLNSURETEZGAH=MAKTIPID),121))=1900 THEN '' " & vbCrLf &
-                                "ELSE CONVERT(VARCHAR(16),(SELECT PLNSUREBASLANGIC FROM " & Islemler.Lantek.LantekName & "..TSACPLNSURE with(nolock) WHERE PLNSUREREFNO='" & refno & "' AND PLNSURETEZGAH=MAKTIPID),121) END  AS  PLNSUREBASLANGIC" & vbCrLf &
-                                "FROM " & Islemler.SirketName & "..MAKTIP with(nolock) "
+                                "ISNULL((SELECT PLNSUREZAMAN FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACPLNSURE with(nolock) WHERE PLNSUREREFNO='" & refno & "' AND PLNSURETEZGAH=MAKTIPID),0) PLNSUREZAMAN," & vbCrLf &
+                                "ISNULL((SELECT PLNSUREFIYAT FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACPLNSURE with(nolock) WHERE PLNSUREREFNO='" & refno & "' AND PLNSURETEZGAH=MAKTIPID),0) PLNSUREFIYAT," & vbCrLf &
+                                "ISNULL((SELECT PLNSURETUTAR FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACPLNSURE with(nolock) WHERE PLNSUREREFNO='" & refno & "' AND PLNSURETEZGAH=MAKTIPID),0) PLNSURETUTAR," & vbCrLf &
+                                "ISNULL((SELECT PLNMAKKOD FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACPLNSURE with(nolock) WHERE PLNSUREREFNO='" & refno & "' AND PLNSURETEZGAH=MAKTIPID),'') PLNMAKKOD," & vbCrLf &
+                                "CASE WHEN YEAR(CONVERT(VARCHAR(16),(SELECT PLNSUREBASLANGIC FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACPLNSURE with(nolock) WHERE PLNSUREREFNO='" & refno & "' AND PLNSURETEZGAH=MAKTIPID),121))=1900 THEN '' " & vbCrLf &
+                                "ELSE CONVERT(VARCHAR(16),(SELECT PLNSUREBASLANGIC FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACPLNSURE with(nolock) WHERE PLNSUREREFNO='" & refno & "' AND PLNSURETEZGAH=MAKTIPID),121) END  AS  PLNSUREBASLANGIC" & vbCrLf &
+                                "FROM " & ObredexCommon.Islemler.SirketName & "..MAKTIP with(nolock) "
             Adaptor1 = New SqlDataAdapter(Komut)
             Tablo1 = New DataTable
             Adaptor1.Fill(Tablo1)
             ' Same column names as the new-quote query, so the grid layout fits both.
             GridControl4.DataSource = Tablo1
 
-            Komut.CommandText = "select * from " & Islemler.SirketName & "..CARDETAY WITH(NOLOCK) WHERE CARDETKOD=@CARDETKOD  ORDER BY CARDETSIRANO"
+            Komut.CommandText = "select * from " & ObredexCommon.Islemler.SirketName & "..CARDETAY WITH(NOLOCK) WHERE CARDETKOD=@CARDETKOD  ORDER BY CARDETSIRANO"
             ' Parameters pile up on the shared Komut and are sent with every later query. Each
             ' name may be added only once. Header fields come from the first part row, so a refno
             ' with no rows throws here and the outer handler reports it.
@@ -114,7 +114,7 @@ Partial Public Class frm_planlama_teklif
             Try
                 ' Quantity is summed per quality, request, job, thickness and size. For example,
                 ' two rows with 5 and 3 give MIKTAR 8. Any failure leaves the grid empty.
-                Komut.CommandText = "SELECT LANTEKHARFISID,Kalite,LANTEKHARTALEPNO,JobRef,Kalınlık,sum(Quantity) as MIKTAR,Uzunluk,Genişlik FROM " & Islemler.Lantek.LantekName & "..TSACLANTEKHAR " & vbCrLf &
+                Komut.CommandText = "SELECT LANTEKHARFISID,Kalite,LANTEKHARTALEPNO,JobRef,Kalınlık,sum(Quantity) as MIKTAR,Uzunluk,Genişlik FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKHAR " & vbCrLf &
                                     "WITH(NOLOCK)" & vbCrLf &
                                     "WHERE LANTEKHARFISID=@LANTEKHARFISID" & vbCrLf &
                                     "group by Kalite,LANTEKHARTALEPNO,JobRef,Kalınlık,LANTEKHARFISID,Uzunluk,Genişlik"
@@ -200,7 +200,7 @@ Partial Public Class frm_planlama_teklif
             Komut.CommandText = "select  PLNTEKPARCANO,PLNTEKREFNO,PLNTEKTAR,PLNTEKDURUM,PLNTEKCARKOD,PLNTEKCARUNVAN,PLNTEKLANTEKNAME," & vbCrLf &
                                 "PLNTEKLANTEKID,PLNTEKNOT,PLNTEKSIRANO,PLNTEKMARKA,PLNTEKISLEM,PLNTEKKALINLIK,PLNTEKKALITE,PLNTEKMIKTAR,PLNTEKMIKTAR2," & vbCrLf &
                                 "PLNTEKMIKTAR3,PLNTEKTERMINTAR,PLNTEKSURE,PLNTEKEKLEYEN,PLNTEKGUNCELLEYEN,PLNTEKEKLEMETAR,PLNTEKGUNCELLEMETAR,PLNTEKKARTTIPI,PLNTEKTEKLIFNO,PLNTEKGENISLIK,PLNTEKUZUNLUK" & vbCrLf &
-                                "FROM " & Islemler.Lantek.LantekName & "..TSACPLNTEK WHERE PLNTEKREFNO=-5000"
+                                "FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACPLNTEK WHERE PLNTEKREFNO=-5000"
 
             Adaptor = New SqlDataAdapter(Komut)
             Adaptor.Fill(Tablo)
@@ -213,7 +213,7 @@ Partial Public Class frm_planlama_teklif
                 Cnn1 = New SqlConnection(Cnn.ConnectionString)
                 If Cnn1.State = ConnectionState.Open Then Cnn1.Close()
                 Komut.Connection = Cnn1
-                Komut.CommandText = "SELECT * FROM " & Islemler.SirketName & "..MAKTIP order by MAKTIPID ASC"
+                Komut.CommandText = "SELECT * FROM " & ObredexCommon.Islemler.SirketName & "..MAKTIP order by MAKTIPID ASC"
                 Adaptor1 = New SqlDataAdapter(Komut)
                 Tablo1 = New DataTable
                 Adaptor1.Fill(Tablo1)
@@ -228,7 +228,7 @@ Partial Public Class frm_planlama_teklif
                                 "CAST(0 AS NUMERIC(18,2)) PLNSUREFIYAT," & vbCrLf &
                                 "CAST(0 AS NUMERIC(18,2)) PLNSURETUTAR," & vbCrLf &
                                 "cast('' as varchar(40)) PLNMAKKOD,case when year(cast('' as datetime))=1900 then NULL else cast('' as datetime) end  PLNSUREBASLANGIC" & vbCrLf &
-                                "FROM " & Islemler.SirketName & "..MAKTIP WITH(NOLOCK) ORDER BY MAKTIPID"
+                                "FROM " & ObredexCommon.Islemler.SirketName & "..MAKTIP WITH(NOLOCK) ORDER BY MAKTIPID"
             Tablo1 = New DataTable
             Adaptor1 = New SqlDataAdapter(Komut)
             Adaptor1.Fill(Tablo1)
@@ -288,7 +288,7 @@ Partial Public Class frm_planlama_teklif
             Cnn.Open()
             Dim Cmd As New SqlCommand
             Cmd.Connection = Cnn
-            Cmd.CommandText = "select top 1 CARKOD,CARUNVAN from " & Islemler.SirketName & "..CARKART WITH(NOLOCK)" & vbCrLf &
+            Cmd.CommandText = "select top 1 CARKOD,CARUNVAN from " & ObredexCommon.Islemler.SirketName & "..CARKART WITH(NOLOCK)" & vbCrLf &
                               "WHERE CARKOD=@carkod"
             ' Nothing is sent as an empty string, so the query still runs and finds no card.
             Cmd.Parameters.AddWithValue("@carkod", If(carkod, ""))
@@ -302,7 +302,7 @@ Partial Public Class frm_planlama_teklif
                 ' The reader must be closed before the command runs again on the same connection.
                 ' Without this, the next query fails because a reader is still open.
                 Reader.Close()
-                Cmd.CommandText = "select * from " & Islemler.SirketName & "..CARDETAY WITH(NOLOCK) " & vbCrLf &
+                Cmd.CommandText = "select * from " & ObredexCommon.Islemler.SirketName & "..CARDETAY WITH(NOLOCK) " & vbCrLf &
                                   "WHERE CARDETKOD=@carkod ORDER BY CARDETSIRANO"
                 Dim Adaptor As New SqlDataAdapter(Cmd)
                 Dim Tablo As New DataTable
@@ -313,7 +313,7 @@ Partial Public Class frm_planlama_teklif
                 GridControl7.DataSource = ""
                 ' If the code is not a registered customer, the second card table is tried. These
                 ' entries are marked "Kayıtsız" and have no contact rows.
-                Cmd.CommandText = "select top 1 SATKOD,SATUNVAN from " & Islemler.SirketName & "..SATKART WITH(NOLOCK)" & vbCrLf &
+                Cmd.CommandText = "select top 1 SATKOD,SATUNVAN from " & ObredexCommon.Islemler.SirketName & "..SATKART WITH(NOLOCK)" & vbCrLf &
                                   "WHERE SATKOD=@carkod"
                 Reader = Cmd.ExecuteReader
                 If Reader.Read Then

@@ -13,14 +13,14 @@ Partial Public Class frm_teklif_takim
     Inherits DevExpress.XtraEditors.XtraForm
 
     Dim Baglanti As New SqlConnection
-    Dim Msg As New Obredex.Editors.Messages(Islemler.ApplicationName)
+    Dim Msg As New Obredex.Editors.Messages(ObredexCommon.Islemler.ApplicationName)
     Sub New()
 
         ' Bu çağrı tasarımcı için gereklidir.
         InitializeComponent()
 
         ' InitializeComponent() çağrısından sonra init işlemlerini ekleyin.
-        Baglanti.ConnectionString = Islemler.Command.Connection.ConnectionString
+        Baglanti.ConnectionString = ObredexCommon.Islemler.Command.Connection.ConnectionString
     End Sub
 #Region "Ortak Türkçe"
 
@@ -43,7 +43,7 @@ Partial Public Class frm_teklif_takim
     End Sub
     Private Sub frm_teklif_takim_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Dim saverestore As New Obredex.Editors.SaveRestore(Islemler.LayoutPath, Islemler.KulKod)
+            Dim saverestore As New Obredex.Editors.SaveRestore(ObredexCommon.Islemler.LayoutPath, ObredexCommon.Islemler.KulKod)
             saverestore.EventObject(GridView1, Me.Name)
         Catch ex As Exception
 
@@ -65,7 +65,7 @@ Partial Public Class frm_teklif_takim
             cmd.Connection = Baglanti
             ' WHERE 1=0 returns no rows but still gives the TAKHAR columns, so the grid is bound
             ' to an empty table with the right schema.
-            cmd.CommandText = "select top 1 * from " & Islemler.Lantek.LantekName & "..TAKHAR WHERE 1=0"
+            cmd.CommandText = "select top 1 * from " & ObredexCommon.Islemler.Lantek.LantekName & "..TAKHAR WHERE 1=0"
             Dim adapter As New SqlDataAdapter(cmd)
             Dim DataTable As New DataTable
             adapter.Fill(DataTable)
@@ -182,7 +182,7 @@ Partial Public Class frm_teklif_takim
             Baglanti.Open()
             Dim cmd As New SqlCommand
             cmd.Connection = Baglanti
-            cmd.CommandText = "select * from " & Islemler.Lantek.LantekName & "..TAKFIS WHERE TAKFISREFNO=@refno"
+            cmd.CommandText = "select * from " & ObredexCommon.Islemler.Lantek.LantekName & "..TAKFIS WHERE TAKFISREFNO=@refno"
             cmd.Parameters.AddWithValue("@refno", CStr(refno))
             Dim Dr As SqlDataReader = cmd.ExecuteReader()
 
@@ -215,7 +215,7 @@ Partial Public Class frm_teklif_takim
                 ' This reuses cmd, so the @refno parameter from the header query still applies.
                 ' The reader is closed first because the connection cannot run a second command
                 ' while it is open.
-                cmd.CommandText = "select * from " & Islemler.Lantek.LantekName & "..TAKHAR WHERE TAKHARFISREFNO=@refno ORDER BY TAKHARREFNO"
+                cmd.CommandText = "select * from " & ObredexCommon.Islemler.Lantek.LantekName & "..TAKHAR WHERE TAKHARFISREFNO=@refno ORDER BY TAKHARREFNO"
                 Dim adapter = New SqlDataAdapter(cmd)
                 Dim DataTable As New DataTable
                 adapter.Fill(DataTable)

@@ -90,7 +90,7 @@ Partial Public Class frm_teklif_takim
                 svSQL.Connection = Baglanti
                 ' Only the first matching earlier quotation is checked, and its customer code must
                 ' equal the one on this screen.
-                svSQL.CommandText = "select TOP 1 TEKFISDURUM,TEKFISCARKOD from " & Islemler.Taldelor.TaldelorName & "..TSACTEKFIS WHERE TEKFISEVRAKNO=@EVRAKNO"
+                svSQL.CommandText = "select TOP 1 TEKFISDURUM,TEKFISCARKOD from " & ObredexCommon.Islemler.Taldelor.TaldelorName & "..TSACTEKFIS WHERE TEKFISEVRAKNO=@EVRAKNO"
                 svSQL.Parameters.AddWithValue("@EVRAKNO", txttalepno.Text.Trim())
                 svDR = svSQL.ExecuteReader()
                 If svDR.Read Then
@@ -156,9 +156,9 @@ Partial Public Class frm_teklif_takim
                 ' These LOCKTABLE statements run inside the transaction, so the rows the DELETE
                 ' touches stay locked until commit or rollback. Another save running the same
                 ' DELETE waits for this one to finish before it can number a document.
-                SQL.CommandText = "select * from " & Islemler.Taldelor.TaldelorName & "..LOCKTABLE WHERE LOCKMODUL=107"
+                SQL.CommandText = "select * from " & ObredexCommon.Islemler.Taldelor.TaldelorName & "..LOCKTABLE WHERE LOCKMODUL=107"
                 SQL.ExecuteNonQuery()
-                SQL.CommandText = "DELETE FROM " & Islemler.Taldelor.TaldelorName & "..LOCKTABLE WHERE LOCKMODUL=107"
+                SQL.CommandText = "DELETE FROM " & ObredexCommon.Islemler.Taldelor.TaldelorName & "..LOCKTABLE WHERE LOCKMODUL=107"
                 SQL.ExecuteNonQuery()
                 ' A document number is generated only when the screen has none, so an update keeps
                 ' its existing number.
@@ -171,7 +171,7 @@ Partial Public Class frm_teklif_takim
                     SQL.CommandText = "DECLARE @KULKOD VARCHAR(40),@EVRNO AS INT
 SET @KULKOD='TAK'   + '-'
 SET  @EVRNO=(select  CAST(ISNULL(SUBSTRING(MAX(TAKFISEVRAKNO),LEN(@KULKOD)+1,LEN(MAX(TAKFISEVRAKNO))),0) AS INT)+1 
-froM " & Islemler.Taldelor.TaldelorName & "..TAKFIS WHERE TAKFISEVRAKNO LIKE @KULKOD + '%')
+froM " & ObredexCommon.Islemler.Taldelor.TaldelorName & "..TAKFIS WHERE TAKFISEVRAKNO LIKE @KULKOD + '%')
 SELECT CASE WHEN LEN(@EVRNO)=1 THEN	
 @KULKOD +  '00000' + CAST(@EVRNO AS varchar(10))
 WHEN LEN(@EVRNO)=2 THEN	
@@ -210,12 +210,12 @@ END as EVRNO"
                 SQL.Parameters.AddWithValue("@DOVTURU", txtdovtip.SelectedItem.ToString().Trim())
                 ' An empty exchange rate is stored as 1.
                 SQL.Parameters.AddWithValue("@DOVFIYAT", Replace(Convert.ToSingle(If(txtdovizkuru.Text = "", 1, CDec(txtdovizkuru.Text.Trim()))), ",", "."))
-                SQL.Parameters.AddWithValue("@GUNCELLEYEN", Islemler.KulKod)
+                SQL.Parameters.AddWithValue("@GUNCELLEYEN", ObredexCommon.Islemler.KulKod)
                 SQL.Parameters.AddWithValue("@FISNOT", txtnot.Text.Trim())
                 ' An empty or "0" reference means a new header. Any other value updates the header
                 ' with that TAKFISREFNO.
                 If txtrefno.Text.Trim() = "" Or txtrefno.Text.Trim() = "0" Then
-                    SQL.CommandText = "INSERT INTO " & Islemler.Taldelor.TaldelorName & "..TAKFIS(
+                    SQL.CommandText = "INSERT INTO " & ObredexCommon.Islemler.Taldelor.TaldelorName & "..TAKFIS(
  /*1-*/ TAKFISTAR, TAKFISEVRAKNO, TAKFISKARTTIPI,
  /*2-*/ TAKFISCARKOD, TAKFISCARUNVAN, TAKFISCARYETKILI, 
  /*3-*/ TAKFISADRES, TAKFISTEKLIFNO, TAKFISTERMINTAR,
@@ -234,7 +234,7 @@ VALUES(
  /*7-*/'',@EKLEYEN,@GUNCELLEYEN,
  /*8-*/@EKLEMETAR,@GUNCELLEMETAR,@FISNOT)
 select SCOPE_IDENTITY() as no"
-                    SQL.Parameters.AddWithValue("@EKLEYEN", Islemler.KulKod)
+                    SQL.Parameters.AddWithValue("@EKLEYEN", ObredexCommon.Islemler.KulKod)
                     SQL.Parameters.AddWithValue("@EKLEMETAR", Now.ToString("yyyyMMdd HH:mm:ss"))
                     SQL.Parameters.AddWithValue("@GUNCELLEMETAR", Now.ToString("yyyyMMdd HH:mm:ss"))
                     ' The new identity is stored in txtrefno for two reasons. The line inserts
@@ -246,11 +246,11 @@ select SCOPE_IDENTITY() as no"
                     ' rebuilt from the grid, so the grid must hold the full set of lines. A
                     ' failure later in the transaction brings the old lines back.
                     SQL.Parameters.AddWithValue("@REFNO", txtrefno.Text.Trim())
-                    SQL.CommandText = "DELETE FROM " & Islemler.Taldelor.TaldelorName & "..TAKHAR WHERE TAKHARFISREFNO=@REFNO"
+                    SQL.CommandText = "DELETE FROM " & ObredexCommon.Islemler.Taldelor.TaldelorName & "..TAKHAR WHERE TAKHARFISREFNO=@REFNO"
                     SQL.ExecuteScalar()
                     ' The update stamps only the date, while the insert also stores the time.
                     SQL.Parameters.AddWithValue("@GUNCELLEMETAR", Now.ToString("yyyyMMdd"))
-                    SQL.CommandText = "UPDATE " & Islemler.Taldelor.TaldelorName & "..TAKFIS SET 
+                    SQL.CommandText = "UPDATE " & ObredexCommon.Islemler.Taldelor.TaldelorName & "..TAKFIS SET 
 TAKFISTAR=@TAR, TAKFISEVRAKNO=@EVRAKNO, TAKFISKARTTIPI=@KARTTIPI,
 TAKFISCARKOD=@CARKOD, TAKFISCARUNVAN=@CARUNVAN, TAKFISCARYETKILI=@CARYETKILI, 
 TAKFISADRES=@ADRES, TAKFISTEKLIFNO=@TEKLIFNO, TAKFISTERMINTAR=@TERMINTAR,
@@ -281,7 +281,7 @@ WHERE TAKFISREFNO=@REFNO"
                     ' The header parameters share names with the line parameters, so the
                     ' collection is cleared before each row.
                     SQL.Parameters.Clear()
-                    SQL.CommandText = "INSERT INTO " & Islemler.Taldelor.TaldelorName & "..TAKHAR(
+                    SQL.CommandText = "INSERT INTO " & ObredexCommon.Islemler.Taldelor.TaldelorName & "..TAKHAR(
 TAKHARFISREFNO, TAKHARTAR, TAKHAREVRAKNO, TAKHARCARKOD, TAKHARCARUNVAN, TAKHARKARTTIPI, TAKHARTAKIMADI, TAKHARISLEM, TAKHARMIKTAR, TAKHARFIYAT, TAKHARTUTAR, TAKHARTERMINTAR, TAKHARDOVTURU, TAKHARDOVFIYAT
 )
 VALUES(@REFNO,@TAR,@EVRAKNO,@CARKOD,@CARUNVAN,@KARTTIPI,
@@ -305,7 +305,7 @@ VALUES(@REFNO,@TAR,@EVRAKNO,@CARKOD,@CARUNVAN,@KARTTIPI,
 
                 ' The lock row is put back before commit so the next save finds it again. A
                 ' rollback restores it as well.
-                SQL.CommandText = "INSERT INTO " & Islemler.Taldelor.TaldelorName & "..LOCKTABLE(LOCKMODUL) VALUES(107)"
+                SQL.CommandText = "INSERT INTO " & ObredexCommon.Islemler.Taldelor.TaldelorName & "..LOCKTABLE(LOCKMODUL) VALUES(107)"
                 SQL.ExecuteNonQuery()
                 ' The number is written back to the screen so that a later save reuses it and does
                 ' not generate a new one.

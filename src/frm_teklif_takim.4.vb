@@ -264,7 +264,7 @@ order by a.CARKOD,a.[Tipi]"
             Baglanti.Open()
             Dim tklcmd As New SqlCommand
             tklcmd.Connection = Baglanti
-            tklcmd.CommandText = "select * from " & Islemler.Taldelor.TaldelorName & "..TSACTEKFIS WHERE TEKFISREFNO='" & refno & "'"
+            tklcmd.CommandText = "select * from " & ObredexCommon.Islemler.Taldelor.TaldelorName & "..TSACTEKFIS WHERE TEKFISREFNO='" & refno & "'"
             Dim tklrd As SqlDataReader = tklcmd.ExecuteReader
             If tklrd.Read Then
                 txtcarkod.Text = tklrd.Item("TEKFISCARKOD").ToString.Trim
@@ -324,7 +324,7 @@ order by a.CARKOD,a.[Tipi]"
 TAKFISADRES AS TEKFISADR,TAKFISVADETAR AS TEKFISVADETAR,TAKFISGECERLILIK AS TEKFISGECERLILIKSURESI,TAKFISTESLIMATSEKLI AS TEKFISTESLIMATTIPI,TAKFISTERMINTAR AS TEKFISTERMINTAR,
 TAKFISMALTOP AS TEKFISTOPTUTAR,TAKFISKDVTOP AS TEKFISTOPKDV,TAKFISGENTOP AS TEKFISGENTOPLAM,
 TAKHARTUTAR AS TEKHARTUTAR,TAKHARFIYAT AS TEKHARFIYAT,TAKHARTAKIMADI AS TEKHARSTKCINS,TAKHARISLEM AS TEKHARISLEM,TAKHARMIKTAR AS TEKHARMIKTAR,
-TAKHARTERMINTAR AS TEKHARTERMINTAR,TAKHARDOVTURU AS TEKHARDOVTIP from " & Islemler.Taldelor.TaldelorName & "..TAKHAR INNER JOIN " & Islemler.Taldelor.TaldelorName & "..TAKFIS ON TAKHARFISREFNO=TAKFISREFNO WHERE TAKFISREFNO=@refno ORDER BY
+TAKHARTERMINTAR AS TEKHARTERMINTAR,TAKHARDOVTURU AS TEKHARDOVTIP from " & ObredexCommon.Islemler.Taldelor.TaldelorName & "..TAKHAR INNER JOIN " & ObredexCommon.Islemler.Taldelor.TaldelorName & "..TAKFIS ON TAKHARFISREFNO=TAKFISREFNO WHERE TAKFISREFNO=@refno ORDER BY
  TAKHARREFNO ASC"
             Dim takadp As New SqlDataAdapter(takcmd)
             Dim takdts As New DataTable
@@ -354,14 +354,14 @@ TAKHARTERMINTAR AS TEKHARTERMINTAR,TAKHARDOVTURU AS TEKHARDOVTIP from " & Isleml
 TEKFISADR AS TAKFISADRES,TEKFISVADETAR AS TAKFISVADETAR,TEKFISGECERLILIKSURESI AS TAKFISGECERLILIK,TEKFISTESLIMATTIPI AS TAKFISTESLIMATSEKLI,TEKFISTERMINTAR AS TAKFISTERMINTAR,
 TEKFISTOPTUTAR AS TAKFISMALTOP,TEKFISTOPKDV AS TAKFISKDVTOP,TEKFISGENTOPLAM AS TAKFISGENTOP,
 TEKHARTUTAR AS TAKHARTUTAR,TEKHARFIYAT AS TAKHARFIYAT ,TEKHARSTKCINS AS TAKHARTAKIMADI,TEKHARSTKCINS AS TAKHARISLEM,TEKHARMIKTAR AS TAKHARMIKTAR,
-TEKHARTERMINTAR AS TAKHARTERMINTAR,TEKHARDOVTIP AS TAKHARDOVTURU from " & Islemler.Taldelor.TaldelorName & "..TSACTEKHAR2 A 
-INNER JOIN " & Islemler.Taldelor.TaldelorName & "..TSACTEKFIS2 B ON A.TEKHARREFNO=B.TEKFISREFNO WHERE B.TEKFISREFNO=1"
+TEKHARTERMINTAR AS TAKHARTERMINTAR,TEKHARDOVTIP AS TAKHARDOVTURU from " & ObredexCommon.Islemler.Taldelor.TaldelorName & "..TSACTEKHAR2 A 
+INNER JOIN " & ObredexCommon.Islemler.Taldelor.TaldelorName & "..TSACTEKFIS2 B ON A.TEKHARREFNO=B.TEKFISREFNO WHERE B.TEKFISREFNO=1"
             Dim seladp As New SqlDataAdapter(takcmd)
             seladp.Fill(takdts)
             ' Added after the earlier queries have run, so @refno is still on the command
             ' alongside @kulkod.
-            takcmd.Parameters.AddWithValue("@kulkod", Islemler.KulKod)
-            takcmd.CommandText = "select DOKDOSYA from " & Islemler.Taldelor.TaldelorName & "..DOKUMAN WHERE DOKKOD1=@kulkod AND DOKMODUL=99"
+            takcmd.Parameters.AddWithValue("@kulkod", ObredexCommon.Islemler.KulKod)
+            takcmd.CommandText = "select DOKDOSYA from " & ObredexCommon.Islemler.Taldelor.TaldelorName & "..DOKUMAN WHERE DOKKOD1=@kulkod AND DOKMODUL=99"
             Dim dokrd As SqlDataReader = takcmd.ExecuteReader
             Dim imgtemp As String = ""
             If dokrd.Read() Then
@@ -371,7 +371,7 @@ INNER JOIN " & Islemler.Taldelor.TaldelorName & "..TSACTEKFIS2 B ON A.TEKHARREFN
                 dokrd.Close()
                 ' The file name is the temp name with the user code appended, so it is a different
                 ' path from the file GetTempFileName creates.
-                imgtemp = Path.GetTempFileName & Islemler.KulKod
+                imgtemp = Path.GetTempFileName & ObredexCommon.Islemler.KulKod
                 Dim fi As New FileInfo(imgtemp)
                 Using fs As FileStream = fi.OpenWrite()
                     fs.Write(dosyaVerisi, 0, dosyaVerisi.Length)

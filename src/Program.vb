@@ -1,0 +1,51 @@
+Imports DevExpress.XtraEditors
+
+' The start: reads the settings, signs the configured user in and opens the main window, whose
+' menu opens each screen that no other screen opens.
+Module Program
+    Sub Main()
+        Application.EnableVisualStyles()
+        Dim ayar = My.Settings
+        ObredexCommon.Islemler.Giris(ayar.ConnectionString, ayar.SirketName, ayar.TaldelorName, ayar.LantekName, ayar.KulKod, ayar.LayoutPath, ayar.CustomerFilePath, ayar.MailHost, ayar.MailPort)
+        Islemler.MdiForm = New FrmAna
+        Application.Run(Islemler.MdiForm)
+    End Sub
+End Module
+
+Public Class FrmAna
+    Inherits XtraForm
+    Public ReadOnly Menuler As New MenuStrip
+
+    Public Sub New()
+        Text = "DrameVia"
+        IsMdiContainer = True
+        WindowState = FormWindowState.Maximized
+        Ekle("Teklif Listesi", Function() New FrmListTeklifDuz(False))
+        Ekle("Takım Teklifi", Function() New frm_teklif_takim)
+        Ekle("Kg Fiyatlı Teklif", Function() New frm_teklif_agirlik)
+        Ekle("Maliyet Teklifi", Function() New frm_teklif_maliyet)
+        Ekle("Müşteri Talebi", Function() New FrmMusteriTalep)
+        Ekle("Lantek Nestingler", Function() New FrmLantekMenu)
+        Ekle("Lantek Makine Tipleri", Function() New FrmLantekMakine)
+        Ekle("Planlama Teklifi", Function() New frm_planlama_teklif)
+        Ekle("Nesting Emri", AddressOf NestingEmri)
+        MainMenuStrip = Menuler
+        Controls.Add(Menuler)
+    End Sub
+
+    Private Sub Ekle(baslik As String, ekran As Func(Of Form))
+        Menuler.Items.Add(baslik, Nothing, Sub()
+                                            Dim frm = ekran()
+                                            If frm Is Nothing Then Exit Sub
+                                            frm.MdiParent = Me
+                                            frm.Show()
+                                        End Sub)
+    End Sub
+
+    ' The nesting order's constructor needs the customer order's reference number.
+    Private Function NestingEmri() As Form
+        Dim refNo As Integer
+        If Not Integer.TryParse(InputBox("Sipariş Referans No", Text), refNo) Then Return Nothing
+        Return New FrmPlanlamaNestingEmri(refNo)
+    End Function
+End Class

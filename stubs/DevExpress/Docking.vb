@@ -1,0 +1,519 @@
+' Stand-in for the DevExpress WinForms controls (DevExpress.XtraBars.Docking, DevExpress.XtraBars.Docking2010):
+' dock panels as docked WinForms panels with a caption, tabbed containers as TabControls, layout saved to an XML file.
+Imports System.ComponentModel
+Imports System.Collections.ObjectModel
+Imports System.Xml.Linq
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors.ButtonPanel
+
+Namespace DevExpress.XtraBars.Docking2010
+    Public Enum ButtonStyle
+        PushButton = 0
+        CheckButton = 1
+    End Enum
+    Public Interface IButton
+        Inherits IBaseButton
+    End Interface
+    Partial Public Class BaseButtonEventArgs
+        Inherits EventArgs
+        Public Sub New(button As IBaseButton)
+            Me.Button = button
+        End Sub
+        Public ReadOnly Property Button As IBaseButton
+    End Class
+    Public Delegate Sub BaseButtonEventHandler(sender As Object, e As BaseButtonEventArgs)
+    Partial Public Class ButtonEventArgs
+        Inherits BaseButtonEventArgs
+        Public Sub New(button As IBaseButton)
+            MyBase.New(button)
+        End Sub
+        Public Shadows ReadOnly Property Button As IButton
+            Get
+                Return TryCast(MyBase.Button, IButton)
+            End Get
+        End Property
+    End Class
+    Public Delegate Sub ButtonEventHandler(sender As Object, e As ButtonEventArgs)
+
+    Partial Public Class WindowsUIButtonImageOptions
+        Inherits DevExpress.XtraEditors.ButtonsPanelControl.ButtonImageOptions
+    End Class
+
+    Partial Public Class WindowsUIButton
+        Inherits BaseButton
+        Public Sub New()
+        End Sub
+        Public Sub New(caption As String, useCaption As Boolean, imageOptions As DevExpress.XtraEditors.ButtonsPanelControl.ButtonImageOptions, style As ButtonStyle, toolTip As String, width As Integer, enabled As Boolean, superTip As SuperToolTip, useImage As Boolean, checked As Boolean, visible As Boolean, tag As Object, groupIndex As Integer, useNativeFocus As Boolean)
+            MyBase.New(caption, useCaption, imageOptions, style, toolTip, width, enabled, superTip, useImage, checked, visible, tag, groupIndex)
+        End Sub
+    End Class
+
+    Partial Public Class WindowsUISeparator
+        Inherits BaseButton
+        Public Sub New()
+            IsSeparator = True
+        End Sub
+        Public Sub New(image As Object, visible As Boolean, groupIndex As Integer)
+            Me.New()
+            Me.Visible = visible
+            Me.GroupIndex = groupIndex
+        End Sub
+    End Class
+
+    ' A row of buttons; a click raises ButtonClick.
+    Partial Public Class WindowsUIButtonPanel
+        Inherits FlowLayoutPanel
+        Public Event ButtonClick As ButtonEventHandler
+        Public Event ButtonChecked As ButtonEventHandler
+        Public Sub New()
+            WrapContents = False
+            AddHandler Buttons.CollectionChanged, Sub(s, e) Rebuild()
+        End Sub
+        Public ReadOnly Property Buttons As New BaseButtonCollection()
+        Public Property AllowGlyphSkinning As Boolean
+        Public Property AppearanceButton As New AppearanceObject()
+        Public Property ButtonInterval As Integer
+        Public Property ContentAlignment As ContentAlignment
+        Public Property UseButtonBackgroundImages As Boolean
+        Public Property EnableImageTransparency As Boolean
+        Private Sub Rebuild()
+            Controls.Clear()
+            For Each b In Buttons
+                Dim bb = TryCast(b, BaseButton)
+                If bb IsNot Nothing Then Controls.Add(bb.MakeControl(Font, AddressOf PerformClick))
+            Next
+        End Sub
+        Public Sub PerformClick(b As IBaseButton)
+            RaiseEvent ButtonClick(Me, New ButtonEventArgs(b))
+        End Sub
+    End Class
+End Namespace
+
+Namespace DevExpress.XtraBars.Docking2010.Customization
+    Partial Public Class FlyoutAction
+        Public Property Caption As String
+        Public Property Description As String
+        Public ReadOnly Property Commands As New List(Of Object)
+    End Class
+End Namespace
+
+Namespace DevExpress.XtraBars.Docking
+    Public Enum DockingStyle
+        Float = 0
+        Top = 1
+        Bottom = 2
+        Left = 3
+        Right = 4
+        Fill = 5
+    End Enum
+    Public Enum DockVisibility
+        Visible = 0
+        Hidden = 1
+        AutoHide = 2
+    End Enum
+
+    Partial Public Class CustomHeaderButtonImageOptions
+        Inherits DevExpress.XtraEditors.ButtonsPanelControl.ButtonImageOptions
+    End Class
+
+    Partial Public Class CustomHeaderButton
+        Inherits BaseButton
+        Public Sub New()
+        End Sub
+        Public Sub New(caption As String, useCaption As Boolean, imageOptions As DevExpress.XtraEditors.ButtonsPanelControl.ButtonImageOptions, style As DevExpress.XtraBars.Docking2010.ButtonStyle, toolTip As String, width As Integer, enabled As Boolean, superTip As SuperToolTip, useImage As Boolean, checked As Boolean, visible As Boolean, appearance As AppearanceObject, tag As Object, groupIndex As Integer)
+            MyBase.New(caption, useCaption, imageOptions, style, toolTip, width, enabled, superTip, useImage, checked, visible, tag, groupIndex)
+        End Sub
+    End Class
+
+    Partial Public Class AutoHideContainerEventArgs
+        Inherits EventArgs
+        Public Sub New(container As Control)
+            Me.Container = container
+        End Sub
+        Public ReadOnly Property Container As Control
+    End Class
+    Public Delegate Sub AutoHideContainerEventHandler(sender As Object, e As AutoHideContainerEventArgs)
+
+    Partial Public Class DockPanelEventArgs
+        Inherits EventArgs
+        Public Sub New(panel As DockPanel)
+            Me.Panel = panel
+        End Sub
+        Public ReadOnly Property Panel As DockPanel
+    End Class
+    Public Delegate Sub DockPanelEventHandler(sender As Object, e As DockPanelEventArgs)
+    Partial Public Class DockPanelCancelEventArgs
+        Inherits DockPanelEventArgs
+        Public Sub New(panel As DockPanel)
+            MyBase.New(panel)
+        End Sub
+        Public Property Cancel As Boolean
+    End Class
+    Public Delegate Sub DockPanelCancelEventHandler(sender As Object, e As DockPanelCancelEventArgs)
+
+    Partial Public Class ControlContainer
+        Inherits Panel
+    End Class
+
+    Partial Public Class DockPanelOptions
+        Public Property ShowCloseButton As Boolean = True
+        Public Property ShowAutoHideButton As Boolean = True
+        Public Property ShowMaximizeButton As Boolean = True
+        Public Property AllowFloating As Boolean = True
+        Public Property AllowDockFill As Boolean = True
+        Public Property FloatOnDblClick As Boolean = True
+        Public Property ResizeDirection As Integer
+    End Class
+
+    Partial Public Class DockPanelImageOptions
+        Public Property Image As Image
+        Public Property ImageIndex As Integer = -1
+        Public Property SvgImage As Object
+    End Class
+
+    ' A docked panel with its caption (and close button) on top.
+    Partial Public Class DockPanel
+        Inherits Panel
+        Public Event CustomButtonClick As DevExpress.XtraBars.Docking2010.ButtonEventHandler
+        Public Event ClosingPanel As DockPanelCancelEventHandler
+        Public Event ClosedPanel As DockPanelEventHandler
+        Public Event VisibilityChanged As EventHandler
+        Private ReadOnly _captionBar As New Panel() With {.Dock = Windows.Forms.DockStyle.Top, .Height = 22, .BackColor = SystemColors.ActiveCaption}
+        Private ReadOnly _caption As New Label() With {.Dock = Windows.Forms.DockStyle.Fill, .TextAlign = ContentAlignment.MiddleLeft, .ForeColor = SystemColors.ActiveCaptionText}
+        Private ReadOnly _buttons As New FlowLayoutPanel() With {.Dock = Windows.Forms.DockStyle.Right, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False, .Margin = Padding.Empty}
+        Private ReadOnly _close As New Button() With {.Text = "x", .Size = New Size(20, 20), .FlatStyle = FlatStyle.Flat, .Margin = New Padding(1), .Padding = Padding.Empty, .TabStop = False, .Font = New Font(FontFamily.GenericSansSerif, 7.0F)}
+        Private _dock As DockingStyle = DockingStyle.Left
+        Private _visibility As DockVisibility = DockVisibility.Visible
+        Private _tabs As TabControl
+        Private _page As TabPage
+        Private _container As DockPanel
+        Private _kids As List(Of DockPanel)
+        Public Sub New()
+            _captionBar.Controls.Add(_caption)
+            _captionBar.Controls.Add(_buttons)
+            _buttons.Controls.Add(_close)
+            Controls.Add(_captionBar)
+            AddHandler _close.Click, Sub(s, e) Close()
+            AddHandler CustomHeaderButtons.CollectionChanged, Sub(s, e) RebuildButtons()
+            MyBase.Dock = Windows.Forms.DockStyle.Left
+            Width = 200
+        End Sub
+        Public ReadOnly Property CustomHeaderButtons As New BaseButtonCollection()
+        Public ReadOnly Property Options As New DockPanelOptions()
+        Public ReadOnly Property ImageOptions As New DockPanelImageOptions()
+        Public Property ID As Guid
+        Public Property OriginalSize As Size
+        Public Property FloatLocation As Point
+        Public Property FloatSize As Size
+        Public Property FloatVertical As Boolean
+        Public Property SavedDock As DockingStyle
+        Public Property SavedIndex As Integer
+        Public Property SavedParent As DockPanel
+        Public Property TabsPosition As Integer
+        Public Property TabText As String
+        Public Property Hint As String
+        Public Property Appearance As New AppearanceObject()
+        Public Property Manager As DockManager
+        Public Property Tabbed As Boolean
+        Public Property ActiveChild As DockPanel
+        Public ReadOnly Property ControlContainer As ControlContainer
+            Get
+                Return Controls.OfType(Of ControlContainer)().FirstOrDefault()
+            End Get
+        End Property
+        Public ReadOnly Property Count As Integer
+            Get
+                Return ChildPanels().Count
+            End Get
+        End Property
+        Public Function ChildPanels() As List(Of DockPanel)
+            Dim l = Controls.OfType(Of DockPanel)().ToList()
+            If _tabs IsNot Nothing Then l.AddRange(_tabs.TabPages.Cast(Of TabPage)().SelectMany(Function(p) p.Controls.OfType(Of DockPanel)()))
+            Return l
+        End Function
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+                If _caption IsNot Nothing Then _caption.Text = value
+                Dim tp = TryCast(Parent, TabPage)
+                If tp IsNot Nothing Then tp.Text = value
+            End Set
+        End Property
+        Public Shadows Property Dock As DockingStyle
+            Get
+                Return _dock
+            End Get
+            Set(value As DockingStyle)
+                _dock = value
+                Select Case value
+                    Case DockingStyle.Top : MyBase.Dock = Windows.Forms.DockStyle.Top
+                    Case DockingStyle.Bottom : MyBase.Dock = Windows.Forms.DockStyle.Bottom
+                    Case DockingStyle.Left : MyBase.Dock = Windows.Forms.DockStyle.Left
+                    Case DockingStyle.Right : MyBase.Dock = Windows.Forms.DockStyle.Right
+                    Case DockingStyle.Fill : MyBase.Dock = Windows.Forms.DockStyle.Fill
+                    Case Else : MyBase.Dock = Windows.Forms.DockStyle.None
+                End Select
+            End Set
+        End Property
+        Public Property Visibility As DockVisibility
+            Get
+                Return _visibility
+            End Get
+            Set(value As DockVisibility)
+                If _visibility = value Then Return
+                _visibility = value
+                MyBase.Visible = value <> DockVisibility.Hidden
+                If _container IsNot Nothing Then _container.SyncChildren()
+                RaiseEvent VisibilityChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+        Public Overloads Sub Show()
+            Visibility = DockVisibility.Visible
+        End Sub
+        Public Overloads Sub Hide()
+            Visibility = DockVisibility.Hidden
+        End Sub
+        Public Sub Close()
+            Dim a As New DockPanelCancelEventArgs(Me)
+            RaiseEvent ClosingPanel(Me, a)
+            If Manager IsNot Nothing Then Manager.RaiseClosing(a)
+            If a.Cancel Then Return
+            Visibility = DockVisibility.Hidden
+            RaiseEvent ClosedPanel(Me, New DockPanelEventArgs(Me))
+            If Manager IsNot Nothing Then Manager.RaiseClosed(New DockPanelEventArgs(Me))
+        End Sub
+        Private Sub RebuildButtons()
+            For Each c In _buttons.Controls.Cast(Of Control)().Where(Function(x) x IsNot _close).ToList()
+                _buttons.Controls.Remove(c)
+            Next
+            For Each b In CustomHeaderButtons
+                Dim bb = TryCast(b, BaseButton)
+                If bb Is Nothing Then Continue For
+                Dim c = bb.MakeControl(Font, Sub(x) RaiseEvent CustomButtonClick(Me, New DevExpress.XtraBars.Docking2010.ButtonEventArgs(x)))
+                c.Height = 20
+                _buttons.Controls.Add(c)
+                _buttons.Controls.SetChildIndex(c, 0)
+            Next
+        End Sub
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            If TypeOf e.Control Is ControlContainer Then e.Control.Dock = Windows.Forms.DockStyle.Fill
+            If _captionBar IsNot Nothing AndAlso e.Control IsNot _captionBar Then
+                e.Control.BringToFront()
+            End If
+        End Sub
+        ' A container of panels: tabbed ones go on a TabControl, others share the space.
+        Friend Sub ArrangeChildren()
+            Dim kids = Controls.OfType(Of DockPanel)().ToList()
+            If kids.Count = 0 Then Return
+            _kids = kids
+            _captionBar.Visible = False
+            For Each k In kids
+                k._container = Me
+            Next
+            If Tabbed Then
+                _tabs = New TabControl() With {.Dock = Windows.Forms.DockStyle.Fill, .Alignment = TabAlignment.Bottom}
+                For Each k In kids
+                    Controls.Remove(k)
+                    k._page = New TabPage(k.Text)
+                    k.Dock = DockingStyle.Fill
+                    k._captionBar.Visible = False
+                    k._page.Controls.Add(k)
+                Next
+                Controls.Add(_tabs)
+                _tabs.BringToFront()
+                SyncChildren()
+                If ActiveChild IsNot Nothing AndAlso ActiveChild._page IsNot Nothing AndAlso _tabs.TabPages.Contains(ActiveChild._page) Then _tabs.SelectedTab = ActiveChild._page
+            Else
+                Dim vertical = Dock = DockingStyle.Left OrElse Dock = DockingStyle.Right
+                Dim share = Math.Max(50, If(vertical, Height, Width) \ kids.Count)
+                For i = 0 To kids.Count - 1
+                    Dim k = kids(i)
+                    If i = kids.Count - 1 Then
+                        k.Dock = DockingStyle.Fill
+                    Else
+                        k.Dock = If(vertical, DockingStyle.Top, DockingStyle.Left)
+                        If vertical Then k.Height = share Else k.Width = share
+                    End If
+                    k.BringToFront()
+                Next
+            End If
+            SyncChildren()
+            For Each k In kids
+                k.ArrangeChildren()
+            Next
+        End Sub
+        ' Shows the visible children (as tabs when tabbed); the container hides when none is visible.
+        Friend Sub SyncChildren()
+            If _kids Is Nothing Then Return
+            If _tabs IsNot Nothing Then
+                Dim want = _kids.Where(Function(k) k._visibility <> DockVisibility.Hidden).Select(Function(k) k._page).ToList()
+                For Each tp In _tabs.TabPages.Cast(Of TabPage)().ToList()
+                    If Not want.Contains(tp) Then _tabs.TabPages.Remove(tp)
+                Next
+                For i = 0 To want.Count - 1
+                    If Not _tabs.TabPages.Contains(want(i)) Then _tabs.TabPages.Insert(Math.Min(i, _tabs.TabPages.Count), want(i))
+                Next
+                For Each k In _kids
+                    If k._page IsNot Nothing Then k._page.Text = k.Text
+                    If k._visibility <> DockVisibility.Hidden Then k.Visible = True
+                Next
+            End If
+            Dim any = _kids.Any(Function(k) k._visibility <> DockVisibility.Hidden)
+            If _visibility <> DockVisibility.Hidden Then MyBase.Visible = any
+        End Sub
+    End Class
+
+    Partial Public Class DockPanelCollection
+        Inherits Collection(Of DockPanel)
+        Public Sub AddRange(panels As DockPanel())
+            For Each p In panels
+                Add(p)
+            Next
+        End Sub
+        Default Public Overloads ReadOnly Property Item(name As String) As DockPanel
+            Get
+                Return Me.FirstOrDefault(Function(p) p.Name = name)
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class DockingOptions
+        Public Property ShowCloseButton As Boolean = True
+        Public Property ShowCaptionImage As Boolean
+        Public Property ShowAutoHideButton As Boolean = True
+        Public Property ShowMaximizeButton As Boolean = True
+        Public Property HideImmediatelyOnAutoHide As Boolean
+        Public Property FloatOnDblClick As Boolean = True
+        Public Property AllowDockToCenter As DefaultBoolean
+    End Class
+
+    Partial Public Class DockManager
+        Inherits Component
+        Implements ISupportInitialize
+        Public Event DestroyAutoHideContainer As AutoHideContainerEventHandler
+        Public Event CreateAutoHideContainer As AutoHideContainerEventHandler
+        Public Event ClosingPanel As DockPanelCancelEventHandler
+        Public Event ClosedPanel As DockPanelEventHandler
+        Public Event ActivePanelChanged As EventHandler
+        Public Event VisibilityChanged As EventHandler
+        Private _arranged As Boolean
+        Public Sub New()
+        End Sub
+        Public Sub New(container As IContainer)
+            container.Add(Me)
+        End Sub
+        Public Property Form As Control
+        Public Property MenuManager As Object
+        Public Property Images As Object
+        Public Property Controller As Object
+        Public Property DockingOptions As New DockingOptions()
+        Public Property AutoHideSpeed As Integer
+        Public Property DockMode As Integer
+        Public Property Style As Integer
+        Public Property ActivePanel As DockPanel
+        Public ReadOnly Property RootPanels As New DockPanelCollection()
+        Public ReadOnly Property TopZIndexControls As New List(Of String)
+        Public ReadOnly Property Panels As DockPanelCollection
+            Get
+                Dim all As New DockPanelCollection()
+                Dim walk As Action(Of DockPanel) = Nothing
+                walk = Sub(p)
+                           all.Add(p)
+                           For Each c In p.ChildPanels()
+                               walk(c)
+                           Next
+                       End Sub
+                For Each r In RootPanels
+                    walk(r)
+                Next
+                Return all
+            End Get
+        End Property
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            Arrange()
+        End Sub
+        Private Sub Arrange()
+            If _arranged Then Return
+            _arranged = True
+            For Each p In RootPanels
+                p.Manager = Me
+                p.ArrangeChildren()
+            Next
+            For Each p In Panels
+                p.Manager = Me
+                If Not DockingOptions.ShowCloseButton OrElse Not p.Options.ShowCloseButton Then
+                    Dim b = p.Controls.OfType(Of Panel)().FirstOrDefault()
+                End If
+            Next
+        End Sub
+        Friend Sub RaiseClosing(a As DockPanelCancelEventArgs)
+            RaiseEvent ClosingPanel(Me, a)
+        End Sub
+        Friend Sub RaiseClosed(a As DockPanelEventArgs)
+            RaiseEvent ClosedPanel(Me, a)
+        End Sub
+        Public Function AddPanel(dock As DockingStyle) As DockPanel
+            Dim p As New DockPanel() With {.Dock = dock, .Manager = Me}
+            RootPanels.Add(p)
+            If Form IsNot Nothing Then Form.Controls.Add(p)
+            Return p
+        End Function
+        Public Sub BeginUpdate()
+        End Sub
+        Public Sub EndUpdate()
+        End Sub
+        Public Sub ForceInitialize()
+            Arrange()
+        End Sub
+        ' Writes each panel's dock, size and visibility to an XML file.
+        Public Sub SaveLayoutToXml(path As String)
+            Dim doc As New XElement("DockLayout",
+                Panels.Select(Function(p) New XElement("Panel",
+                    New XAttribute("Name", p.Name),
+                    New XAttribute("Dock", p.Dock.ToString()),
+                    New XAttribute("Visibility", p.Visibility.ToString()),
+                    New XAttribute("Width", p.Width),
+                    New XAttribute("Height", p.Height))))
+            Dim dir = IO.Path.GetDirectoryName(IO.Path.GetFullPath(path))
+            If Not IO.Directory.Exists(dir) Then IO.Directory.CreateDirectory(dir)
+            doc.Save(path)
+        End Sub
+        Public Sub SaveLayoutToStream(stream As IO.Stream)
+            Dim tmp = IO.Path.GetTempFileName()
+            SaveLayoutToXml(tmp)
+            Dim b = IO.File.ReadAllBytes(tmp)
+            stream.Write(b, 0, b.Length)
+            IO.File.Delete(tmp)
+        End Sub
+        ' Reads a file written by SaveLayoutToXml and applies it to the panels of the same name.
+        Public Sub RestoreLayoutFromXml(path As String)
+            Arrange()
+            Dim doc = XElement.Load(path)
+            Dim byName = Panels.ToDictionary(Function(p) p.Name, Function(p) p)
+            For Each el In doc.Elements("Panel")
+                Dim p As DockPanel = Nothing
+                If Not byName.TryGetValue(CStr(el.Attribute("Name")), p) Then Continue For
+                Dim d As DockingStyle
+                If [Enum].TryParse(CStr(el.Attribute("Dock")), d) AndAlso TypeOf p.Parent IsNot TabPage Then p.Dock = d
+                Dim v As DockVisibility
+                If [Enum].TryParse(CStr(el.Attribute("Visibility")), v) Then p.Visibility = v
+                If d = DockingStyle.Left OrElse d = DockingStyle.Right Then p.Width = CInt(el.Attribute("Width"))
+                If d = DockingStyle.Top OrElse d = DockingStyle.Bottom Then p.Height = CInt(el.Attribute("Height"))
+            Next
+        End Sub
+        Public Sub RestoreLayoutFromStream(stream As IO.Stream)
+            Dim tmp = IO.Path.GetTempFileName()
+            Using f = IO.File.Create(tmp)
+                stream.CopyTo(f)
+            End Using
+            RestoreLayoutFromXml(tmp)
+            IO.File.Delete(tmp)
+        End Sub
+    End Class
+End Namespace

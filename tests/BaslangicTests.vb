@@ -1,0 +1,40 @@
+Public Class BaslangicTests
+    <Fact>
+    Public Sub KlasorYukle_OnceKlasorlerSifirBoyutla_SonraDosyalarKbIle()
+        Dim yol = Path.Combine(Path.GetTempPath(), "klasoryukle" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(Path.Combine(yol, "alt"))
+        File.WriteAllBytes(Path.Combine(yol, "a.txt"), New Byte(1535) {})
+        Dim dt = Islemler.klasoryukle(yol)
+        Assert.Equal(2, dt.Rows.Count)
+        Assert.Equal("alt", dt.Rows(0)("name"))
+        Assert.Equal(0D, dt.Rows(0)("boyut"))
+        Assert.Equal("", dt.Rows(0)("uzanti"))
+        Assert.Equal("a.txt", dt.Rows(1)("name"))
+        Assert.Equal(1.5D, dt.Rows(1)("boyut"))
+        Assert.Equal(".txt", dt.Rows(1)("uzanti"))
+        Assert.NotNull(dt.Rows(1)("resim"))
+    End Sub
+
+    <Fact>
+    Public Sub KlasorYukle_OlmayanKlasordeHataVerir()
+        Assert.ThrowsAny(Of IOException)(Function() Islemler.klasoryukle(Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N"))))
+    End Sub
+
+    <Fact>
+    Public Sub SplitWords_KelimeIcindekiSMdenBoler()
+        Assert.Equal(New String() {"A", "B"}, Islemler.SplitWords("ASMMB"))
+        Assert.Equal(New String() {"SMA"}, Islemler.SplitWords("SMA"))
+    End Sub
+
+    <Fact>
+    Public Sub Baslangic_AnaPencereHerEkranIcinMenuSunar()
+        TestOrtam.Hazirla()
+        Dim ana = CType(Islemler.MdiForm, FrmAna)
+        Assert.True(ana.IsMdiContainer)
+        Dim basliklar = ana.Menuler.Items.Cast(Of ToolStripItem).Select(Function(m) m.Text).ToList
+        Assert.Equal(9, basliklar.Count)
+        ana.Menuler.Items(6).PerformClick()
+        Assert.IsType(Of FrmLantekMakine)(ana.MdiChildren.Last)
+        ana.MdiChildren.Last.Close()
+    End Sub
+End Class
