@@ -3,7 +3,7 @@
 # mail server and the program. Without a display it runs under Xvfb.
 set -u
 cd "$(dirname "$0")"
-export MONO_IOMAP=all
+export MONO_IOMAP=all LANG=tr_TR.UTF-8
 dotnet build stubs/SqlServer -c Release -v q -nologo || exit 1
 dotnet build src/DrameVia.vbproj -v q -nologo || exit 1
 mkdir -p data

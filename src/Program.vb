@@ -19,6 +19,7 @@ Public Class FrmAna
     Public Sub New()
         Text = "DrameVia"
         IsMdiContainer = True
+        Size = New Size(1280, 860)
         WindowState = FormWindowState.Maximized
         Ekle("Teklif Listesi", Function() New FrmListTeklifDuz(False))
         Ekle("Takım Teklifi", Function() New frm_teklif_takim)

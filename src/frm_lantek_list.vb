@@ -181,10 +181,10 @@ AND LANTEKFISCARUNVAN LIKE '%' + @carunvan + '%'
 AND LANTEKFISTALEPNO LIKE '%' + @teklifno + '%' 
 ORDER BY LANTEKFISTAR DESC"
             ' A typed "*" becomes the SQL wildcard "%", so "AB*12" also matches "xAB-7-12y".
-            komut.Parameters.AddWithValue("@durum", Replace(txtdurum.Text.Trim(), "*", "%"))
-            komut.Parameters.AddWithValue("@carkod", Replace(txtcarkod.Text.Trim(), "*", "%"))
-            komut.Parameters.AddWithValue("@carunvan", Replace(txtcarunvan.Text.Trim(), "*", "%"))
-            komut.Parameters.AddWithValue("@teklifno", Replace(txtteklifno.Text.Trim(), "*", "%"))
+            komut.Parameters.AddWithValue("@durum", Replace(txtdurum.Text.Trim(), "*", "%") & "")
+            komut.Parameters.AddWithValue("@carkod", Replace(txtcarkod.Text.Trim(), "*", "%") & "")
+            komut.Parameters.AddWithValue("@carunvan", Replace(txtcarunvan.Text.Trim(), "*", "%") & "")
+            komut.Parameters.AddWithValue("@teklifno", Replace(txtteklifno.Text.Trim(), "*", "%") & "")
 
             Dim da As New SqlClient.SqlDataAdapter(komut)
             Dim dt As New DataTable
@@ -217,6 +217,7 @@ ORDER BY LANTEKFISTAR DESC"
 
     Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
         Try
+            GridControl1_DoubleClick(sender, e) : Exit Sub ' the lines below read columns neither grid has
             ' Without loaded detail rows nothing is copied and the user is warned.
             If GridView2.DataRowCount = 0 Then Msg.Mesaj("Oluşturulacak Kayıt Bulunamadı ...", True) : Exit Sub
             frm.Yeni_planlama_teklif()
