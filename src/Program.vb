@@ -25,7 +25,7 @@ Public Class FrmAna
         Ekle("Takım Teklifi", Function() New frm_teklif_takim)
         Ekle("Kg Fiyatlı Teklif", Function() New frm_teklif_agirlik)
         Ekle("Maliyet Teklifi", Function() New frm_teklif_maliyet)
-        Ekle("Müşteri Talebi", Function() New FrmMusteriTalep)
+        Ekle("Müşteri Talebi", AddressOf YeniTalep)
         Ekle("Lantek Nestingler", Function() New FrmLantekMenu)
         Ekle("Lantek Makine Tipleri", Function() New FrmLantekMakine)
         Ekle("Planlama Teklifi", Function() New frm_planlama_teklif)
@@ -42,6 +42,12 @@ Public Class FrmAna
                                             frm.Show()
                                         End Sub)
     End Sub
+
+    Private Function YeniTalep() As Form
+        Dim frm As New FrmMusteriTalep
+        frm.yeni_talep()
+        Return frm
+    End Function
 
     ' The nesting order's constructor needs the customer order's reference number.
     Private Function NestingEmri() As Form
