@@ -223,8 +223,8 @@ AND (T1.IsOutsourcing = 0) AND (T1.MState <> 0) AND (T1.MState <> 1) "
                 ' Substring throw, and the silent Catch leaves the customer fields filled but no
                 ' folder.
                 Dim gitcek As String = ObredexCommon.Islemler.Lantek.CustomerFilePath + "\" + txttalepno.Text.Trim.Substring(0, 4) + "\" + txttalepno.Text.Trim
-                GridControl1.DataSource = Islemler.klasoryukle(gitcek)
                 txtyol.Text = gitcek
+                GridControl1.DataSource = Islemler.klasoryukle(gitcek)
                 btnanaekran.Tag = gitcek
 
             Else

@@ -152,7 +152,7 @@ Partial Public Class FrmLantekTeklif
             Else
                 My.Computer.FileSystem.CreateDirectory(txtyol.Text.Trim)
             End If
-            FileSystemWatcher1.Path = txtyol.Text.Trim
+            FileSystemWatcher1.Path = txtyol.Text.Trim.Replace("\", Path.DirectorySeparatorChar)
             AddHandler FileSystemWatcher1.Created, AddressOf FileSystemWatcher1_Change
             AddHandler FileSystemWatcher1.Deleted, AddressOf FileSystemWatcher1_Change
             AddHandler FileSystemWatcher1.Renamed, AddressOf FileSystemWatcher1_Change
@@ -387,10 +387,10 @@ Partial Public Class FrmLantekTeklif
                 ' ...\ABCD\ABCD0012. A request number shorter than four characters throws here,
                 ' and the outer Catch reports it.
                 Dim klasyol As String = ObredexCommon.Islemler.Lantek.CustomerFilePath & "\" & txttalepno.Text.Trim.Substring(0, 4) & "\" & txttalepno.Text.Trim
-                GridControl1.DataSource = Islemler.klasoryukle(klasyol)
                 ' Assigning txtyol raises txtyol_TextChanged. That handler creates the folder if
                 ' it is missing and points FileSystemWatcher1 at it.
                 txtyol.Text = klasyol
+                GridControl1.DataSource = Islemler.klasoryukle(klasyol)
                 btnanaekran.Tag = klasyol
             Else
                 reader.Close()
