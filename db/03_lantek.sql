@@ -58,7 +58,8 @@ CREATE TABLE dbo.TSACLANTEKFIS (
 )
 GO
 
--- Nest lines of a Lantek quotation: the nest SELECT's columns under their aliases.
+-- Nest lines of a Lantek quotation: the nest SELECT's columns under their aliases, and ISKARTA2
+-- (each nest's reject weight, which "Iskarta Ekle" moves).
 CREATE TABLE dbo.TSACLANTEKHAR (
     LANTEKHARID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     LANTEKHARFISID int NULL,
@@ -90,7 +91,8 @@ CREATE TABLE dbo.TSACLANTEKHAR (
     ISKARTA decimal(28,4) NULL,
     MState int NULL,
     SMSQuant int NULL,
-    FFName nvarchar(500) NULL
+    FFName nvarchar(500) NULL,
+    ISKARTA2 decimal(28,4) NULL
 )
 GO
 

@@ -428,6 +428,71 @@ Public Class LantekTests
         Assert.True(teklif.IsDisposed)
     End Sub
 
+    ' Kaydet: a quotation from the menu is saved (header 'Termin Bekliyor', its nest and part lines and
+    ' the request's waiting line), opens the same by id, and a second Kaydet updates it.
+    <Fact>
+    Public Sub Kaydet_MenudenTeklifKaydedilirAcilirGuncellenir()
+        TestOrtam.Cevapla(DialogResult.OK)
+        Dim k = Anahtar()
+        Dim no = TalepYaz(k, 0)
+        Dim teklif = MenudenTeklif(k)
+        Enter(teklif, no)
+        teklif.CheckEdit1.Checked = True
+        teklif.BarButtonItem1.PerformClick()
+        Assert.Equal({"Kayıt Edildi ..."}, TestOrtam.Mesajlar)
+        Dim id = CInt(teklif.txtid.Text)
+        Assert.True(teklif.btnsil.Enabled)
+        Dim say = Function(t As String, a As String) CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM LANTEK.." & t & " WHERE " & a & "=@p0", id))
+        Assert.Equal("Termin Bekliyor", TestOrtam.Calistir("SELECT LANTEKFISDURUM FROM LANTEK..TSACLANTEKFIS WHERE LANTEKFISID=@p0", id))
+        Assert.Equal(no, TestOrtam.Calistir("SELECT LANTEKHARTALEPNO FROM LANTEK..TSACLANTEKHAR WHERE LANTEKHARFISID=@p0", id))
+        Assert.Equal(1, say("TSACLANTEKPARHAR", "LANTEKPARHARFISID"))
+        Assert.Equal("Talep Termin Bekliyor", TestOrtam.Calistir("SELECT MUSTALHARDURUM FROM LANTEK..TSACMUSTALHAR WHERE MUSTALHARNO=@p0", no))
+
+        Dim acik As New FrmLantekTeklif(id)
+        For Each c In {"txttalepno", "txtcarkod", "txtcarunvan", "txtsatkod", "txtjobref", "txtisinadi", "txtDosyaAdi"}
+            Assert.Equal(CType(teklif.Controls.Find(c, True)(0), Control).Text, CType(acik.Controls.Find(c, True)(0), Control).Text)
+        Next
+        Assert.True(acik.CheckEdit1.Checked)
+        For Each v In {({teklif.GridView2, acik.GridView2}), ({teklif.GridView4, acik.GridView4})}
+            Assert.Equal(1, v(1).DataRowCount)
+            For Each c As DevExpress.XtraGrid.Columns.GridColumn In v(0).Columns
+                Assert.Equal(c.FieldName & "=" & v(0).GetRowCellValue(0, c.FieldName).ToString, c.FieldName & "=" & v(1).GetRowCellValue(0, c.FieldName).ToString)
+            Next
+        Next
+        teklif.Close()
+
+        ' The second save updates: the reject goes back into HURDA, the job's name changes.
+        acik.CheckEdit1.Checked = False
+        acik.txtisinadi.Text = "Yeni " & k
+        acik.BarButtonItem1.PerformClick()
+        Assert.Equal(id.ToString, acik.txtid.Text)
+        Assert.Equal(1, CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM LANTEK..TSACLANTEKFIS WHERE LANTEKFISTALEPNO=@p0", no)))
+        Assert.Equal("Yeni " & k, TestOrtam.Calistir("SELECT LANTEKFISISADI FROM LANTEK..TSACLANTEKFIS WHERE LANTEKFISID=@p0", id))
+        Assert.Equal(4.0, CDbl(TestOrtam.Calistir("SELECT HURDA FROM LANTEK..TSACLANTEKHAR WHERE LANTEKHARFISID=@p0", id)), 6)
+        Assert.Equal(1, say("TSACLANTEKHAR", "LANTEKHARFISID"))
+        Assert.Equal(1, say("TSACLANTEKPARHAR", "LANTEKPARHARFISID"))
+        Assert.Equal(1, CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM LANTEK..TSACMUSTALHAR WHERE MUSTALHARNO=@p0", no)))
+        acik.Close()
+    End Sub
+
+    ' Kaydet: without a request, or without nest lines, nothing is saved and it is said why.
+    <Fact>
+    Public Sub Kaydet_TalepVeyaNestYoksaKaydetmez()
+        TestOrtam.Cevapla(DialogResult.OK)
+        Dim k = Anahtar()
+        Dim teklif = MenudenTeklif(k)
+        teklif.BarButtonItem1.PerformClick()
+        Assert.Equal({"Talep Seçilmemiş ..."}, TestOrtam.Mesajlar)
+        Assert.Equal("", teklif.txtid.Text)
+        Dim bos As New FrmLantekTeklif(0)
+        Enter(bos, TalepYaz(k, 0))
+        bos.BarButtonItem1.PerformClick()
+        Assert.Equal("Kayıt Edilecek Kalem Bilgisi Bulunamadı ...", TestOrtam.Mesajlar.Last)
+        Assert.Equal(0, CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM LANTEK..TSACLANTEKFIS WHERE LANTEKFISTALEPNO=@p0 OR LANTEKFISJOBREF=@p1", "TL" & k, "J" & k)))
+        teklif.Close()
+        bos.Close()
+    End Sub
+
     ' Job 8: "Yazdır" opens the print designs for the loaded quotation, or says there is none.
     <Fact>
     Public Sub Yazdir_YukluTeklifIcinDizaynListesiAcar()

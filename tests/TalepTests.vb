@@ -96,7 +96,7 @@ Public Class TalepTests
         Assert.Equal(Date.Now.Year.ToString, talepNo.Substring(0, 4))
         Assert.Equal("ADMIN", dt.Rows(0)("MUSTALEKLEYEN"))
         Assert.Equal("Kayıt No :" & dt.Rows(0)("MUSTALREFNO").ToString, frm.txtkayitno.Caption)
-        Dim akt = TestOrtam.Tablo("SELECT TEKAKTNOT FROM TALDELOR..TEKAKT WHERE TEKAKTREFNO=@p0 AND TEKAKTSIRANO=@p1", CInt(frm.txtaktkod.Text), CInt(frm.txtaktsirano.Text))
+        Dim akt = TestOrtam.Tablo("SELECT TEKAKTNOT FROM TALDELOR..TEKAKT WHERE TEKAKTREFNO=@p0 AND TEKAKTSIRANO=@p1 AND TEKAKTMODUL=102", CInt(frm.txtaktkod.Text), CInt(frm.txtaktsirano.Text))
         Assert.Equal("Not " & kod, akt.Rows(0)("TEKAKTNOT"))
 
         Dim tarih = frm.txttarih.Text

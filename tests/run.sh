@@ -3,7 +3,7 @@
 # mail server), runs the tests under Mono and Xvfb and prints "N passed, N failed".
 set -u
 cd "$(dirname "$0")/.."
-export MONO_IOMAP=all
+export MONO_IOMAP=all LANG=tr_TR.UTF-8
 dotnet build stubs/SqlServer -c Release -v q -nologo || exit 1
 dotnet build tests/DrameVia.Tests.vbproj -v q -nologo || exit 1
 work=$(mktemp -d)

@@ -8,7 +8,6 @@ Namespace DevExpress.XtraBars
     Public Enum BarItemVisibility
         Always = 0
         Never = 1
-        OnlyInCustomizing = 2
         OnlyInRuntime = 3
     End Enum
     Public Enum BarDockStyle
@@ -22,7 +21,6 @@ Namespace DevExpress.XtraBars
     <Flags>
     Public Enum BarCanDockStyle
         None = 0
-        Floating = 1
         Left = 2
         Top = 4
         Right = 8
@@ -43,7 +41,6 @@ Namespace DevExpress.XtraBars
         Glyph = 2
         PaintStyle = 4
         Width = 8
-        KeyTip = 16
     End Enum
     Public Enum BarButtonStyle
         [Default] = 0
@@ -54,7 +51,6 @@ Namespace DevExpress.XtraBars
     Public Enum BarStaticItemSize
         None = 0
         Content = 1
-        Spring = 2
     End Enum
 
     Partial Public Class BarShortcut
@@ -63,12 +59,7 @@ Namespace DevExpress.XtraBars
         Public Sub New(key As Keys)
             Me.Key = key
         End Sub
-        Public Sub New(key1 As Keys, key2 As Keys)
-            Me.Key = key1
-            Me.SecondKey = key2
-        End Sub
         Public Property Key As Keys
-        Public Property SecondKey As Keys
         Public ReadOnly Property IsExist As Boolean
             Get
                 Return Key <> Keys.None
@@ -84,19 +75,10 @@ Namespace DevExpress.XtraBars
     Partial Public Class BarItemImageOptions
         Public Property Image As Image
         Public Property LargeImage As Image
-        Public Property ImageIndex As Integer = -1
-        Public Property LargeImageIndex As Integer = -1
-        Public Property SvgImage As Object
-        Public Property SvgImageSize As Size
-        Public Property AllowGlyphSkinning As DefaultBoolean
-        Public Property DisabledImage As Image
     End Class
 
     Partial Public Class BarItemAppearance
         Public Property Normal As New AppearanceObject()
-        Public Property Hovered As New AppearanceObject()
-        Public Property Pressed As New AppearanceObject()
-        Public Property Disabled As New AppearanceObject()
     End Class
 
     Partial Public Class ItemClickEventArgs
@@ -114,8 +96,6 @@ Namespace DevExpress.XtraBars
     Partial Public Class BarItem
         Inherits Component
         Public Event ItemClick As ItemClickEventHandler
-        Public Event ItemPress As ItemClickEventHandler
-        Public Event ItemDoubleClick As ItemClickEventHandler
         ' The ToolStrip items that show this bar item (kept in step with Caption/Enabled/Visibility).
         Friend ReadOnly Views As New List(Of ToolStripItem)
         Private _caption As String = ""
@@ -124,7 +104,6 @@ Namespace DevExpress.XtraBars
         Public Property Name As String = ""
         Public Property Id As Integer
         Public Property Tag As Object
-        Public Property Description As String
         Public Property Hint As String
         Public Property SuperTip As SuperToolTip
         Public Property ItemShortcut As BarShortcut = BarShortcut.Empty
@@ -135,11 +114,9 @@ Namespace DevExpress.XtraBars
         Public Property ItemInMenuAppearance As New BarItemAppearance()
         Public Property Appearance As New AppearanceObject()
         Public Property RibbonStyle As DevExpress.XtraBars.Ribbon.RibbonItemStyles
-        Public Property CategoryGuid As Guid
         Public Property Border As Integer
         Public Property Size As Size
         Public Property Alignment As Integer
-        Public Property AllowHtmlText As DefaultBoolean
         Public Property Manager As BarManager
         Public ReadOnly Property Links As New List(Of BarItemLink)
         Public Property Caption As String
@@ -188,14 +165,6 @@ Namespace DevExpress.XtraBars
                 ImageOptions.Image = value
             End Set
         End Property
-        Public Property LargeGlyph As Image
-            Get
-                Return ImageOptions.LargeImage
-            End Get
-            Set(value As Image)
-                ImageOptions.LargeImage = value
-            End Set
-        End Property
         ' Does what a click on the item does.
         Public Overridable Sub PerformClick()
             OnClick(If(Links.Count > 0, Links(0), Nothing))
@@ -203,12 +172,8 @@ Namespace DevExpress.XtraBars
         Protected Friend Overridable Sub OnClick(link As BarItemLink)
             If Not _enabled Then Return
             Dim a As New ItemClickEventArgs(Me, link)
-            RaiseEvent ItemPress(Me, a)
             RaiseEvent ItemClick(Me, a)
             If Manager IsNot Nothing Then Manager.RaiseItemClick(a)
-        End Sub
-        Public Sub ResetSuperTip()
-            SuperTip = Nothing
         End Sub
         ' Makes the ToolStrip item for a link (inMenu: inside a drop-down menu).
         Protected Friend Overridable Function CreateView(link As BarItemLink, inMenu As Boolean) As ToolStripItem
@@ -242,10 +207,8 @@ Namespace DevExpress.XtraBars
         Inherits BarItem
         Public Property ButtonStyle As BarButtonStyle
         Public Property DropDownControl As Object
-        Public Property ActAsDropDown As Boolean
         Public Property AllowAllUp As Boolean
         Public Property GroupIndex As Integer
-        Public Property DropDownEnabled As Boolean = True
         Private _down As Boolean
         Public Property Down As Boolean
             Get
@@ -277,15 +240,10 @@ Namespace DevExpress.XtraBars
         End Function
     End Class
 
-    Partial Public Class BarLargeButtonItem
-        Inherits BarButtonItem
-    End Class
-
     Partial Public Class BarCheckItem
         Inherits BarItem
         Public Event CheckedChanged As ItemClickEventHandler
         Private _checked As Boolean
-        Public Property CheckBoxVisibility As Integer
         Public Property Checked As Boolean
             Get
                 Return _checked
@@ -298,14 +256,6 @@ Namespace DevExpress.XtraBars
                     If TypeOf v Is ToolStripMenuItem Then DirectCast(v, ToolStripMenuItem).Checked = value
                 Next
                 RaiseEvent CheckedChanged(Me, New ItemClickEventArgs(Me, Nothing))
-            End Set
-        End Property
-        Public Property BindableChecked As Boolean
-            Get
-                Return Checked
-            End Get
-            Set(value As Boolean)
-                Checked = value
             End Set
         End Property
         Protected Friend Overrides Sub OnClick(link As BarItemLink)
@@ -324,10 +274,6 @@ Namespace DevExpress.XtraBars
     Partial Public Class BarStaticItem
         Inherits BarItem
         Public Property AutoSize As BarStaticItemSize
-        Public Property TextAlignment As StringAlignment
-        Public Property LeftIndent As Integer
-        Public Property RightIndent As Integer
-        Public Property Width As Integer
         Protected Friend Overrides Function CreateView(link As BarItemLink, inMenu As Boolean) As ToolStripItem
             Dim t As New ToolStripLabel()
             FillView(t, link, inMenu)
@@ -339,8 +285,6 @@ Namespace DevExpress.XtraBars
 
     Partial Public Class BarHeaderItem
         Inherits BarItem
-        Public Property MultiColumn As DefaultBoolean
-        Public Property OptionsMultiColumn As Object
         Protected Friend Overrides Function CreateView(link As BarItemLink, inMenu As Boolean) As ToolStripItem
             Dim t As New ToolStripLabel()
             FillView(t, link, inMenu)
@@ -350,65 +294,17 @@ Namespace DevExpress.XtraBars
         End Function
     End Class
 
-    Partial Public Class BarEditItem
-        Inherits BarItem
-        Public Event EditValueChanged As EventHandler
-        Private _value As Object
-        Public Property Edit As DevExpress.XtraEditors.Repository.RepositoryItem
-        Public Property EditWidth As Integer = 100
-        Public Property EditHeight As Integer
-        Public Property CanOpenEdit As Boolean = True
-        Public Property EditValue As Object
-            Get
-                Return _value
-            End Get
-            Set(value As Object)
-                If Object.Equals(value, _value) Then Return
-                _value = value
-                For Each v In Views.OfType(Of ToolStripControlHost)()
-                    Dim be = TryCast(v.Control, DevExpress.XtraEditors.BaseEdit)
-                    If be IsNot Nothing AndAlso Not Object.Equals(be.EditValue, value) Then be.EditValue = value
-                Next
-                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-            End Set
-        End Property
-        Protected Friend Overrides Function CreateView(link As BarItemLink, inMenu As Boolean) As ToolStripItem
-            If Edit Is Nothing Then Return MyBase.CreateView(link, inMenu)
-            Dim ed = Edit.CreateEditor()
-            ed.Width = EditWidth
-            ed.EditValue = _value
-            AddHandler ed.EditValueChanged, Sub(s, e) EditValue = ed.EditValue
-            Dim host As New ToolStripControlHost(ed) With {.AutoSize = False, .Size = New Size(EditWidth, 22)}
-            Dim lbl = Caption
-            FillView(host, link, inMenu)
-            host.Text = ""
-            Return host
-        End Function
-    End Class
-
     Partial Public Class BarSubItem
         Inherits BarItem
         Implements IBarLinks
         Public Event Popup As EventHandler
-        Public Event CloseUp As EventHandler
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
         Public ReadOnly Property LinksPersistInfo As New LinksInfo(ItemLinks)
-        Public Property MenuDrawMode As Integer
-        Public Property MenuCaption As String
-        Public Property ShowMenuCaption As Boolean
         Public ReadOnly Property Links_ As BarItemLinkCollection Implements IBarLinks.ItemLinks
             Get
                 Return ItemLinks
             End Get
         End Property
-        Public Sub AddItem(item As BarItem)
-            ItemLinks.Add(item)
-        End Sub
-        Public Sub AddItems(items As BarItem())
-            For Each i In items
-                ItemLinks.Add(i)
-            Next
-        End Sub
         Protected Friend Overrides Function CreateView(link As BarItemLink, inMenu As Boolean) As ToolStripItem
             Dim t As ToolStripDropDownItem
             If inMenu Then t = New ToolStripMenuItem() Else t = New ToolStripDropDownButton()
@@ -419,18 +315,9 @@ Namespace DevExpress.XtraBars
                                               t.DropDownItems.Clear()
                                               BarRender.AddLinks(t.DropDownItems, ItemLinks, True)
                                           End Sub
-            AddHandler t.DropDownClosed, Sub(s, e) RaiseEvent CloseUp(Me, EventArgs.Empty)
             t.DropDownItems.Add(New ToolStripMenuItem(""))
             Return t
         End Function
-    End Class
-
-    Partial Public Class BarLinkContainerItem
-        Inherits BarSubItem
-    End Class
-
-    Partial Public Class SkinBarSubItem
-        Inherits BarSubItem
     End Class
 
     ' ---------- links ----------
@@ -507,8 +394,6 @@ Namespace DevExpress.XtraBars
     End Class
 
     Partial Public Class LinkPersistInfo
-        Public Sub New()
-        End Sub
         Public Sub New(item As BarItem)
             Me.Item = item
         End Sub
@@ -581,12 +466,6 @@ Namespace DevExpress.XtraBars
         Public Property DrawBorder As Boolean = True
         Public Property MultiLine As Boolean
         Public Property MinHeight As Integer
-        Public Property DisableCustomization As Boolean
-        Public Property DisableClose As Boolean
-        Public Property AllowRename As Boolean
-        Public Property RotateWhenVertical As Boolean = True
-        Public Property DrawSizeGrip As Boolean
-        Public Property AutoPopupMode As Integer
     End Class
 
     Partial Public Class Bar
@@ -595,16 +474,6 @@ Namespace DevExpress.XtraBars
             LinksPersistInfo = New LinksInfo(ItemLinks)
             AddHandler ItemLinks.CollectionChanged, Sub(s, e) If Strip IsNot Nothing Then Render()
         End Sub
-        Public Sub New(manager As BarManager)
-            Me.New()
-            Me.Manager = manager
-            manager.Bars.Add(Me)
-        End Sub
-        Public Sub New(manager As BarManager, name As String)
-            Me.New(manager)
-            Me.BarName = name
-            Me.Text = name
-        End Sub
         Public Property BarName As String = ""
         Public Property Text As String = ""
         Public Property DockCol As Integer
@@ -612,11 +481,8 @@ Namespace DevExpress.XtraBars
         Public Property DockStyle As BarDockStyle = BarDockStyle.Top
         Public Property CanDockStyle As BarCanDockStyle = BarCanDockStyle.All
         Public Property FloatLocation As Point
-        Public Property FloatSize As Size
-        Public Property Offset As Integer
         Public Property StandaloneBarDockControl As StandaloneBarDockControl
         Public Property Manager As BarManager
-        Public Property BarAppearance As New BarItemAppearance()
         Public ReadOnly Property OptionsBar As New OptionsBar()
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
         Public ReadOnly Property LinksPersistInfo As LinksInfo
@@ -636,16 +502,6 @@ Namespace DevExpress.XtraBars
                 Return ItemLinks
             End Get
         End Property
-        Public Sub AddItem(item As BarItem)
-            ItemLinks.Add(item)
-        End Sub
-        Public Sub AddItems(items As BarItem())
-            For Each i In items
-                ItemLinks.Add(i)
-            Next
-        End Sub
-        Public Sub ApplyDockRowCol()
-        End Sub
         ' Fills the bar's ToolStrip.
         Public Sub Render()
             If Strip Is Nothing Then
@@ -671,11 +527,6 @@ Namespace DevExpress.XtraBars
                 Add(b)
             Next
         End Sub
-        Default Public Overloads ReadOnly Property Item(name As String) As Bar
-            Get
-                Return Me.FirstOrDefault(Function(b) b.BarName = name)
-            End Get
-        End Property
     End Class
 
     Partial Public Class BarItems
@@ -694,11 +545,6 @@ Namespace DevExpress.XtraBars
             MyBase.InsertItem(index, item)
             item.Manager = _manager
         End Sub
-        Default Public Overloads ReadOnly Property Item(name As String) As BarItem
-            Get
-                Return Me.FirstOrDefault(Function(b) b.Name = name)
-            End Get
-        End Property
     End Class
 
     Partial Public Class BarDockControl
@@ -715,7 +561,6 @@ Namespace DevExpress.XtraBars
     Partial Public Class StandaloneBarDockControl
         Inherits BarDockControl
         Public Property IsVertical As Boolean
-        Public Property AutoHeight As Boolean
         Public Property Appearance As New AppearanceObject()
     End Class
 
@@ -728,22 +573,10 @@ Namespace DevExpress.XtraBars
         End Sub
     End Class
 
-    Partial Public Class BarManagerCategory
-        Public Sub New()
-        End Sub
-        Public Sub New(name As String, guid As Guid)
-            Me.Name = name
-            Me.Guid = guid
-        End Sub
-        Public Property Name As String
-        Public Property Guid As Guid
-    End Class
-
     Partial Public Class BarManager
         Inherits Component
         Implements ISupportInitialize
         Public Event ItemClick As ItemClickEventHandler
-        Public Event HighlightedLinkChanged As EventHandler
         Private _form As Control
         Private _built As Boolean
         Public Sub New()
@@ -756,30 +589,12 @@ Namespace DevExpress.XtraBars
         Public ReadOnly Property Bars As New BarCollection()
         Public ReadOnly Property Items As BarItems
         Public ReadOnly Property DockControls As New BarDockControls()
-        Public ReadOnly Property Categories As New List(Of BarManagerCategory)
         Public ReadOnly Property RepositoryItems As New DevExpress.XtraEditors.Repository.RepositoryItemCollection()
         Public Property MainMenu As Bar
         Public Property StatusBar As Bar
         Public Property MaxItemId As Integer
         Public Property DockManager As DevExpress.XtraBars.Docking.DockManager
-        Public Property Images As Object
-        Public Property LargeImages As Object
-        Public Property AllowCustomization As Boolean = True
-        Public Property AllowQuickCustomization As Boolean = True
-        Public Property AllowShowToolbarsPopup As Boolean = True
-        Public Property ShowFullMenus As Boolean
-        Public Property ShowFullMenusAfterDelay As Boolean
-        Public Property ShowScreenTipsInToolbars As Boolean = True
         Public Property ToolTipController As ToolTipController
-        Public Property Controller As Object
-        Public Property TransparentEditors As Boolean
-        Public Property MenuManager As Object
-        Public Property AllowItemAnimatedHighlighting As Boolean
-        Public Property AllowMoveBarOnToolbar As Boolean
-        Public Property AllowGlyphSkinning As Boolean
-        Public Property ShowCloseButton As Boolean
-        Public Property CloseButtonAffectAllTabs As Boolean
-        Public Property DockWindowTabFont As Font
         Public Property Form As Control
             Get
                 Return _form
@@ -798,10 +613,6 @@ Namespace DevExpress.XtraBars
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             Build()
-        End Sub
-        Public Sub BeginUpdate()
-        End Sub
-        Public Sub EndUpdate()
         End Sub
         Friend Sub RaiseItemClick(a As ItemClickEventArgs)
             RaiseEvent ItemClick(Me, a)
@@ -865,20 +676,6 @@ Namespace DevExpress.XtraBars
                                       If e.Button = MouseButtons.Right AndAlso menu IsNot Nothing Then menu.ShowPopup(c.PointToScreen(e.Location))
                                   End Sub
         End Sub
-        Public Function GetPopupContextMenu(c As Control) As PopupMenu
-            Return Nothing
-        End Function
-        Public Sub ForceInitialize()
-            Build()
-        End Sub
-        Public Sub ForceLinkCreate()
-        End Sub
-        Public Sub HideToolbarsPopup()
-        End Sub
-        Public Sub SaveLayoutToXml(path As String)
-        End Sub
-        Public Sub RestoreLayoutFromXml(path As String)
-        End Sub
     End Class
 
     ' ---------- popup menu ----------
@@ -886,8 +683,6 @@ Namespace DevExpress.XtraBars
         Inherits Component
         Implements ISupportInitialize, IBarLinks
         Public Event Popup As EventHandler
-        Public Event CloseUp As EventHandler
-        Public Event BeforePopup As CancelEventHandler
         Private _menu As ContextMenuStrip
         Public Sub New()
             LinksPersistInfo = New LinksInfo(ItemLinks)
@@ -896,17 +691,8 @@ Namespace DevExpress.XtraBars
             Me.New()
             container.Add(Me)
         End Sub
-        Public Sub New(manager As BarManager)
-            Me.New()
-            Me.Manager = manager
-        End Sub
         Public Property Name As String = ""
-        Public Property Manager As BarManager
         Public Property Ribbon As DevExpress.XtraBars.Ribbon.RibbonControl
-        Public Property MenuCaption As String
-        Public Property ShowCaption As Boolean
-        Public Property MenuDrawMode As Integer
-        Public Property MinWidth As Integer
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
         Public ReadOnly Property LinksPersistInfo As LinksInfo
         Private ReadOnly Property Links_ As BarItemLinkCollection Implements IBarLinks.ItemLinks
@@ -914,39 +700,16 @@ Namespace DevExpress.XtraBars
                 Return ItemLinks
             End Get
         End Property
-        Public Sub AddItem(item As BarItem)
-            ItemLinks.Add(item)
-        End Sub
-        Public Sub AddItems(items As BarItem())
-            For Each i In items
-                ItemLinks.Add(i)
-            Next
-        End Sub
-        Public Sub ClearLinks()
-            ItemLinks.Clear()
-        End Sub
         Friend Sub FillItems(target As ToolStripItemCollection)
             BarRender.AddLinks(target, ItemLinks, True)
         End Sub
-        Public ReadOnly Property Opened As Boolean
-            Get
-                Return _menu IsNot Nothing AndAlso _menu.Visible
-            End Get
-        End Property
         ' Shows the menu at a screen point (does not block).
         Public Sub ShowPopup(p As Point)
-            Dim c As New CancelEventArgs()
-            RaiseEvent BeforePopup(Me, c)
-            If c.Cancel Then Return
             HidePopup()
             _menu = New ContextMenuStrip()
             FillItems(_menu.Items)
-            AddHandler _menu.Closed, Sub(s, e) RaiseEvent CloseUp(Me, EventArgs.Empty)
             RaiseEvent Popup(Me, EventArgs.Empty)
             _menu.Show(p)
-        End Sub
-        Public Sub ShowPopup(manager As BarManager, p As Point)
-            ShowPopup(p)
         End Sub
         Public Sub HidePopup()
             If _menu IsNot Nothing Then
@@ -964,46 +727,6 @@ Namespace DevExpress.XtraBars
     ' Designer-only helper components that do nothing at run time.
     Partial Public Class FormAssistant
         Inherits Component
-        Public Property ParentForm As Form
-    End Class
-    Partial Public Class TabFormControl
-        Inherits Control
-        Public Property Manager As BarManager
-        Public Property TabForm As Form
-    End Class
-    Partial Public Class ToolbarFormManager
-        Inherits BarManager
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraBars.ToolbarForm
-    Partial Public Class ToolbarFormControl
-        Inherits Control
-        Public Property ToolbarForm As Form
-        Public Property Manager As Object
-    End Class
-    Partial Public Class ToolbarForm
-        Inherits DevExpress.XtraEditors.XtraForm
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraBars.FluentDesignSystem
-    Partial Public Class FluentDesignFormControl
-        Inherits Control
-        Public Property FluentDesignForm As Form
-        Public Property Manager As Object
-    End Class
-    Partial Public Class FluentDesignForm
-        Inherits DevExpress.XtraEditors.XtraForm
-    End Class
-End Namespace
-
-Namespace DevExpress.XtraBars.Navigation
-    Partial Public Class OfficeNavigationBar
-        Inherits Control
-    End Class
-    Partial Public Class TileNavPane
-        Inherits Control
     End Class
 End Namespace
 
@@ -1020,20 +743,12 @@ Namespace DevExpress.XtraBars.Ribbon
         [Default] = 0
         Show = 1
         Hide = 2
-        ShowOnMultiplePages = 3
-    End Enum
-    Public Enum RibbonControlStyle
-        [Default] = 0
-        Office2007 = 1
-        Office2010 = 2
-        Office2013 = 3
     End Enum
 
     Partial Public Class RibbonForm
         Inherits DevExpress.XtraEditors.XtraForm
         Public Property Ribbon As RibbonControl
         Public Property StatusBar As RibbonStatusBar
-        Public Property AllowFormGlass2 As DefaultBoolean
     End Class
 
     Partial Public Class RibbonPageGroup
@@ -1041,8 +756,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Name As String = ""
         Public Property Text As String = ""
         Public Property Visible As Boolean = True
-        Public Property AllowTextClipping As Boolean = True
-        Public Property ShowCaptionButton As Boolean
         Public Property CaptionButtonVisible As DefaultBoolean
         Public Property ImageOptions As New BarItemImageOptions()
         Public Property State As Integer
@@ -1080,7 +793,6 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Partial Public Class RibbonQuickAccessToolbar
         Public Property ShowCustomizeItem As Boolean = True
-        Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
     End Class
 
     Partial Public Class RibbonOptionsCustomizationForm
@@ -1100,7 +812,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Private ReadOnly _tabs As New ToolStrip() With {.GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.Top}
         Private ReadOnly _strip As New ToolStrip() With {.GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.Top, .ImageScalingSize = New Size(32, 32), .ShowItemToolTips = True}
         Private _selected As RibbonPage
-        Public Event SelectedPageChanged As EventHandler
         Public Event ItemClick As ItemClickEventHandler
         Public Sub New()
             Dock = DockStyle.Top
@@ -1111,11 +822,6 @@ Namespace DevExpress.XtraBars.Ribbon
             ExpandCollapseItem = New BarButtonItem() With {.Name = "ExpandCollapseItem", .Visibility = BarItemVisibility.Never}
             AddHandler _manager.ItemClick, Sub(s, e) RaiseEvent ItemClick(Me, e)
         End Sub
-        Public ReadOnly Property Manager As BarManager
-            Get
-                Return _manager
-            End Get
-        End Property
         Public ReadOnly Property Items As BarItems
             Get
                 Return _manager.Items
@@ -1126,7 +832,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public ReadOnly Property Toolbar As New RibbonQuickAccessToolbar()
         Public ReadOnly Property OptionsCustomizationForm As New RibbonOptionsCustomizationForm()
         Public ReadOnly Property EmptyAreaImageOptions As New RibbonEmptyAreaImageOptions()
-        Public ReadOnly Property RepositoryItems As New DevExpress.XtraEditors.Repository.RepositoryItemCollection()
         Public Property MaxItemId As Integer
         Public Property OptionsMenuMinWidth As Integer
         Public Property ShowApplicationButton As DefaultBoolean
@@ -1134,17 +839,8 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property ShowPageHeadersMode As ShowPageHeadersMode
         Public Property ShowQatLocationSelector As Boolean
         Public Property ShowToolbarCustomizeItem As Boolean
-        Public Property ShowDisplayOptionsMenuButton As DefaultBoolean
-        Public Property ShowSearchItem As Boolean
-        Public Property RibbonStyle As RibbonControlStyle
-        Public Property ApplicationButtonDropDownControl As Object
         Public Property StatusBar As RibbonStatusBar
-        Public Property Minimized As Boolean
-        Public Property AllowMinimizeRibbon As Boolean
-        Public Property MdiMergeStyle As Integer
         Public Property ToolTipController As ToolTipController
-        Public Property Images As Object
-        Public Property LargeImages As Object
         Public Property SelectedPage As RibbonPage
             Get
                 Return If(_selected, Pages.FirstOrDefault())
@@ -1152,7 +848,6 @@ Namespace DevExpress.XtraBars.Ribbon
             Set(value As RibbonPage)
                 _selected = value
                 Render()
-                RaiseEvent SelectedPageChanged(Me, EventArgs.Empty)
             End Set
         End Property
         Public Sub Render()
@@ -1198,15 +893,11 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Sub SetPopupContextMenu(c As Control, menu As PopupMenu)
             _manager.SetPopupContextMenu(c, menu)
         End Sub
-        Public Sub ForceInitialize()
-            Render()
-        End Sub
     End Class
 
     Partial Public Class RibbonStatusBar
         Inherits Panel
         Public Property Ribbon As RibbonControl
-        Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
     End Class
 
     ' Backstage view items (kept, not shown).
@@ -1219,15 +910,12 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property ImageOptions As New BarItemImageOptions()
         Public Property Visible As Boolean = True
         Public Property Size As Size
-        Public Event ItemClick As EventHandler
     End Class
     Partial Public Class RecentButtonItem
         Inherits RecentControlItemBase
     End Class
     Partial Public Class RecentPinItem
         Inherits RecentControlItemBase
-        Public Property PinButtonVisibility As Integer
-        Public Property ShowDescription As Boolean
     End Class
     Partial Public Class RecentTabItem
         Inherits RecentControlItemBase

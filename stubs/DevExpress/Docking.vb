@@ -9,7 +9,6 @@ Imports DevExpress.XtraEditors.ButtonPanel
 Namespace DevExpress.XtraBars.Docking2010
     Public Enum ButtonStyle
         PushButton = 0
-        CheckButton = 1
     End Enum
     Public Interface IButton
         Inherits IBaseButton
@@ -41,8 +40,6 @@ Namespace DevExpress.XtraBars.Docking2010
 
     Partial Public Class WindowsUIButton
         Inherits BaseButton
-        Public Sub New()
-        End Sub
         Public Sub New(caption As String, useCaption As Boolean, imageOptions As DevExpress.XtraEditors.ButtonsPanelControl.ButtonImageOptions, style As ButtonStyle, toolTip As String, width As Integer, enabled As Boolean, superTip As SuperToolTip, useImage As Boolean, checked As Boolean, visible As Boolean, tag As Object, groupIndex As Integer, useNativeFocus As Boolean)
             MyBase.New(caption, useCaption, imageOptions, style, toolTip, width, enabled, superTip, useImage, checked, visible, tag, groupIndex)
         End Sub
@@ -64,18 +61,13 @@ Namespace DevExpress.XtraBars.Docking2010
     Partial Public Class WindowsUIButtonPanel
         Inherits FlowLayoutPanel
         Public Event ButtonClick As ButtonEventHandler
-        Public Event ButtonChecked As ButtonEventHandler
         Public Sub New()
             WrapContents = False
             AddHandler Buttons.CollectionChanged, Sub(s, e) Rebuild()
         End Sub
         Public ReadOnly Property Buttons As New BaseButtonCollection()
         Public Property AllowGlyphSkinning As Boolean
-        Public Property AppearanceButton As New AppearanceObject()
-        Public Property ButtonInterval As Integer
         Public Property ContentAlignment As ContentAlignment
-        Public Property UseButtonBackgroundImages As Boolean
-        Public Property EnableImageTransparency As Boolean
         Private Sub Rebuild()
             Controls.Clear()
             For Each b In Buttons
@@ -89,17 +81,8 @@ Namespace DevExpress.XtraBars.Docking2010
     End Class
 End Namespace
 
-Namespace DevExpress.XtraBars.Docking2010.Customization
-    Partial Public Class FlyoutAction
-        Public Property Caption As String
-        Public Property Description As String
-        Public ReadOnly Property Commands As New List(Of Object)
-    End Class
-End Namespace
-
 Namespace DevExpress.XtraBars.Docking
     Public Enum DockingStyle
-        Float = 0
         Top = 1
         Bottom = 2
         Left = 3
@@ -109,7 +92,6 @@ Namespace DevExpress.XtraBars.Docking
     Public Enum DockVisibility
         Visible = 0
         Hidden = 1
-        AutoHide = 2
     End Enum
 
     Partial Public Class CustomHeaderButtonImageOptions
@@ -118,8 +100,6 @@ Namespace DevExpress.XtraBars.Docking
 
     Partial Public Class CustomHeaderButton
         Inherits BaseButton
-        Public Sub New()
-        End Sub
         Public Sub New(caption As String, useCaption As Boolean, imageOptions As DevExpress.XtraEditors.ButtonsPanelControl.ButtonImageOptions, style As DevExpress.XtraBars.Docking2010.ButtonStyle, toolTip As String, width As Integer, enabled As Boolean, superTip As SuperToolTip, useImage As Boolean, checked As Boolean, visible As Boolean, appearance As AppearanceObject, tag As Object, groupIndex As Integer)
             MyBase.New(caption, useCaption, imageOptions, style, toolTip, width, enabled, superTip, useImage, checked, visible, tag, groupIndex)
         End Sub
@@ -127,29 +107,9 @@ Namespace DevExpress.XtraBars.Docking
 
     Partial Public Class AutoHideContainerEventArgs
         Inherits EventArgs
-        Public Sub New(container As Control)
-            Me.Container = container
-        End Sub
         Public ReadOnly Property Container As Control
     End Class
     Public Delegate Sub AutoHideContainerEventHandler(sender As Object, e As AutoHideContainerEventArgs)
-
-    Partial Public Class DockPanelEventArgs
-        Inherits EventArgs
-        Public Sub New(panel As DockPanel)
-            Me.Panel = panel
-        End Sub
-        Public ReadOnly Property Panel As DockPanel
-    End Class
-    Public Delegate Sub DockPanelEventHandler(sender As Object, e As DockPanelEventArgs)
-    Partial Public Class DockPanelCancelEventArgs
-        Inherits DockPanelEventArgs
-        Public Sub New(panel As DockPanel)
-            MyBase.New(panel)
-        End Sub
-        Public Property Cancel As Boolean
-    End Class
-    Public Delegate Sub DockPanelCancelEventHandler(sender As Object, e As DockPanelCancelEventArgs)
 
     Partial Public Class ControlContainer
         Inherits Panel
@@ -157,27 +117,16 @@ Namespace DevExpress.XtraBars.Docking
 
     Partial Public Class DockPanelOptions
         Public Property ShowCloseButton As Boolean = True
-        Public Property ShowAutoHideButton As Boolean = True
-        Public Property ShowMaximizeButton As Boolean = True
-        Public Property AllowFloating As Boolean = True
-        Public Property AllowDockFill As Boolean = True
-        Public Property FloatOnDblClick As Boolean = True
-        Public Property ResizeDirection As Integer
     End Class
 
     Partial Public Class DockPanelImageOptions
         Public Property Image As Image
-        Public Property ImageIndex As Integer = -1
-        Public Property SvgImage As Object
     End Class
 
     ' A docked panel with its caption (and close button) on top.
     Partial Public Class DockPanel
         Inherits Panel
         Public Event CustomButtonClick As DevExpress.XtraBars.Docking2010.ButtonEventHandler
-        Public Event ClosingPanel As DockPanelCancelEventHandler
-        Public Event ClosedPanel As DockPanelEventHandler
-        Public Event VisibilityChanged As EventHandler
         Private ReadOnly _captionBar As New Panel() With {.Dock = Windows.Forms.DockStyle.Top, .Height = 22, .BackColor = SystemColors.ActiveCaption}
         Private ReadOnly _caption As New Label() With {.Dock = Windows.Forms.DockStyle.Fill, .TextAlign = ContentAlignment.MiddleLeft, .ForeColor = SystemColors.ActiveCaptionText}
         Private ReadOnly _buttons As New FlowLayoutPanel() With {.Dock = Windows.Forms.DockStyle.Right, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False, .Margin = Padding.Empty}
@@ -203,15 +152,8 @@ Namespace DevExpress.XtraBars.Docking
         Public ReadOnly Property ImageOptions As New DockPanelImageOptions()
         Public Property ID As Guid
         Public Property OriginalSize As Size
-        Public Property FloatLocation As Point
         Public Property FloatSize As Size
         Public Property FloatVertical As Boolean
-        Public Property SavedDock As DockingStyle
-        Public Property SavedIndex As Integer
-        Public Property SavedParent As DockPanel
-        Public Property TabsPosition As Integer
-        Public Property TabText As String
-        Public Property Hint As String
         Public Property Appearance As New AppearanceObject()
         Public Property Manager As DockManager
         Public Property Tabbed As Boolean
@@ -267,23 +209,13 @@ Namespace DevExpress.XtraBars.Docking
                 _visibility = value
                 MyBase.Visible = value <> DockVisibility.Hidden
                 If _container IsNot Nothing Then _container.SyncChildren()
-                RaiseEvent VisibilityChanged(Me, EventArgs.Empty)
             End Set
         End Property
         Public Overloads Sub Show()
             Visibility = DockVisibility.Visible
         End Sub
-        Public Overloads Sub Hide()
-            Visibility = DockVisibility.Hidden
-        End Sub
         Public Sub Close()
-            Dim a As New DockPanelCancelEventArgs(Me)
-            RaiseEvent ClosingPanel(Me, a)
-            If Manager IsNot Nothing Then Manager.RaiseClosing(a)
-            If a.Cancel Then Return
             Visibility = DockVisibility.Hidden
-            RaiseEvent ClosedPanel(Me, New DockPanelEventArgs(Me))
-            If Manager IsNot Nothing Then Manager.RaiseClosed(New DockPanelEventArgs(Me))
         End Sub
         Private Sub RebuildButtons()
             For Each c In _buttons.Controls.Cast(Of Control)().Where(Function(x) x IsNot _close).ToList()
@@ -374,47 +306,25 @@ Namespace DevExpress.XtraBars.Docking
                 Add(p)
             Next
         End Sub
-        Default Public Overloads ReadOnly Property Item(name As String) As DockPanel
-            Get
-                Return Me.FirstOrDefault(Function(p) p.Name = name)
-            End Get
-        End Property
     End Class
 
     Partial Public Class DockingOptions
         Public Property ShowCloseButton As Boolean = True
         Public Property ShowCaptionImage As Boolean
-        Public Property ShowAutoHideButton As Boolean = True
-        Public Property ShowMaximizeButton As Boolean = True
-        Public Property HideImmediatelyOnAutoHide As Boolean
-        Public Property FloatOnDblClick As Boolean = True
-        Public Property AllowDockToCenter As DefaultBoolean
     End Class
 
     Partial Public Class DockManager
         Inherits Component
         Implements ISupportInitialize
         Public Event DestroyAutoHideContainer As AutoHideContainerEventHandler
-        Public Event CreateAutoHideContainer As AutoHideContainerEventHandler
-        Public Event ClosingPanel As DockPanelCancelEventHandler
-        Public Event ClosedPanel As DockPanelEventHandler
-        Public Event ActivePanelChanged As EventHandler
-        Public Event VisibilityChanged As EventHandler
         Private _arranged As Boolean
-        Public Sub New()
-        End Sub
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub
         Public Property Form As Control
         Public Property MenuManager As Object
-        Public Property Images As Object
-        Public Property Controller As Object
         Public Property DockingOptions As New DockingOptions()
-        Public Property AutoHideSpeed As Integer
-        Public Property DockMode As Integer
         Public Property Style As Integer
-        Public Property ActivePanel As DockPanel
         Public ReadOnly Property RootPanels As New DockPanelCollection()
         Public ReadOnly Property TopZIndexControls As New List(Of String)
         Public ReadOnly Property Panels As DockPanelCollection
@@ -452,25 +362,6 @@ Namespace DevExpress.XtraBars.Docking
                 End If
             Next
         End Sub
-        Friend Sub RaiseClosing(a As DockPanelCancelEventArgs)
-            RaiseEvent ClosingPanel(Me, a)
-        End Sub
-        Friend Sub RaiseClosed(a As DockPanelEventArgs)
-            RaiseEvent ClosedPanel(Me, a)
-        End Sub
-        Public Function AddPanel(dock As DockingStyle) As DockPanel
-            Dim p As New DockPanel() With {.Dock = dock, .Manager = Me}
-            RootPanels.Add(p)
-            If Form IsNot Nothing Then Form.Controls.Add(p)
-            Return p
-        End Function
-        Public Sub BeginUpdate()
-        End Sub
-        Public Sub EndUpdate()
-        End Sub
-        Public Sub ForceInitialize()
-            Arrange()
-        End Sub
         ' Writes each panel's dock, size and visibility to an XML file.
         Public Sub SaveLayoutToXml(path As String)
             Dim doc As New XElement("DockLayout",
@@ -483,37 +374,6 @@ Namespace DevExpress.XtraBars.Docking
             Dim dir = IO.Path.GetDirectoryName(IO.Path.GetFullPath(path))
             If Not IO.Directory.Exists(dir) Then IO.Directory.CreateDirectory(dir)
             doc.Save(path)
-        End Sub
-        Public Sub SaveLayoutToStream(stream As IO.Stream)
-            Dim tmp = IO.Path.GetTempFileName()
-            SaveLayoutToXml(tmp)
-            Dim b = IO.File.ReadAllBytes(tmp)
-            stream.Write(b, 0, b.Length)
-            IO.File.Delete(tmp)
-        End Sub
-        ' Reads a file written by SaveLayoutToXml and applies it to the panels of the same name.
-        Public Sub RestoreLayoutFromXml(path As String)
-            Arrange()
-            Dim doc = XElement.Load(path)
-            Dim byName = Panels.ToDictionary(Function(p) p.Name, Function(p) p)
-            For Each el In doc.Elements("Panel")
-                Dim p As DockPanel = Nothing
-                If Not byName.TryGetValue(CStr(el.Attribute("Name")), p) Then Continue For
-                Dim d As DockingStyle
-                If [Enum].TryParse(CStr(el.Attribute("Dock")), d) AndAlso TypeOf p.Parent IsNot TabPage Then p.Dock = d
-                Dim v As DockVisibility
-                If [Enum].TryParse(CStr(el.Attribute("Visibility")), v) Then p.Visibility = v
-                If d = DockingStyle.Left OrElse d = DockingStyle.Right Then p.Width = CInt(el.Attribute("Width"))
-                If d = DockingStyle.Top OrElse d = DockingStyle.Bottom Then p.Height = CInt(el.Attribute("Height"))
-            Next
-        End Sub
-        Public Sub RestoreLayoutFromStream(stream As IO.Stream)
-            Dim tmp = IO.Path.GetTempFileName()
-            Using f = IO.File.Create(tmp)
-                stream.CopyTo(f)
-            End Using
-            RestoreLayoutFromXml(tmp)
-            IO.File.Delete(tmp)
         End Sub
     End Class
 End Namespace

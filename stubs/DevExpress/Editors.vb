@@ -12,18 +12,9 @@ Namespace DevExpress.XtraEditors
     End Enum
     Public Enum ImageAlignToText
         None = 0
-        LeftTop = 1
-        LeftCenter = 2
-        LeftBottom = 3
-        RightTop = 4
-        RightCenter = 5
-        RightBottom = 6
-        TopLeft = 7
         TopCenter = 8
         TopRight = 9
-        BottomLeft = 10
         BottomCenter = 11
-        BottomRight = 12
     End Enum
     Public Enum LabelAutoSizeMode
         [Default] = 0
@@ -47,11 +38,6 @@ Namespace DevExpress.XtraEditors
         Panel1 = 1
         Panel2 = 2
     End Enum
-    Public Enum SplitPanelVisibility
-        Both = 0
-        Panel1 = 1
-        Panel2 = 2
-    End Enum
 
     ' ---------- base editor ----------
     Partial Public Class BaseEdit
@@ -59,11 +45,8 @@ Namespace DevExpress.XtraEditors
         Implements ISupportInitialize
         Private _props As RepositoryItem
         Private _editValue As Object
-        Private _oldEditValue As Object
         Private _settingValue As Boolean
         Public Event EditValueChanged As EventHandler
-        Public Event EditValueChanging As ChangingEventHandler
-        Public Event Modified As EventHandler
 
         Public Sub New()
             AttachProperties(CreateRepositoryItem())
@@ -99,27 +82,14 @@ Namespace DevExpress.XtraEditors
                 SetEditValue(value, True)
             End Set
         End Property
-        Public ReadOnly Property OldEditValue As Object
-            Get
-                Return _oldEditValue
-            End Get
-        End Property
-        ' Sets the value, raises EditValueChanging/EditValueChanged; redraw=False when the user's typing set it.
+        ' Sets the value, raises EditValueChanged; redraw=False when the user's typing set it.
         Protected Function SetEditValue(value As Object, redraw As Boolean) As Boolean
             If _settingValue Then Return False
             If Object.Equals(value, _editValue) AndAlso (value Is Nothing OrElse value.GetType() Is If(_editValue, New Object).GetType()) Then
                 If redraw Then UpdateDisplay()
                 Return True
             End If
-            Dim a As New ChangingEventArgs(_editValue, value)
-            RaiseEvent EditValueChanging(Me, a)
-            _props.OnEditValueChanging(Me, a)
-            If a.Cancel Then
-                UpdateDisplay()
-                Return False
-            End If
-            _oldEditValue = _editValue
-            _editValue = a.NewValue
+            _editValue = value
             _settingValue = True
             Try
                 If redraw Then UpdateDisplay()
@@ -133,27 +103,16 @@ Namespace DevExpress.XtraEditors
         Protected Overridable Sub OnEditValueChanged()
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             _props.OnEditValueChanged(Me, EventArgs.Empty)
-            RaiseEvent Modified(Me, EventArgs.Empty)
         End Sub
         Protected Overridable Sub UpdateDisplay()
             Invalidate()
         End Sub
-        Protected Friend ReadOnly Property SettingValue As Boolean
-            Get
-                Return _settingValue
-            End Get
-        End Property
         Public Property IsModified As Boolean
         Public Property MenuManager As Object
         Public Property StyleController As Object
         Public Property EnterMoveNextControl As Boolean
         Public Property SuperTip As SuperToolTip
-        Public Property ToolTip As String
         Public Property ToolTipController As ToolTipController
-        Public Property ErrorText As String
-        Public Property ErrorIcon As Image
-        Public Property InplaceType As Integer
-        Public Property AllowHtmlTextInToolTip As DefaultBoolean
         Public ReadOnly Property LookAndFeel As DevExpress.LookAndFeel.UserLookAndFeel
             Get
                 Return _props.LookAndFeel
@@ -167,28 +126,6 @@ Namespace DevExpress.XtraEditors
                 _props.ReadOnly = value
             End Set
         End Property
-        Public Overridable ReadOnly Property EditorTypeName As String
-            Get
-                Return _props.EditorTypeName
-            End Get
-        End Property
-        Public Overridable Sub SelectAll()
-        End Sub
-        Public Overridable Sub Reset()
-            EditValue = Nothing
-        End Sub
-        Public Function DoValidate() As Boolean
-            Return Validate()
-        End Function
-        Public Overloads Function Validate() As Boolean
-            Dim a As New CancelEventArgs()
-            OnValidating(a)
-            Return Not a.Cancel
-        End Function
-        Protected Overrides Sub OnValidating(e As CancelEventArgs)
-            MyBase.OnValidating(e)
-            _props.OnValidating(Me, e)
-        End Sub
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             _props.OnKeyDown(Me, e)
@@ -330,39 +267,6 @@ Namespace DevExpress.XtraEditors
         Protected Overridable Sub SetTextValue(t As String)
             SetBoxText(t)
         End Sub
-        Public Property SelectionStart As Integer
-            Get
-                Return Box.SelectionStart
-            End Get
-            Set(value As Integer)
-                Box.SelectionStart = value
-            End Set
-        End Property
-        Public Property SelectionLength As Integer
-            Get
-                Return Box.SelectionLength
-            End Get
-            Set(value As Integer)
-                Box.SelectionLength = value
-            End Set
-        End Property
-        Public Property SelectedText As String
-            Get
-                Return Box.SelectedText
-            End Get
-            Set(value As String)
-                Box.SelectedText = value
-            End Set
-        End Property
-        Public Overrides Sub SelectAll()
-            Box.SelectAll()
-        End Sub
-        Public Sub DeselectAll()
-            Box.SelectionLength = 0
-        End Sub
-        Public Sub Paste()
-            Box.Paste()
-        End Sub
         Public Sub Copy()
             Box.Copy()
         End Sub
@@ -392,13 +296,6 @@ Namespace DevExpress.XtraEditors
             MyBase.OnEnabledChanged(e)
             Box.Enabled = Enabled
         End Sub
-        Public Property MaskBox As TextBox
-            Get
-                Return Box
-            End Get
-            Set(value As TextBox)
-            End Set
-        End Property
     End Class
 
     Partial Public Class MemoEdit
@@ -417,11 +314,6 @@ Namespace DevExpress.XtraEditors
                 Return DirectCast(MyBase.Properties, RepositoryItemMemoEdit)
             End Get
         End Property
-        Public ReadOnly Property Lines As String()
-            Get
-                Return Box.Lines
-            End Get
-        End Property
         Protected Overrides Sub OnPropertiesChanged()
             MyBase.OnPropertiesChanged()
             Dim p = TryCast(MyBase.Properties, RepositoryItemMemoEdit)
@@ -432,7 +324,6 @@ Namespace DevExpress.XtraEditors
     Partial Public Class ButtonEdit
         Inherits TextEdit
         Public Event ButtonClick As ButtonPressedEventHandler
-        Public Event ButtonPressed As ButtonPressedEventHandler
         Private ReadOnly _buttonPanel As New FlowLayoutPanel() With {.Dock = DockStyle.Right, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False, .Margin = Padding.Empty, .Padding = Padding.Empty}
         Private _hooked As EditorButtonCollection
         Public Sub New()
@@ -472,7 +363,6 @@ Namespace DevExpress.XtraEditors
                 Dim btn As New Button() With {.Text = eb.DisplayCaption(), .Image = eb.Image, .Enabled = eb.Enabled, .Margin = Padding.Empty, .Padding = Padding.Empty, .Tag = eb, .TabStop = False, .FlatStyle = FlatStyle.Flat, .Font = New Font(FontFamily.GenericSansSerif, 7.0F)}
                 btn.Size = New Size(If(eb.Width > 0, eb.Width, If(String.IsNullOrEmpty(eb.Caption), 20, TextRenderer.MeasureText(eb.Caption, Font).Width + 10)), 20)
                 Dim cur = eb
-                AddHandler btn.MouseDown, Sub(s, e) PerformButtonPressed(cur)
                 AddHandler btn.Click, Sub(s, e) PerformClick(cur)
                 _buttonPanel.Controls.Add(btn)
             Next
@@ -487,17 +377,11 @@ Namespace DevExpress.XtraEditors
             RaiseEvent ButtonClick(Me, a)
             MyBase.Properties.OnButtonClick(Me, a)
         End Sub
-        Public Sub PerformButtonPressed(button As EditorButton)
-            Dim a As New ButtonPressedEventArgs(button)
-            RaiseEvent ButtonPressed(Me, a)
-            MyBase.Properties.OnButtonPressed(Me, a)
-        End Sub
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             If e.Handled Then Return
             For Each eb In MyBase.Properties.Buttons
                 If eb.Shortcut IsNot Nothing AndAlso eb.Shortcut.IsExist AndAlso eb.Shortcut.Key = e.KeyData AndAlso eb.Visible Then
-                    PerformButtonPressed(eb)
                     PerformClick(eb)
                     e.Handled = True
                     Return
@@ -512,8 +396,6 @@ Namespace DevExpress.XtraEditors
         Private _drop As ToolStripDropDown
         Public Event Popup As EventHandler
         Public Event Closed As EventHandler
-        Public Event QueryPopUp As CancelEventHandler
-        Public Event CloseUp As EventHandler
         Public Sub New()
             AddHandler Box.MouseDown, Sub(s, e)
                                           If Box.ReadOnly AndAlso Not MyBase.Properties.ReadOnly AndAlso e.Button = MouseButtons.Left Then ShowPopup()
@@ -547,9 +429,6 @@ Namespace DevExpress.XtraEditors
         End Function
         Public Overridable Sub ShowPopup()
             If MyBase.Properties.ReadOnly OrElse Not Enabled Then Return
-            Dim q As New CancelEventArgs()
-            RaiseEvent QueryPopUp(Me, q)
-            If q.Cancel Then Return
             Dim c = CreatePopupControl()
             If c Is Nothing Then Return
             ClosePopup()
@@ -557,7 +436,6 @@ Namespace DevExpress.XtraEditors
             Dim host As New ToolStripControlHost(c) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = False, .Size = c.Size}
             _drop.Items.Add(host)
             AddHandler _drop.Closed, Sub(s, e)
-                                         RaiseEvent CloseUp(Me, EventArgs.Empty)
                                          RaiseEvent Closed(Me, EventArgs.Empty)
                                          TryCast(MyBase.Properties, RepositoryItemPopupBase)?.OnClosed(Me)
                                      End Sub
@@ -573,9 +451,6 @@ Namespace DevExpress.XtraEditors
                 d.Close()
                 d.Dispose()
             End If
-        End Sub
-        Public Sub CancelPopup()
-            ClosePopup()
         End Sub
     End Class
 
@@ -625,33 +500,6 @@ Namespace DevExpress.XtraEditors
             If Box.ReadOnly Then Return
             If Box.Text <> DisplayText() Then SetTextValue(Box.Text)
         End Sub
-        Public Function GetSelectedDataRow() As Object
-            Dim p = DirectCast(MyBase.Properties, RepositoryItemLookUpEditBase)
-            Return p.GetRowByKeyValue(EditValue)
-        End Function
-        Public Function GetColumnValue(fieldName As String) As Object
-            Dim r = GetSelectedDataRow()
-            If r Is Nothing Then Return Nothing
-            Return RepositoryItemLookUpEditBase.FieldOf(r, fieldName)
-        End Function
-        Public Property ItemIndex As Integer
-            Get
-                Dim p = DirectCast(MyBase.Properties, RepositoryItemLookUpEditBase)
-                Dim rows = p.GetRows()
-                Dim r = p.GetRowByKeyValue(EditValue)
-                If rows Is Nothing OrElse r Is Nothing Then Return -1
-                Return rows.IndexOf(r)
-            End Get
-            Set(value As Integer)
-                Dim p = DirectCast(MyBase.Properties, RepositoryItemLookUpEditBase)
-                Dim rows = p.GetRows()
-                If rows Is Nothing OrElse value < 0 OrElse value >= rows.Count Then
-                    EditValue = Nothing
-                Else
-                    EditValue = RepositoryItemLookUpEditBase.FieldOf(rows(value), If(p.ValueMember = "", p.DisplayMember, p.ValueMember))
-                End If
-            End Set
-        End Property
         Protected Overrides Function CreatePopupControl() As Control
             Dim p = DirectCast(MyBase.Properties, RepositoryItemLookUpEditBase)
             Dim rows = p.GetRows()
@@ -698,34 +546,9 @@ Namespace DevExpress.XtraEditors
         End Property
     End Class
 
-    Partial Public Class GridLookUpEdit
-        Inherits LookUpEditBase
-        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
-            Return New RepositoryItemGridLookUpEdit()
-        End Function
-        Public Shadows ReadOnly Property Properties As RepositoryItemGridLookUpEdit
-            Get
-                Return DirectCast(MyBase.Properties, RepositoryItemGridLookUpEdit)
-            End Get
-        End Property
-    End Class
-
-    Partial Public Class SearchLookUpEdit
-        Inherits GridLookUpEdit
-        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
-            Return New RepositoryItemSearchLookUpEdit()
-        End Function
-        Public Shadows ReadOnly Property Properties As RepositoryItemSearchLookUpEdit
-            Get
-                Return DirectCast(MyBase.Properties, RepositoryItemSearchLookUpEdit)
-            End Get
-        End Property
-    End Class
-
     Partial Public Class ComboBoxEdit
         Inherits PopupBaseEdit
         Public Event SelectedIndexChanged As EventHandler
-        Public Event SelectedValueChanged As EventHandler
         Private _lastIndex As Integer = -1
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemComboBox()
@@ -741,7 +564,6 @@ Namespace DevExpress.XtraEditors
             If i <> _lastIndex Then
                 _lastIndex = i
                 RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
-                RaiseEvent SelectedValueChanged(Me, EventArgs.Empty)
                 Properties.OnSelectedIndexChanged(Me)
             End If
         End Sub
@@ -788,10 +610,6 @@ Namespace DevExpress.XtraEditors
         End Function
     End Class
 
-    Partial Public Class ImageComboBoxEdit
-        Inherits ComboBoxEdit
-    End Class
-
     Partial Public Class CheckedComboBoxEdit
         Inherits PopupBaseEdit
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
@@ -812,12 +630,6 @@ Namespace DevExpress.XtraEditors
         End Function
         Public Sub SetEditValue(value As Object)
             EditValue = value
-        End Sub
-        Public Sub CheckAll()
-            EditValue = String.Join(Properties.SeparatorChar & " ", Properties.AllItems().Select(Function(i) Convert.ToString(i.Value)))
-        End Sub
-        Public Sub UnCheckAll()
-            EditValue = Nothing
         End Sub
         Protected Overrides Function CreatePopupControl() As Control
             Dim items = Properties.AllItems()
@@ -867,14 +679,6 @@ Namespace DevExpress.XtraEditors
                 EditValue = value
             End Set
         End Property
-        Public Property DateOnly As DateTime
-            Get
-                Return DateTime.Date
-            End Get
-            Set(value As DateTime)
-                EditValue = value.Date
-            End Set
-        End Property
         Protected Overrides Function DisplayText() As String
             Dim v = EditValue
             If v Is Nothing OrElse IsDBNull(v) Then Return ""
@@ -916,58 +720,11 @@ Namespace DevExpress.XtraEditors
         End Function
     End Class
 
-    Partial Public Class TimeEdit
-        Inherits ButtonEdit
-        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
-            Return New RepositoryItemTimeEdit()
-        End Function
-        Public Property Time As DateTime
-            Get
-                Return If(TypeOf EditValue Is DateTime, DirectCast(EditValue, DateTime), DateTime.MinValue)
-            End Get
-            Set(value As DateTime)
-                EditValue = value
-            End Set
-        End Property
-    End Class
-
-    Partial Public Class SpinEdit
-        Inherits ButtonEdit
-        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
-            Return New RepositoryItemSpinEdit()
-        End Function
-        Public Shadows ReadOnly Property Properties As RepositoryItemSpinEdit
-            Get
-                Return DirectCast(MyBase.Properties, RepositoryItemSpinEdit)
-            End Get
-        End Property
-        Protected Overrides Function ParseText(t As String) As Object
-            Dim d As Decimal
-            If Decimal.TryParse(t, d) Then Return d
-            Return Nothing
-        End Function
-        Public Property Value As Decimal
-            Get
-                Dim v = EditValue
-                If v Is Nothing OrElse IsDBNull(v) Then Return 0D
-                Try
-                    Return Convert.ToDecimal(v)
-                Catch
-                    Return 0D
-                End Try
-            End Get
-            Set(value As Decimal)
-                EditValue = value
-            End Set
-        End Property
-    End Class
-
     Partial Public Class CheckEdit
         Inherits BaseEdit
         Private ReadOnly _box As New CheckBox() With {.Dock = DockStyle.Fill, .AutoSize = False}
         Private _syncing As Boolean
         Public Event CheckedChanged As EventHandler
-        Public Event CheckStateChanged As EventHandler
         Public Sub New()
             Controls.Add(_box)
             Forward(_box)
@@ -1008,7 +765,6 @@ Namespace DevExpress.XtraEditors
             UpdateDisplay()
             MyBase.OnEditValueChanged()
             RaiseEvent CheckedChanged(Me, EventArgs.Empty)
-            RaiseEvent CheckStateChanged(Me, EventArgs.Empty)
             Properties.OnCheckedChanged(Me)
         End Sub
         Public Property Checked As Boolean
@@ -1160,9 +916,6 @@ Namespace DevExpress.XtraEditors
             AddHandler Appearance.Changed, Sub(s, e) Appearance.ApplyTo(Me)
         End Sub
         Public ReadOnly Property Appearance As New AppearanceObject()
-        Public Property AppearanceHovered As New AppearanceObject()
-        Public Property AppearancePressed As New AppearanceObject()
-        Public Property AppearanceDisabled As New AppearanceObject()
         Private _autoSizeMode As LabelAutoSizeMode
         Public Shadows Property AutoSizeMode As LabelAutoSizeMode
             Get
@@ -1174,15 +927,8 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
         Public Property LineOrientation As LabelLineOrientation
-        Public Property LineVisible As Boolean
-        Public Property LineLocation As Integer
-        Public Property LineStyle As Drawing2D.DashStyle
-        Public Property AllowHtmlString As Boolean
-        Public Property ShowLineShadow As Boolean
         Public Property ImageAlignToText As ImageAlignToText
         Public Property ImageOptions As New DevExpress.XtraEditors.ButtonsPanelControl.ButtonImageOptions()
-        Public Property SuperTip As SuperToolTip
-        Public Property ToolTip As String
         Public Property StyleController As Object
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             If ImageOptions.Image IsNot Nothing AndAlso Image Is Nothing Then Image = ImageOptions.Image
@@ -1200,19 +946,15 @@ Namespace DevExpress.XtraEditors
         Inherits DevExpress.XtraEditors.ButtonsPanelControl.ButtonImageOptions
         Public Property Location As ImageLocation
         Public Property ImageToTextAlignment As ImageAlignToText
-        Public Property ImageToTextIndent As Integer
     End Class
     Public Enum ImageLocation
         [Default] = 0
         TopCenter = 1
-        TopLeft = 2
         TopRight = 3
         MiddleCenter = 4
         MiddleLeft = 5
         MiddleRight = 6
         BottomCenter = 7
-        BottomLeft = 8
-        BottomRight = 9
     End Enum
 
     Partial Public Class SimpleButton
@@ -1221,16 +963,9 @@ Namespace DevExpress.XtraEditors
             AddHandler Appearance.Changed, Sub(s, e) Appearance.ApplyTo(Me)
         End Sub
         Public Shadows ReadOnly Property Appearance As New AppearanceObject()
-        Public Property AppearanceHovered As New AppearanceObject()
-        Public Property AppearancePressed As New AppearanceObject()
-        Public Property AppearanceDisabled As New AppearanceObject()
         Public Property ImageOptions As New SimpleButtonImageOptions()
         Public Property PaintStyle As Integer
         Public Property ButtonStyle As BorderStyles
-        Public Property AllowFocus As Boolean = True
-        Public Property AllowGlyphSkinning As DefaultBoolean
-        Public Property AutoWidthInLayoutControl As Boolean
-        Public Property ShowFocus As Boolean = True
         Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public Property SuperTip As SuperToolTip
         Public Property ToolTip As String
@@ -1271,28 +1006,17 @@ Namespace DevExpress.XtraEditors
                 MyBase.BorderStyle = If(value = BorderStyles.NoBorder, Windows.Forms.BorderStyle.None, Windows.Forms.BorderStyle.FixedSingle)
             End Set
         End Property
-        Public Property ContentImage As Image
-        Public Property ContentImageAlignment As ContentAlignment
         Public Property AllowTouchScroll As Boolean
-        Public Property FireScrollEventOnMouseWheel As Boolean
-        Public Property InvertTouchScroll As Boolean
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
     End Class
 
-    Partial Public Class XtraScrollableControl
-        Inherits ScrollableControl
-        Public Property Appearance As New AppearanceObject()
-        Public Property AllowTouchScroll As Boolean
-    End Class
-
     Partial Public Class GroupControl
         Inherits GroupBox
         Implements ISupportInitialize
         Public Event CustomButtonClick As DevExpress.XtraBars.Docking2010.BaseButtonEventHandler
-        Public Event CustomButtonChecked As DevExpress.XtraBars.Docking2010.BaseButtonEventHandler
         Private ReadOnly _header As New FlowLayoutPanel() With {.Dock = DockStyle.Top, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .FlowDirection = FlowDirection.RightToLeft, .Visible = False}
         Public Sub New()
             Controls.Add(_header)
@@ -1309,9 +1033,7 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property CustomHeaderButtons As New DevExpress.XtraEditors.ButtonPanel.BaseButtonCollection()
         Public Property GroupStyle As GroupStyle
         Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
-        Public Property AllowTouchScroll As Boolean
         Public Property AutoScroll As Boolean
-        Public Property ContentImage As Image
         Private _border As BorderStyles
         Public Property BorderStyle As BorderStyles
             Get
@@ -1361,10 +1083,7 @@ Namespace DevExpress.XtraEditors
     Partial Public Class SplitGroupPanel
         Inherits Panel
         Implements ISupportInitialize
-        Public Property ShowCaption As Boolean
         Public Property Appearance As New AppearanceObject()
-        Public Property AppearanceCaption As New AppearanceObject()
-        Public Property AllowTouchScroll As Boolean
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
@@ -1375,23 +1094,17 @@ Namespace DevExpress.XtraEditors
         Inherits ContainerControl
         Implements ISupportInitialize
         Private ReadOnly _split As New SplitContainer() With {.Dock = DockStyle.Fill}
-        Public Event SplitterPositionChanged As EventHandler
-        Public Event SplitGroupPanelCollapsed As EventHandler
         Public Sub New()
             Panel1.Dock = DockStyle.Fill
             Panel2.Dock = DockStyle.Fill
             _split.Panel1.Controls.Add(Panel1)
             _split.Panel2.Controls.Add(Panel2)
             Controls.Add(_split)
-            AddHandler _split.SplitterMoved, Sub(s, e) RaiseEvent SplitterPositionChanged(Me, EventArgs.Empty)
         End Sub
         Public ReadOnly Property Panel1 As New SplitGroupPanel()
         Public ReadOnly Property Panel2 As New SplitGroupPanel()
         Public Property Appearance As New AppearanceObject()
         Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
-        Public Property AllowTouchScroll As Boolean
-        Public Property ShowSplitGlyph As DefaultBoolean
-        Public Property IsSplitterFixed As Boolean
         Public Property Horizontal As Boolean
             Get
                 Return _split.Orientation = Orientation.Vertical
@@ -1439,36 +1152,11 @@ Namespace DevExpress.XtraEditors
                 _split.FixedPanel = CType(CInt(value), FixedPanel)
             End Set
         End Property
-        Private _vis As SplitPanelVisibility
-        Public Property PanelVisibility As SplitPanelVisibility
-            Get
-                Return _vis
-            End Get
-            Set(value As SplitPanelVisibility)
-                _vis = value
-                _split.Panel1Collapsed = value = SplitPanelVisibility.Panel2
-                _split.Panel2Collapsed = value = SplitPanelVisibility.Panel1
-            End Set
-        End Property
-        Public Property Collapsed As Boolean
-            Get
-                Return _split.Panel1Collapsed OrElse _split.Panel2Collapsed
-            End Get
-            Set(value As Boolean)
-                If FixedPanel = SplitFixedPanel.Panel2 Then _split.Panel2Collapsed = value Else _split.Panel1Collapsed = value
-            End Set
-        End Property
-        Public Property CollapsePanel As SplitCollapsePanel
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
     End Class
-    Public Enum SplitCollapsePanel
-        None = 0
-        Panel1 = 1
-        Panel2 = 2
-    End Enum
 
     Partial Public Class SplitterControl
         Inherits Splitter
@@ -1486,8 +1174,6 @@ Namespace DevExpress.XtraEditors
         Public Property LineThickness As Integer = 1
         Public Property LineOrientation As Orientation = Orientation.Horizontal
         Public Property LineAlignment As Alignment
-        Public Property LineStyle As Drawing2D.DashStyle
-        Public Property AutoSizeMode As Boolean
         Public Property BackColor2 As Color
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             Using p As New Pen(LineColor, LineThickness)
@@ -1508,8 +1194,6 @@ Namespace DevExpress.XtraEditors
     Partial Public Class FormIconOptions
         Public Property Icon As Icon
         Public Property Image As Image
-        Public Property SvgImage As Object
-        Public Property ShowIcon As Boolean = True
     End Class
 
     Partial Public Class XtraForm
@@ -1517,81 +1201,14 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public Property IconOptions As New FormIconOptions()
-        Public Property FormBorderEffect As Integer
-        Public Property AllowFormGlass As DefaultBoolean
-        Public Property AllowMdiBar As Boolean
-        Public Property ShowMdiChildCaptionInParentTitle As Boolean
-        Public Property InactiveGlowColor As Color
-        Public Property ActiveGlowColor As Color
-    End Class
-
-    Partial Public Class XtraUserControl
-        Inherits UserControl
-        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
-        Public ReadOnly Property Appearance As New AppearanceObject()
-    End Class
-
-    Partial Public Class XtraMessageBoxArgs
-        Public Property Caption As String
-        Public Property Text As String
-        Public Property Buttons As DialogResult()
-        Public Property Icon As Icon
-        Public Property DefaultButtonIndex As Integer
-        Public Property AutoCloseOptions As New AutoCloseOptions()
-    End Class
-    Partial Public Class AutoCloseOptions
-        Public Property Delay As Integer
-        Public Property ShowTimerOnDefaultButton As Boolean
     End Class
 
     ' Message boxes; TestCevap lets tests answer them without showing anything.
     Partial Public Class XtraMessageBox
         Public Shared Property TestCevap As Func(Of String, DialogResult)
-        Public Shared Property AllowHtmlText As Boolean
-        Public Shared Property AllowCustomLookAndFeel As Boolean
-        Public Shared Property SmartTextWrap As Boolean
-        Private Shared Function Ask(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
-            If TestCevap IsNot Nothing Then Return TestCevap(text)
-            If owner Is Nothing Then Return MessageBox.Show(text, caption, buttons, icon, defaultButton)
-            Return MessageBox.Show(owner, text, caption, buttons, icon, defaultButton)
-        End Function
-        Public Shared Function Show(text As String) As DialogResult
-            Return Ask(Nothing, text, "", MessageBoxButtons.OK, MessageBoxIcon.None, MessageBoxDefaultButton.Button1)
-        End Function
-        Public Shared Function Show(text As String, caption As String) As DialogResult
-            Return Ask(Nothing, text, caption, MessageBoxButtons.OK, MessageBoxIcon.None, MessageBoxDefaultButton.Button1)
-        End Function
-        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
-            Return Ask(Nothing, text, caption, buttons, MessageBoxIcon.None, MessageBoxDefaultButton.Button1)
-        End Function
         Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
-            Return Ask(Nothing, text, caption, buttons, icon, MessageBoxDefaultButton.Button1)
-        End Function
-        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
-            Return Ask(Nothing, text, caption, buttons, icon, defaultButton)
-        End Function
-        Public Shared Function Show(owner As IWin32Window, text As String) As DialogResult
-            Return Ask(owner, text, "", MessageBoxButtons.OK, MessageBoxIcon.None, MessageBoxDefaultButton.Button1)
-        End Function
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String) As DialogResult
-            Return Ask(owner, text, caption, MessageBoxButtons.OK, MessageBoxIcon.None, MessageBoxDefaultButton.Button1)
-        End Function
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
-            Return Ask(owner, text, caption, buttons, MessageBoxIcon.None, MessageBoxDefaultButton.Button1)
-        End Function
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
-            Return Ask(owner, text, caption, buttons, icon, MessageBoxDefaultButton.Button1)
-        End Function
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
-            Return Ask(owner, text, caption, buttons, icon, defaultButton)
-        End Function
-        Public Shared Function Show(args As XtraMessageBoxArgs) As DialogResult
-            Dim b = MessageBoxButtons.OK
-            If args.Buttons IsNot Nothing Then
-                If args.Buttons.Contains(DialogResult.Yes) Then b = If(args.Buttons.Contains(DialogResult.Cancel), MessageBoxButtons.YesNoCancel, MessageBoxButtons.YesNo)
-                If args.Buttons.Contains(DialogResult.Cancel) AndAlso Not args.Buttons.Contains(DialogResult.Yes) Then b = MessageBoxButtons.OKCancel
-            End If
-            Return Ask(Nothing, args.Text, args.Caption, b, MessageBoxIcon.None, MessageBoxDefaultButton.Button1)
+            If TestCevap IsNot Nothing Then Return TestCevap(text)
+            Return MessageBox.Show(text, caption, buttons, icon)
         End Function
     End Class
 
@@ -1612,29 +1229,17 @@ Namespace DevExpress.XtraEditors
                 Return Nothing
             End Using
         End Function
-        Public Shared Function Show(prompt As String) As String
-            Return Show(prompt, "", "")
-        End Function
     End Class
 
     Partial Public Class ListBoxControl
         Inherits ListBox
         Public Property Appearance As New AppearanceObject()
         Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
-        Public Property HotTrackItems As Boolean
-        Public Property SelectionMode2 As Integer
-    End Class
-
-    Partial Public Class CheckedListBoxControl
-        Inherits CheckedListBox
-        Public Property Appearance As New AppearanceObject()
-        Public Property CheckOnClick2 As Boolean
     End Class
 
     Partial Public Class StyleController
         Inherits Component
         Public Property Appearance As New AppearanceObject()
-        Public Property AppearanceFocused As New AppearanceObject()
         Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public Property BorderStyle As BorderStyles
     End Class
@@ -1741,17 +1346,9 @@ End Namespace
 Namespace DevExpress.XtraEditors.ButtonsPanelControl
     Partial Public Class ButtonImageOptions
         Public Property Image As Image
-        Public Property ImageIndex As Integer = -1
-        Public Property Images As Object
-        Public Property SvgImage As Object
-        Public Property SvgImageSize As Size
-        Public Property AllowGlyphSkinning As DefaultBoolean
-        Public Property ImageUri As Object
     End Class
     Partial Public Class GroupBoxButton
         Inherits DevExpress.XtraEditors.ButtonPanel.BaseButton
-        Public Sub New()
-        End Sub
         Public Sub New(caption As String, useCaption As Boolean, imageOptions As ButtonImageOptions, style As DevExpress.XtraBars.Docking2010.ButtonStyle, toolTip As String, width As Integer, enabled As Boolean, superTip As SuperToolTip, useImage As Boolean, checked As Boolean, visible As Boolean, tag As Object, groupIndex As Integer)
             MyBase.New(caption, useCaption, imageOptions, style, toolTip, width, enabled, superTip, useImage, checked, visible, tag, groupIndex)
         End Sub

@@ -15,13 +15,9 @@ Namespace DevExpress.XtraGrid
         Public Property Margin As Padding
         Public Property ToolTip As String = ""
         Public Property ToolTipIconType As ToolTipIconType
-        Public Property ToolTipTitle As String = ""
-        Public Property TextStringFormat As String = ""
     End Class
 
     Partial Public Class GridSummaryItem
-        Public Sub New()
-        End Sub
         Public Sub New(summaryType As DevExpress.Data.SummaryItemType, fieldName As String, displayFormat As String)
             Me.SummaryType = summaryType
             Me.FieldName = fieldName
@@ -56,11 +52,6 @@ Namespace DevExpress.XtraGrid
 
     Partial Public Class GridColumnSummaryItem
         Inherits GridSummaryItem
-        Public Sub New()
-        End Sub
-        Public Sub New(summaryType As DevExpress.Data.SummaryItemType)
-            Me.SummaryType = summaryType
-        End Sub
         Public Sub New(summaryType As DevExpress.Data.SummaryItemType, fieldName As String, displayFormat As String)
             MyBase.New(summaryType, fieldName, displayFormat)
         End Sub
@@ -137,8 +128,6 @@ Namespace DevExpress.XtraGrid
         Implements ISupportInitialize
 
         Public Const InvalidRowHandle As Integer = Integer.MinValue
-        Public Const NewItemRowHandle As Integer = Integer.MinValue + 1
-        Public Const AutoFilterRowHandle As Integer = Integer.MinValue + 2
 
         Friend ReadOnly Grid As New GridDisplay()
         Private ReadOnly _footer As New Label()
@@ -146,7 +135,6 @@ Namespace DevExpress.XtraGrid
         Private _mainView As BaseView
         Private _dirty As Boolean = True
         Private _init As Integer
-        Private _update As Integer
         Private _building As Boolean
 
         Public Event EditorKeyDown As KeyEventHandler
@@ -187,7 +175,6 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Public Property DataMember As String = ""
-        Public Property UseEmbeddedNavigator As Boolean
         Public ReadOnly Property EmbeddedNavigator As New GridControlNavigator()
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public Property MenuManager As Object
@@ -222,11 +209,6 @@ Namespace DevExpress.XtraGrid
             End Set
         End Property
 
-        Public ReadOnly Property FocusedView As BaseView
-            Get
-                Return _mainView
-            End Get
-        End Property
         Public ReadOnly Property DefaultView As BaseView
             Get
                 Return _mainView
@@ -239,41 +221,6 @@ Namespace DevExpress.XtraGrid
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             If _init > 0 Then _init -= 1
             RefreshDisplay()
-        End Sub
-        Public Sub BeginUpdate()
-            _update += 1
-        End Sub
-        Public Sub EndUpdate()
-            If _update > 0 Then _update -= 1
-            RefreshDisplay()
-        End Sub
-        Public Sub ForceInitialize()
-        End Sub
-        Public Sub RefreshDataSource()
-            Dim v = TryCast(_mainView, ColumnView)
-            If v IsNot Nothing Then v.RefreshData()
-        End Sub
-
-        Public Sub ExportToXlsx(filePath As String)
-            If _mainView IsNot Nothing Then _mainView.ExportToXlsx(filePath)
-        End Sub
-        Public Sub ExportToXls(filePath As String)
-            If _mainView IsNot Nothing Then _mainView.ExportToXls(filePath)
-        End Sub
-        Public Sub ExportToCsv(filePath As String)
-            If _mainView IsNot Nothing Then _mainView.ExportToCsv(filePath)
-        End Sub
-        Public Sub ExportToPdf(filePath As String)
-            If _mainView IsNot Nothing Then _mainView.ExportToPdf(filePath)
-        End Sub
-        Public Sub ExportToHtml(filePath As String)
-            If _mainView IsNot Nothing Then _mainView.ExportToHtml(filePath)
-        End Sub
-        Public Sub ExportToRtf(filePath As String)
-            If _mainView IsNot Nothing Then _mainView.ExportToRtf(filePath)
-        End Sub
-        Public Sub ExportToText(filePath As String)
-            If _mainView IsNot Nothing Then _mainView.ExportToText(filePath)
         End Sub
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
@@ -296,7 +243,7 @@ Namespace DevExpress.XtraGrid
         ' Rebuilds the shown columns and rows from the main view (only once the control has a window).
         Friend Sub RefreshDisplay()
             _dirty = True
-            If _init > 0 OrElse _update > 0 OrElse Not IsHandleCreated OrElse _building Then Return
+            If _init > 0 OrElse Not IsHandleCreated OrElse _building Then Return
             _dirty = False
             _building = True
             Try
@@ -494,7 +441,6 @@ Namespace DevExpress.XtraGrid
             If gv Is Nothing Then Return
             Dim hi = gv.CalcHitInfo(e.Location)
             If hi.RowHandle >= 0 Then gv.FocusedRowHandle = hi.RowHandle
-            gv.RaisePopupMenuShowing(hi, e.Location)
         End Sub
 
         Private Sub Grid_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
@@ -531,10 +477,6 @@ Namespace DevExpress.XtraGrid
             If v Is Nothing OrElse IsSelector(e.ColumnIndex) Then Return
             Dim c = ColumnOf(e.ColumnIndex)
             If c Is Nothing Then Return
-            If v.RaiseShowingEditor() Then
-                e.Cancel = True
-                Return
-            End If
             Dim ri = c.ColumnEdit
             If ri Is Nothing OrElse TypeOf ri Is RepositoryItemCheckEdit OrElse TypeOf ri Is RepositoryItemPictureEdit OrElse ri.GetType() Is GetType(RepositoryItemTextEdit) Then Return
             e.Cancel = True
@@ -581,11 +523,5 @@ Namespace DevExpress.XtraGrid
             Grid.Controls.Remove(ed)
             ed.Dispose()
         End Sub
-
-        Friend ReadOnly Property ActiveEditor As DevExpress.XtraEditors.BaseEdit
-            Get
-                Return _editor
-            End Get
-        End Property
     End Class
 End Namespace

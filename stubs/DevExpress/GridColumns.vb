@@ -19,7 +19,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property AllowSize As Boolean = True
         Public Property AllowSort As DefaultBoolean = DefaultBoolean.Default
         Public Property ShowCaption As Boolean = True
-        Public Property FixedWidth As Boolean
         Public Property ShowInCustomizationForm As Boolean = True
     End Class
 
@@ -52,10 +51,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property CustomizationCaption As String = ""
         Public Property MinWidth As Integer
         Public Property GroupIndex As Integer = -1
-        Public Property SortOrder As DevExpress.Data.ColumnSortOrder
-        Public Property UnboundType As DevExpress.Data.UnboundColumnType
-        Public Property UnboundExpression As String = ""
-        Public Property ToolTip As String = ""
         Public ReadOnly Property DisplayFormat As New FormatInfo()
         Public ReadOnly Property OptionsColumn As New OptionsColumn()
         Public ReadOnly Property OptionsFilter As New OptionsColumnFilter()
@@ -63,13 +58,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public ReadOnly Property AppearanceHeader As New AppearanceObject()
         Public ReadOnly Property ImageOptions As New GridColumnImageOptions()
         Public ReadOnly Property Summary As GridColumnSummaryItemCollection
-
-        Public ReadOnly Property SummaryItem As GridColumnSummaryItem
-            Get
-                If Summary.Count = 0 Then Summary.Add(New GridColumnSummaryItem())
-                Return TryCast(Summary(0), GridColumnSummaryItem)
-            End Get
-        End Property
 
         Public Property FieldName As String
             Get
@@ -104,12 +92,6 @@ Namespace DevExpress.XtraGrid.Columns
                 _edit = value
                 Changed()
             End Set
-        End Property
-
-        Public ReadOnly Property RealColumnEdit As RepositoryItem
-            Get
-                Return _edit
-            End Get
         End Property
 
         Public Property Width As Integer
@@ -159,17 +141,6 @@ Namespace DevExpress.XtraGrid.Columns
             End Set
         End Property
 
-        Public ReadOnly Property AbsoluteIndex As Integer
-            Get
-                If View Is Nothing Then Return -1
-                Return View.Columns.IndexOf(Me)
-            End Get
-        End Property
-
-        Public Sub BestFit()
-            If View IsNot Nothing Then View.BestFitColumn(Me)
-        End Sub
-
         ' The text a cell of this column shows for a value (editor and display format applied).
         Public Function GetTextCore(value As Object) As String
             If value Is Nothing OrElse IsDBNull(value) Then
@@ -205,25 +176,12 @@ Namespace DevExpress.XtraGrid.Columns
             _view = view
         End Sub
 
-        Default Public Overloads ReadOnly Property Item(fieldName As String) As GridColumn
-            Get
-                Return ColumnByFieldName(fieldName)
-            End Get
-        End Property
-
         Public Function ColumnByFieldName(fieldName As String) As GridColumn
             For Each c In Me
                 If String.Equals(c.FieldName, fieldName, StringComparison.Ordinal) Then Return c
             Next
             For Each c In Me
                 If String.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase) Then Return c
-            Next
-            Return Nothing
-        End Function
-
-        Public Function ColumnByName(name As String) As GridColumn
-            For Each c In Me
-                If c.Name = name Then Return c
             Next
             Return Nothing
         End Function
@@ -256,24 +214,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public Overloads Function Add() As GridColumn
             Dim c As New GridColumn()
             Add(c)
-            Return c
-        End Function
-
-        Public Function AddField(fieldName As String) As GridColumn
-            Dim c As New GridColumn() With {.FieldName = fieldName, .Name = "col" & fieldName}
-            Add(c)
-            Return c
-        End Function
-
-        Public Function AddVisible(fieldName As String) As GridColumn
-            Dim c = AddField(fieldName)
-            c.Visible = True
-            Return c
-        End Function
-
-        Public Function AddVisible(fieldName As String, caption As String) As GridColumn
-            Dim c = AddVisible(fieldName)
-            c.Caption = caption
             Return c
         End Function
     End Class

@@ -11,8 +11,6 @@ Namespace DevExpress.XtraGrid.Drawing
     Partial Public Class IndicatorObjectInfoArgs
         Public Property IsRowIndicator As Boolean = True
         Public Property DisplayText As String = ""
-        Public Property ImageIndex As Integer = -1
-        Public Property Bounds As Rectangle
     End Class
 End Namespace
 
@@ -20,7 +18,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
     Public Enum GridMultiSelectMode
         RowSelect = 0
-        CellSelect = 1
         CheckBoxRowSelect = 2
     End Enum
     Public Enum NewItemRowPosition
@@ -31,20 +28,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
     Public Enum GroupFooterShowMode
         Hidden = 0
         VisibleIfExpanded = 1
-        VisibleAlways = 2
     End Enum
     Public Enum DrawFocusRectStyle
         None = 0
         CellFocus = 1
-        RowFocus = 2
         RowFullFocus = 3
-    End Enum
-    Public Enum GridMenuType
-        User = 0
-        Summary = 1
-        Column = 2
-        Group = 3
-        Row = 4
     End Enum
 
     Partial Public Class GridOptionsView
@@ -57,17 +45,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property ShowDetailButtons As Boolean = True
         Public Property RowAutoHeight As Boolean
         Public Property EnableAppearanceEvenRow As Boolean
-        Public Property EnableAppearanceOddRow As Boolean
         Public Property ColumnHeaderAutoHeight As DefaultBoolean = DefaultBoolean.Default
         Public Property ShowVerticalLines As DefaultBoolean = DefaultBoolean.Default
         Public Property ShowHorizontalLines As DefaultBoolean = DefaultBoolean.Default
         Public Property ShowErrorPanel As DefaultBoolean = DefaultBoolean.Default
         Public Property NewItemRowPosition As NewItemRowPosition = NewItemRowPosition.None
         Public Property GroupFooterShowMode As GroupFooterShowMode = GroupFooterShowMode.VisibleIfExpanded
-        Public Property ShowBands As Boolean = True
-        Public Property ShowViewCaption As Boolean
-        Public Property ShowPreview As Boolean
-        Public Property ShowGroupedColumns As Boolean
     End Class
 
     Partial Public Class GridOptionsSelection
@@ -75,30 +58,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property MultiSelectMode As GridMultiSelectMode = GridMultiSelectMode.RowSelect
         Public Property EnableAppearanceFocusedCell As Boolean = True
         Public Property EnableAppearanceFocusedRow As Boolean = True
-        Public Property EnableAppearanceHideSelection As Boolean = True
-        Public Property CheckBoxSelectorColumnWidth As Integer = 30
-        Public Property ShowCheckBoxSelectorInColumnHeader As DefaultBoolean = DefaultBoolean.Default
     End Class
 
     Partial Public Class GridOptionsBehavior
         Public Property Editable As Boolean = True
         Public Property [ReadOnly] As Boolean
         Public Property AllowAddRows As DefaultBoolean = DefaultBoolean.Default
-        Public Property AllowDeleteRows As DefaultBoolean = DefaultBoolean.Default
-        Public Property AutoPopulateColumns As Boolean = True
-        Public Property AllowIncrementalSearch As Boolean
-        Public Property EditorShowMode As Integer
     End Class
 
     Partial Public Class GridOptionsCustomization
         Public Property AllowFilter As Boolean = True
         Public Property AllowGroup As Boolean = True
         Public Property AllowSort As Boolean = True
-        Public Property AllowColumnMoving As Boolean = True
-        Public Property AllowColumnResizing As Boolean = True
-        Public Property AllowQuickHideColumns As Boolean = True
-        Public Property AllowBandMoving As Boolean = True
-        Public Property AllowBandResizing As Boolean = True
     End Class
 
     Partial Public Class GridOptionsEditForm
@@ -107,44 +78,25 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
     Partial Public Class GridOptionsFind
         Public Property AllowFindPanel As Boolean = True
-        Public Property AlwaysVisible As Boolean
-        Public Property ShowCloseButton As Boolean = True
-        Public Property FindNullPrompt As String = ""
-        Public Property FindFilterColumns As String = "*"
     End Class
 
     Partial Public Class GridOptionsMenu
         Public Property EnableColumnMenu As Boolean = True
         Public Property EnableFooterMenu As Boolean = True
         Public Property EnableGroupPanelMenu As Boolean = True
-        Public Property EnableGroupRowMenu As Boolean
-        Public Property ShowAutoFilterRowItem As Boolean = True
     End Class
 
     Partial Public Class GridOptionsNavigation
         Public Property EnterMoveNextColumn As Boolean
-        Public Property AutoMoveRowFocus As Boolean = True
-        Public Property AutoFocusNewRow As Boolean
     End Class
 
     Partial Public Class GridViewAppearances
         Public ReadOnly Property Empty As New AppearanceObject()
         Public ReadOnly Property EvenRow As New AppearanceObject()
-        Public ReadOnly Property OddRow As New AppearanceObject()
         Public ReadOnly Property FooterPanel As New AppearanceObject()
         Public ReadOnly Property HeaderPanel As New AppearanceObject()
         Public ReadOnly Property Row As New AppearanceObject()
-        Public ReadOnly Property FocusedRow As New AppearanceObject()
-        Public ReadOnly Property FocusedCell As New AppearanceObject()
-        Public ReadOnly Property SelectedRow As New AppearanceObject()
-        Public ReadOnly Property HideSelectionRow As New AppearanceObject()
-        Public ReadOnly Property GroupPanel As New AppearanceObject()
-        Public ReadOnly Property GroupRow As New AppearanceObject()
-        Public ReadOnly Property GroupFooter As New AppearanceObject()
         Public ReadOnly Property BandPanel As New AppearanceObject()
-        Public ReadOnly Property TopNewRow As New AppearanceObject()
-        Public ReadOnly Property ViewCaption As New AppearanceObject()
-        Public ReadOnly Property Preview As New AppearanceObject()
     End Class
 
     Partial Public Class RowStyleEventArgs
@@ -154,21 +106,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Me.Appearance = appearance
         End Sub
         Public ReadOnly Property RowHandle As Integer
-        Public ReadOnly Property Appearance As AppearanceObject
-        Public Property HighPriority As Boolean
-    End Class
-
-    Partial Public Class RowCellStyleEventArgs
-        Inherits EventArgs
-        Public Sub New(rowHandle As Integer, column As GridColumn, cellValue As Object, appearance As AppearanceObject)
-            Me.RowHandle = rowHandle
-            Me.Column = column
-            Me.CellValue = cellValue
-            Me.Appearance = appearance
-        End Sub
-        Public ReadOnly Property RowHandle As Integer
-        Public ReadOnly Property Column As GridColumn
-        Public ReadOnly Property CellValue As Object
         Public ReadOnly Property Appearance As AppearanceObject
     End Class
 
@@ -182,45 +119,21 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public Property Handled As Boolean
         Public Property Graphics As Graphics
-        Public Property Bounds As Rectangle
     End Class
 
     Partial Public Class PopupMenuShowingEventArgs
         Inherits EventArgs
-        Public Sub New(hitInfo As GridHitInfo, point As Point)
-            Me.HitInfo = hitInfo
-            Me.Point = point
-        End Sub
         Public ReadOnly Property HitInfo As GridHitInfo
         Public ReadOnly Property Point As Point
         Public Property Allow As Boolean = True
         Public Property Menu As Object
-        Public ReadOnly Property MenuType As GridMenuType
-            Get
-                If HitInfo IsNot Nothing AndAlso HitInfo.InColumn Then Return GridMenuType.Column
-                If HitInfo IsNot Nothing AndAlso HitInfo.InRow Then Return GridMenuType.Row
-                Return GridMenuType.User
-            End Get
-        End Property
-    End Class
-
-    Partial Public Class RowClickEventArgs
-        Inherits MouseEventArgs
-        Public Sub New(e As MouseEventArgs, rowHandle As Integer)
-            MyBase.New(e.Button, e.Clicks, e.X, e.Y, e.Delta)
-            Me.RowHandle = rowHandle
-        End Sub
-        Public ReadOnly Property RowHandle As Integer
-        Public Property Handled As Boolean
     End Class
 
     Partial Public Class GridView
         Inherits ColumnView
 
         Public Event RowStyle As EventHandler(Of RowStyleEventArgs)
-        Public Event RowCellStyle As EventHandler(Of RowCellStyleEventArgs)
         Public Event CustomDrawRowIndicator As EventHandler(Of RowIndicatorCustomDrawEventArgs)
-        Public Event PopupMenuShowing As EventHandler(Of PopupMenuShowingEventArgs)
 
         Public ReadOnly Property OptionsView As New GridOptionsView()
         Public ReadOnly Property OptionsSelection As New GridOptionsSelection()
@@ -231,8 +144,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property OptionsMenu As New GridOptionsMenu()
         Public ReadOnly Property OptionsNavigation As New GridOptionsNavigation()
         Public ReadOnly Property Appearance As New GridViewAppearances()
-        Public ReadOnly Property GroupSummary As New GridColumnSummaryItemCollection(Nothing)
-        Public Property GroupPanelText As String = ""
         Public Property ColumnPanelRowHeight As Integer = -1
         Public Property RowHeight As Integer = -1
         Public Property IndicatorWidth As Integer = -1
@@ -262,17 +173,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Sub ClearFindFilter()
             FindFilterText = ""
         End Sub
-        Public Sub ApplyFindFilter(text As String)
-            FindFilterText = If(text, "")
-        End Sub
-        Public Sub ShowFindPanel()
-        End Sub
-        Public Sub HideFindPanel()
-        End Sub
-        Public Sub ExpandAllGroups()
-        End Sub
-        Public Sub CollapseAllGroups()
-        End Sub
 
         ' The look of a cell: view row appearance, then RowStyle and RowCellStyle handlers.
         Friend Function GetRowAppearance(rowHandle As Integer, column As GridColumn, value As Object) As AppearanceObject
@@ -283,7 +183,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If column IsNot Nothing Then
                 If Not column.AppearanceCell.BackColor.IsEmpty Then a.BackColor = column.AppearanceCell.BackColor
                 If Not column.AppearanceCell.ForeColor.IsEmpty Then a.ForeColor = column.AppearanceCell.ForeColor
-                RaiseEvent RowCellStyle(Me, New RowCellStyleEventArgs(rowHandle, column, value, a))
             End If
             Return a
         End Function
@@ -293,10 +192,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             RaiseEvent CustomDrawRowIndicator(Me, a)
             Return a
         End Function
-
-        Friend Sub RaisePopupMenuShowing(hi As GridHitInfo, pt As Point)
-            RaiseEvent PopupMenuShowing(Me, New PopupMenuShowingEventArgs(hi, pt))
-        End Sub
 
         ' What lies under a point of the grid control.
         Public Function CalcHitInfo(pt As Point) As GridHitInfo
@@ -322,9 +217,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If hi.RowHandle >= DataRowCount Then hi.RowHandle = GridControl.InvalidRowHandle
             Return hi
         End Function
-        Public Function CalcHitInfo(x As Integer, y As Integer) As GridHitInfo
-            Return CalcHitInfo(New Point(x, y))
-        End Function
     End Class
 End Namespace
 
@@ -335,11 +227,7 @@ Namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
         Row = 2
         RowIndicator = 3
         Column = 4
-        ColumnButton = 5
         EmptyRow = 6
-        Footer = 7
-        GroupPanel = 8
-        RowFooter = 9
     End Enum
 
     Partial Public Class GridHitInfo
@@ -347,31 +235,6 @@ Namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
         Public Property RowHandle As Integer = DevExpress.XtraGrid.GridControl.InvalidRowHandle
         Public Property Column As GridColumn
         Public Property HitPoint As Point
-        Public ReadOnly Property InRow As Boolean
-            Get
-                Return HitTest = GridHitTest.RowCell OrElse HitTest = GridHitTest.Row OrElse HitTest = GridHitTest.RowIndicator
-            End Get
-        End Property
-        Public ReadOnly Property InRowCell As Boolean
-            Get
-                Return HitTest = GridHitTest.RowCell
-            End Get
-        End Property
-        Public ReadOnly Property InColumn As Boolean
-            Get
-                Return HitTest = GridHitTest.Column
-            End Get
-        End Property
-        Public ReadOnly Property InDataRow As Boolean
-            Get
-                Return InRow AndAlso RowHandle >= 0
-            End Get
-        End Property
-        Public ReadOnly Property IsValid As Boolean
-            Get
-                Return HitTest <> GridHitTest.None
-            End Get
-        End Property
     End Class
 End Namespace
 
@@ -381,8 +244,6 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
         Inherits GridColumn
         Public Property OwnerBand As GridBand
         Public Property RowIndex As Integer
-        Public Property ColVIndex As Integer
-        Public Property AutoFillDown As Boolean
     End Class
 
     Partial Public Class GridBandColumnCollection
@@ -418,16 +279,6 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
         Public Property Tag As Object
         Public ReadOnly Property Columns As GridBandColumnCollection
         Public ReadOnly Property Children As New GridBandCollection()
-        Public ReadOnly Property AppearanceHeader As New AppearanceObject()
-        Public ReadOnly Property OptionsBand As New GridBandOptions()
-    End Class
-
-    Partial Public Class GridBandOptions
-        Public Property AllowMove As Boolean = True
-        Public Property AllowSize As Boolean = True
-        Public Property AllowHotTrack As Boolean = True
-        Public Property ShowCaption As Boolean = True
-        Public Property FixedWidth As Boolean
     End Class
 
     Partial Public Class GridBandCollection
@@ -462,9 +313,5 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
                 AddBand(ch, all, res)
             Next
         End Sub
-    End Class
-
-    Partial Public Class AdvBandedGridView
-        Inherits BandedGridView
     End Class
 End Namespace

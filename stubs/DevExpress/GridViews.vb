@@ -1,9 +1,6 @@
 ' Stand-in for the DevExpress WinForms grid controls (DevExpress.XtraGrid.Views): BaseView/ColumnView hold the
-' bound list and the columns (cell values, focused row, selection, new/deleted rows, summaries, layout files,
-' exports); GridView adds the options, appearances and events the grid raises.
+' bound list and the columns (cell values, focused row, selection, new/deleted rows, summaries, layout files); GridView adds the options, appearances and events the grid raises.
 Imports System.ComponentModel
-Imports System.IO
-Imports System.Text
 Imports DevExpress.Utils
 Imports DevExpress.XtraGrid.Columns
 
@@ -35,18 +32,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public ReadOnly Property Column As GridColumn
         Public ReadOnly Property Value As Object
         Public Property DisplayText As String
-        Public ReadOnly Property IsForGroupRow As Boolean
-        Public ReadOnly Property GroupRowHandle As Integer
-    End Class
-
-    Partial Public Class FocusedRowChangedEventArgs
-        Inherits EventArgs
-        Public Sub New(prevFocusedRowHandle As Integer, focusedRowHandle As Integer)
-            Me.PrevFocusedRowHandle = prevFocusedRowHandle
-            Me.FocusedRowHandle = focusedRowHandle
-        End Sub
-        Public ReadOnly Property PrevFocusedRowHandle As Integer
-        Public ReadOnly Property FocusedRowHandle As Integer
     End Class
 
     Partial Public Class FocusedRowObjectChangedEventArgs
@@ -59,24 +44,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public ReadOnly Property Row As Object
     End Class
 
-    Partial Public Class FocusedColumnChangedEventArgs
-        Inherits EventArgs
-        Public Sub New(prev As GridColumn, focused As GridColumn)
-            PrevFocusedColumn = prev
-            FocusedColumn = focused
-        End Sub
-        Public ReadOnly Property PrevFocusedColumn As GridColumn
-        Public ReadOnly Property FocusedColumn As GridColumn
-    End Class
-
-    Partial Public Class InitNewRowEventArgs
-        Inherits EventArgs
-        Public Sub New(rowHandle As Integer)
-            Me.RowHandle = rowHandle
-        End Sub
-        Public ReadOnly Property RowHandle As Integer
-    End Class
-
     Partial Public Class BaseView
         Inherits Component
         Implements ISupportInitialize
@@ -85,7 +52,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Property Name As String = ""
         Public Property Tag As Object
         Public Property BorderStyle As DevExpress.XtraEditors.Controls.BorderStyles
-        Public Property ViewCaption As String = ""
 
         Public Property GridControl As GridControl
             Get
@@ -105,51 +71,11 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
         Public Overridable Sub RefreshData()
         End Sub
-        Public Sub BeginUpdate()
-            If _grid IsNot Nothing Then _grid.BeginUpdate()
-        End Sub
-        Public Sub EndUpdate()
-            If _grid IsNot Nothing Then _grid.EndUpdate()
-        End Sub
-        Public Sub BeginDataUpdate()
-            BeginUpdate()
-        End Sub
-        Public Sub EndDataUpdate()
-            EndUpdate()
-        End Sub
         Public Sub Focus()
             If _grid IsNot Nothing Then _grid.Focus()
         End Sub
         Public Sub Invalidate()
             If _grid IsNot Nothing Then _grid.Grid.Invalidate()
-        End Sub
-        Public Sub LayoutChanged()
-            If _grid IsNot Nothing Then _grid.RefreshDisplay()
-        End Sub
-
-        ' Exports write the shown columns and rows as separated text, whatever the file's extension.
-        Protected Overridable Sub WriteExport(filePath As String, separator As String)
-        End Sub
-        Public Sub ExportToXlsx(filePath As String)
-            WriteExport(filePath, vbTab)
-        End Sub
-        Public Sub ExportToXls(filePath As String)
-            WriteExport(filePath, vbTab)
-        End Sub
-        Public Sub ExportToCsv(filePath As String)
-            WriteExport(filePath, ";")
-        End Sub
-        Public Sub ExportToPdf(filePath As String)
-            WriteExport(filePath, vbTab)
-        End Sub
-        Public Sub ExportToHtml(filePath As String)
-            WriteExport(filePath, vbTab)
-        End Sub
-        Public Sub ExportToRtf(filePath As String)
-            WriteExport(filePath, vbTab)
-        End Sub
-        Public Sub ExportToText(filePath As String)
-            WriteExport(filePath, vbTab)
         End Sub
     End Class
 
@@ -169,15 +95,10 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Event CellValueChanged As EventHandler(Of CellValueChangedEventArgs)
         Public Event CustomColumnDisplayText As EventHandler(Of CustomColumnDisplayTextEventArgs)
-        Public Event FocusedRowChanged As EventHandler(Of FocusedRowChangedEventArgs)
         Public Event FocusedRowObjectChanged As EventHandler(Of FocusedRowObjectChangedEventArgs)
-        Public Event FocusedColumnChanged As EventHandler(Of FocusedColumnChangedEventArgs)
-        Public Event InitNewRow As EventHandler(Of InitNewRowEventArgs)
-        Public Event ShowingEditor As CancelEventHandler
         Public Event SelectionChanged As EventHandler
         Public Event DataSourceChanged As EventHandler
         Public Event RowCountChanged As EventHandler
-        Public Event ColumnFilterChanged As EventHandler
 
         Public Sub New()
             Columns = New GridColumnCollection(Me)
@@ -185,7 +106,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public ReadOnly Property Columns As GridColumnCollection
         Public Property ActiveFilterString As String = ""
-        Public Property ActiveFilterEnabled As Boolean = True
 
         Friend Overridable ReadOnly Property OptionsSelectionMultiSelect As Boolean
             Get
@@ -304,39 +224,14 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return If(_list Is Nothing, 0, _list.Count)
             End Get
         End Property
-        Public ReadOnly Property RowCount As Integer
-            Get
-                Return DataRowCount
-            End Get
-        End Property
 
         Public Function IsValidRowHandle(rowHandle As Integer) As Boolean
             Return rowHandle >= 0 AndAlso rowHandle < DataRowCount
-        End Function
-        Public Function IsDataRow(rowHandle As Integer) As Boolean
-            Return IsValidRowHandle(rowHandle)
-        End Function
-        Public Function IsNewItemRow(rowHandle As Integer) As Boolean
-            Return rowHandle = GridControl.NewItemRowHandle
-        End Function
-        Public Function IsGroupRow(rowHandle As Integer) As Boolean
-            Return False
         End Function
 
         Public Function GetRow(rowHandle As Integer) As Object
             If Not IsValidRowHandle(rowHandle) Then Return Nothing
             Return _list(rowHandle)
-        End Function
-        Public Function GetDataRow(rowHandle As Integer) As DataRow
-            Dim r = GetRow(rowHandle)
-            If TypeOf r Is DataRowView Then Return DirectCast(r, DataRowView).Row
-            Return TryCast(r, DataRow)
-        End Function
-        Public Function GetFocusedRow() As Object
-            Return GetRow(_focused)
-        End Function
-        Public Function GetFocusedDataRow() As DataRow
-            Return GetDataRow(_focused)
         End Function
         Private Shared Function RowKey(row As Object) As Object
             If TypeOf row Is DataRowView Then Return DirectCast(row, DataRowView).Row
@@ -350,18 +245,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return dr.Table.Rows.IndexOf(dr)
             End If
             Return rowHandle
-        End Function
-        Public Function GetRowHandle(dataSourceIndex As Integer) As Integer
-            Dim dv = TryCast(_list, DataView)
-            If dv IsNot Nothing Then
-                If dataSourceIndex < 0 OrElse dataSourceIndex >= dv.Table.Rows.Count Then Return GridControl.InvalidRowHandle
-                Dim dr = dv.Table.Rows(dataSourceIndex)
-                For i = 0 To dv.Count - 1
-                    If dv(i).Row Is dr Then Return i
-                Next
-                Return GridControl.InvalidRowHandle
-            End If
-            Return If(IsValidRowHandle(dataSourceIndex), dataSourceIndex, GridControl.InvalidRowHandle)
         End Function
         Private Function HandleOf(row As Object) As Integer
             If _list Is Nothing OrElse row Is Nothing Then Return GridControl.InvalidRowHandle
@@ -390,12 +273,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
         Public Function GetFocusedRowCellValue(fieldName As String) As Object
             Return GetRowCellValue(_focused, fieldName)
-        End Function
-        Public Function GetFocusedRowCellValue(column As GridColumn) As Object
-            Return GetRowCellValue(_focused, column)
-        End Function
-        Public Function GetListSourceRowCellValue(listSourceRowIndex As Integer, fieldName As String) As Object
-            Return GetRowCellValue(GetRowHandle(listSourceRowIndex), fieldName)
         End Function
 
         Public Sub SetRowCellValue(rowHandle As Integer, fieldName As String, value As Object)
@@ -450,12 +327,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub SetFocusedRowCellValue(column As GridColumn, value As Object)
             SetRowCellValue(_focused, column, value)
         End Sub
-        Public Sub SetFocusedValue(value As Object)
-            SetRowCellValue(_focused, _focusedColumn, value)
-        End Sub
-        Public Function GetFocusedValue() As Object
-            Return GetRowCellValue(_focused, _focusedColumn)
-        End Function
 
         Friend Sub OnCellValueChangedCore(rowHandle As Integer, column As GridColumn, value As Object)
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, column, value))
@@ -471,11 +342,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Function GetRowCellDisplayText(rowHandle As Integer, column As GridColumn) As String
             If column Is Nothing Then Return ""
             Return GetDisplayTextCore(rowHandle, column, GetRowCellValue(rowHandle, column))
-        End Function
-        Public Function GetRowCellDisplayText(rowHandle As Integer, fieldName As String) As String
-            Dim c = Columns.ColumnByFieldName(fieldName)
-            If c Is Nothing Then Return Convert.ToString(GetRowCellValue(rowHandle, fieldName))
-            Return GetRowCellDisplayText(rowHandle, c)
         End Function
 
         ' ---- focus ----
@@ -501,7 +367,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim prevRow = _focusedRow
             _focused = value
             _focusedRow = GetRow(value)
-            If prev <> value Then RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, value))
             If prev <> value OrElse force OrElse Not Object.ReferenceEquals(RowKey(prevRow), RowKey(_focusedRow)) Then
                 RaiseEvent FocusedRowObjectChanged(Me, New FocusedRowObjectChangedEventArgs(value, _focusedRow))
             End If
@@ -521,22 +386,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Property
         Friend Sub SetFocusedColumnCore(c As GridColumn)
             If c Is _focusedColumn Then Return
-            Dim prev = _focusedColumn
             _focusedColumn = c
-            RaiseEvent FocusedColumnChanged(Me, New FocusedColumnChangedEventArgs(prev, c))
-        End Sub
-
-        Public Sub MoveFirst()
-            FocusedRowHandle = 0
-        End Sub
-        Public Sub MoveLast()
-            FocusedRowHandle = DataRowCount - 1
-        End Sub
-        Public Sub MoveNext()
-            FocusedRowHandle = _focused + 1
-        End Sub
-        Public Sub MovePrev()
-            FocusedRowHandle = _focused - 1
         End Sub
 
         ' ---- selection (row handles; CheckBoxRowSelect ticks are the selection) ----
@@ -546,21 +396,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             If Not OptionsSelectionMultiSelect Then Return rowHandle = _focused
             Return _selected.Contains(RowKey(r))
         End Function
-        Public Function GetSelectedRows() As Integer()
-            If Not OptionsSelectionMultiSelect Then
-                Return If(IsValidRowHandle(_focused), New Integer() {_focused}, New Integer() {})
-            End If
-            Dim res As New List(Of Integer)
-            For i = 0 To DataRowCount - 1
-                If _selected.Contains(RowKey(_list(i))) Then res.Add(i)
-            Next
-            Return res.ToArray()
-        End Function
-        Public ReadOnly Property SelectedRowsCount As Integer
-            Get
-                Return GetSelectedRows().Length
-            End Get
-        End Property
         Public Sub SelectRow(rowHandle As Integer)
             Dim r = GetRow(rowHandle)
             If r Is Nothing Then Return
@@ -570,23 +405,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim r = GetRow(rowHandle)
             If r Is Nothing Then Return
             If _selected.Remove(RowKey(r)) Then SelectionChangedCore()
-        End Sub
-        Public Sub SelectRange(startRowHandle As Integer, endRowHandle As Integer)
-            For i = Math.Min(startRowHandle, endRowHandle) To Math.Max(startRowHandle, endRowHandle)
-                Dim r = GetRow(i)
-                If r IsNot Nothing Then _selected.Add(RowKey(r))
-            Next
-            SelectionChangedCore()
-        End Sub
-        Public Sub SelectAll()
-            For i = 0 To DataRowCount - 1
-                _selected.Add(RowKey(_list(i)))
-            Next
-            SelectionChangedCore()
-        End Sub
-        Public Sub ClearSelection()
-            _selected.Clear()
-            SelectionChangedCore()
         End Sub
         Friend Sub SetSelectionCore(rows As IEnumerable(Of Integer))
             _selected.Clear()
@@ -620,7 +438,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim h = HandleOf(added)
             SetFocusedRowCore(h, False)
             If GridControl IsNot Nothing Then GridControl.SyncCurrentRow()
-            RaiseEvent InitNewRow(Me, New InitNewRowEventArgs(h))
         End Sub
 
         Public Sub DeleteRow(rowHandle As Integer)
@@ -637,25 +454,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             SetFocusedRowCore(If(DataRowCount = 0, GridControl.InvalidRowHandle, Math.Min(rowHandle, DataRowCount - 1)), False)
             If GridControl IsNot Nothing Then GridControl.SyncCurrentRow()
         End Sub
-        Public Sub DeleteSelectedRows()
-            Dim rows = GetSelectedRows().Select(Function(h) GetRow(h)).ToList()
-            For Each r In rows
-                Dim h = HandleOf(r)
-                If h >= 0 Then DeleteRow(h)
-            Next
-        End Sub
 
         ' ---- editing ----
-        Friend Function RaiseShowingEditor() As Boolean
-            Dim a As New CancelEventArgs()
-            RaiseEvent ShowingEditor(Me, a)
-            Return a.Cancel
-        End Function
-        Public Sub ShowEditor()
-        End Sub
-        Public Sub HideEditor()
-            If GridControl IsNot Nothing Then GridControl.CloseActiveEditor(False)
-        End Sub
         Public Function PostEditor() As Boolean
             If GridControl IsNot Nothing Then
                 GridControl.CloseActiveEditor(True)
@@ -666,41 +466,17 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub CloseEditor()
             PostEditor()
         End Sub
-        Public Function UpdateCurrentRow() As Boolean
-            PostEditor()
-            Dim r = TryCast(GetFocusedRow(), DataRowView)
-            If r IsNot Nothing AndAlso (r.IsEdit OrElse r.IsNew) Then r.EndEdit()
-            Return True
-        End Function
-        Public ReadOnly Property EditingValue As Object
-            Get
-                If GridControl IsNot Nothing AndAlso GridControl.ActiveEditor IsNot Nothing Then Return GridControl.ActiveEditor.EditValue
-                Return GetFocusedValue()
-            End Get
-        End Property
 
         Public Overrides Sub RefreshData()
             If _list Is Nothing Then Return
             List_Changed(Me, Nothing)
             If GridControl IsNot Nothing Then GridControl.RefreshDisplay()
         End Sub
-        Public Sub RefreshRow(rowHandle As Integer)
-            If GridControl IsNot Nothing Then GridControl.Grid.Invalidate()
-        End Sub
 
         ' ---- columns shown ----
         Public Overridable Function GetVisibleColumns() As List(Of GridColumn)
             Return Columns.Where(Function(c) c.Visible).Select(Function(c, i) New With {c, i}) _
                 .OrderBy(Function(x) x.c.VisibleIndex).ThenBy(Function(x) x.i).Select(Function(x) x.c).ToList()
-        End Function
-        Public ReadOnly Property VisibleColumns As List(Of GridColumn)
-            Get
-                Return GetVisibleColumns()
-            End Get
-        End Property
-        Public Function GetVisibleColumn(visibleIndex As Integer) As GridColumn
-            Dim v = GetVisibleColumns()
-            Return If(visibleIndex >= 0 AndAlso visibleIndex < v.Count, v(visibleIndex), Nothing)
         End Function
 
         Friend Sub OnColumnsChanged()
@@ -743,23 +519,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub ColumnsCustomization()
             ShowCustomization()
         End Sub
-        Public Sub HideCustomization()
-            If _chooser IsNot Nothing AndAlso Not _chooser.IsDisposed Then _chooser.Close()
-            _chooser = Nothing
-        End Sub
-        Public ReadOnly Property CustomizationForm As Form
-            Get
-                Return If(_chooser IsNot Nothing AndAlso Not _chooser.IsDisposed, _chooser, Nothing)
-            End Get
-        End Property
 
         Public Sub ClearColumnsFilter()
             ActiveFilterString = ""
-            RaiseEvent ColumnFilterChanged(Me, EventArgs.Empty)
-        End Sub
-        Public Sub ClearSorting()
-            Dim dv = TryCast(_list, DataView)
-            If dv IsNot Nothing Then dv.Sort = ""
         End Sub
 
         ' ---- summaries ----
@@ -787,62 +549,5 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Select
             Return Nothing
         End Function
-
-        ' ---- layout files: column order, visibility and width ----
-        Public Sub SaveLayoutToXml(xmlFile As String)
-            Using fs As New FileStream(xmlFile, FileMode.Create, FileAccess.Write)
-                SaveLayoutToStream(fs)
-            End Using
-        End Sub
-        Public Sub SaveLayoutToStream(stream As Stream)
-            Dim doc As New System.Xml.XmlDocument()
-            Dim root = doc.CreateElement("Layout")
-            root.SetAttribute("View", Name)
-            doc.AppendChild(root)
-            For Each c In Columns
-                Dim el = doc.CreateElement("Column")
-                el.SetAttribute("Name", c.Name)
-                el.SetAttribute("FieldName", c.FieldName)
-                el.SetAttribute("VisibleIndex", c.VisibleIndex.ToString())
-                el.SetAttribute("Width", c.Width.ToString())
-                root.AppendChild(el)
-            Next
-            doc.Save(stream)
-        End Sub
-        Public Sub RestoreLayoutFromXml(xmlFile As String)
-            If Not File.Exists(xmlFile) Then Return
-            Using fs As New FileStream(xmlFile, FileMode.Open, FileAccess.Read)
-                RestoreLayoutFromStream(fs)
-            End Using
-        End Sub
-        Public Sub RestoreLayoutFromStream(stream As Stream)
-            Dim doc As New System.Xml.XmlDocument()
-            doc.Load(stream)
-            For Each el As System.Xml.XmlElement In doc.SelectNodes("/Layout/Column")
-                Dim c As GridColumn = Nothing
-                If el.GetAttribute("Name") <> "" Then c = Columns.ColumnByName(el.GetAttribute("Name"))
-                If c Is Nothing Then c = Columns.ColumnByFieldName(el.GetAttribute("FieldName"))
-                If c Is Nothing Then Continue For
-                c.SetVisibleIndexCore(CInt(el.GetAttribute("VisibleIndex")))
-                c.SetWidthCore(CInt(el.GetAttribute("Width")))
-            Next
-            If GridControl IsNot Nothing Then GridControl.RefreshDisplay()
-        End Sub
-
-        Protected Overrides Sub WriteExport(filePath As String, separator As String)
-            Dim cols = GetVisibleColumns()
-            Dim sb As New StringBuilder()
-            Dim q = Function(s As String) As String
-                        s = If(s, "")
-                        If s.Contains(separator) OrElse s.Contains("""") OrElse s.Contains(vbLf) Then Return """" & s.Replace("""", """""") & """"
-                        Return s
-                    End Function
-            sb.AppendLine(String.Join(separator, cols.Select(Function(c) q(c.GetCaption()))))
-            For i = 0 To DataRowCount - 1
-                Dim h = i
-                sb.AppendLine(String.Join(separator, cols.Select(Function(c) q(GetRowCellDisplayText(h, c)))))
-            Next
-            File.WriteAllText(filePath, sb.ToString(), Encoding.UTF8)
-        End Sub
     End Class
 End Namespace

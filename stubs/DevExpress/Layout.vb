@@ -31,21 +31,10 @@ End Namespace
 Namespace DevExpress.XtraLayout
     Public Enum SizeConstraintsType
         [Default] = 0
-        SupportHorzAlignment = 1
         Custom = 2
     End Enum
     Public Enum TextAlignModeItem
-        UseParentOptions = 0
         AutoSize = 1
-        CustomSize = 2
-        AlignInGroups = 3
-    End Enum
-    Public Enum TextAlignModeGroup
-        UseParentOptions = 0
-        AlignLocal = 1
-        AutoSize = 2
-        CustomSize = 3
-        AlignWithChildren = 4
     End Enum
     Public Enum TextLocation
         [Default] = 0
@@ -78,11 +67,9 @@ Namespace DevExpress.XtraLayout
         Public Property AllowHotTrack As Boolean = True
         Public Property ShowInCustomizationForm As Boolean = True
         Public Property Padding As New DevExpress.XtraLayout.Utils.Padding(2)
-        Public Property Spacing As New DevExpress.XtraLayout.Utils.Padding(0)
         Public Property Visibility As DevExpress.XtraLayout.Utils.LayoutVisibility
         Public Property AppearanceItemCaption As New AppearanceObject()
         Public Property ImageOptions As New DevExpress.XtraEditors.ButtonsPanelControl.ButtonImageOptions()
-        Public Property OptionsToolTip As New LayoutOptionsToolTip()
         Public Property Parent As LayoutControlGroup
         Public Property Owner As LayoutControl
         Public Property Tag As Object
@@ -95,19 +82,6 @@ Namespace DevExpress.XtraLayout
                 _enabled = value
                 Dim li = TryCast(Me, LayoutControlItem)
                 If li IsNot Nothing AndAlso li.Control IsNot Nothing Then li.Control.Enabled = value
-            End Set
-        End Property
-        Public ReadOnly Property Bounds As Rectangle
-            Get
-                Return New Rectangle(Location, Size)
-            End Get
-        End Property
-        Public Property Width As Integer
-            Get
-                Return Size.Width
-            End Get
-            Set(value As Integer)
-                Size = New Size(value, Size.Height)
             End Set
         End Property
         Public Property Height As Integer
@@ -124,29 +98,12 @@ Namespace DevExpress.XtraLayout
         End Sub
     End Class
 
-    Partial Public Class LayoutOptionsToolTip
-        Public Property ToolTip As String
-        Public Property IconToolTip As String
-    End Class
-
     Partial Public Class LayoutControlItem
         Inherits BaseLayoutItem
         Public Property Control As Control
-        Public Property ControlAlignment As ContentAlignment
-        Public Property ContentVisible As Boolean = True
-        Public Property FillControlToClientArea As Boolean = True
     End Class
 
     Partial Public Class EmptySpaceItem
-        Inherits BaseLayoutItem
-    End Class
-    Partial Public Class SimpleSeparator
-        Inherits BaseLayoutItem
-    End Class
-    Partial Public Class SimpleLabelItem
-        Inherits BaseLayoutItem
-    End Class
-    Partial Public Class SplitterItem
         Inherits BaseLayoutItem
     End Class
 
@@ -165,22 +122,8 @@ Namespace DevExpress.XtraLayout
         Public Property GroupBordersVisible As Boolean = True
         Public Property EnableIndentsWithoutBorders As DefaultBoolean
         Public Property ExpandButtonVisible As Boolean
-        Public Property Expanded As Boolean = True
         Public Property GroupStyle As GroupStyle
         Public Property CaptionImageOptions As New DevExpress.XtraEditors.ButtonsPanelControl.ButtonImageOptions()
-        Public Property AppearanceGroup As New AppearanceObject()
-        Public Property DefaultLayoutType As Integer
-        Public Property TextAlignModeGroup As TextAlignModeGroup
-        Public Function AddItem() As LayoutControlItem
-            Dim i As New LayoutControlItem()
-            Items.Add(i)
-            Return i
-        End Function
-        Public Function AddItem(text As String, c As Control) As LayoutControlItem
-            Dim i As New LayoutControlItem() With {.Text = text, .Control = c}
-            Items.Add(i)
-            Return i
-        End Function
     End Class
 
     Partial Public Class TabbedControlGroup
@@ -188,14 +131,6 @@ Namespace DevExpress.XtraLayout
         Public ReadOnly Property TabPages As New LayoutItemCollection()
         Public Property SelectedTabPage As LayoutControlGroup
         Public Property SelectedTabPageIndex As Integer
-        Public Property AppearanceTabPage As New DevExpress.XtraTab.PageAppearance()
-        Public Event SelectedPageChanged As EventHandler
-        Friend Sub RaiseSelectedPageChanged()
-            RaiseEvent SelectedPageChanged(Me, EventArgs.Empty)
-        End Sub
-    End Class
-    Partial Public Class TabbedGroup
-        Inherits TabbedControlGroup
     End Class
 
     ' Places controls where the layout items say (inside a scrolling panel).
@@ -209,12 +144,8 @@ Namespace DevExpress.XtraLayout
         Public Property Root As LayoutControlGroup
         Public ReadOnly Property OptionsCustomizationForm As New OptionsCustomizationForm()
         Public Property OptionsView As New LayoutOptionsView()
-        Public Property OptionsFocus As New LayoutOptionsFocus()
         Public Property Appearance As New AppearanceObject()
         Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
-        Public Property MenuManager As Object
-        Public Property HiddenItems As New LayoutItemCollection()
-        Public Property AllowCustomization As Boolean
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
@@ -223,12 +154,6 @@ Namespace DevExpress.XtraLayout
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()
             Arrange()
-        End Sub
-        Public Sub BeginUpdate()
-        End Sub
-        Public Sub EndUpdate()
-        End Sub
-        Public Sub BestFit()
         End Sub
         Public Sub Arrange()
             If _arranged OrElse Root Is Nothing Then Return
@@ -280,7 +205,6 @@ Namespace DevExpress.XtraLayout
                 AddHandler tc.SelectedIndexChanged, Sub(s, e)
                                                         tg.SelectedTabPageIndex = tc.SelectedIndex
                                                         tg.SelectedTabPage = tg.TabPages.OfType(Of LayoutControlGroup)().ElementAtOrDefault(tc.SelectedIndex)
-                                                        tg.RaiseSelectedPageChanged()
                                                     End Sub
                 Return
             End If
@@ -310,11 +234,5 @@ Namespace DevExpress.XtraLayout
     End Class
 
     Partial Public Class LayoutOptionsView
-        Public Property UseDefaultDragAndDropRendering As Boolean
-        Public Property AllowHotTrack As Boolean
-        Public Property ShareLookAndFeelWithChildren As Boolean
-    End Class
-    Partial Public Class LayoutOptionsFocus
-        Public Property EnableAutoTabOrder As Boolean
     End Class
 End Namespace

@@ -3,8 +3,6 @@
 ' result shown in a WinForms DataGridView.
 Imports System.ComponentModel
 Imports System.Collections.ObjectModel
-Imports System.IO
-Imports System.Text
 Imports DevExpress.Utils
 
 Namespace DevExpress.XtraPivotGrid
@@ -26,7 +24,6 @@ Namespace DevExpress.XtraPivotGrid
 
     Partial Public Class PivotGridField
         Inherits Component
-        Friend Owner As PivotGridControl
         Public Property Name As String = ""
         Public Property FieldName As String = ""
         Public Property Caption As String = ""
@@ -38,7 +35,6 @@ Namespace DevExpress.XtraPivotGrid
         Public Property SummaryType As PivotSummaryType = PivotSummaryType.Sum
         Public Property Tag As Object
         Public ReadOnly Property CellFormat As New FormatInfo()
-        Public ReadOnly Property ValueFormat As New FormatInfo()
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public Function GetCaption() As String
             Return If(Caption <> "", Caption, FieldName)
@@ -53,7 +49,6 @@ Namespace DevExpress.XtraPivotGrid
         End Sub
         Protected Overrides Sub InsertItem(index As Integer, item As PivotGridField)
             If item Is Nothing Then Return
-            item.Owner = _owner
             MyBase.InsertItem(index, item)
             _owner.RefreshData()
         End Sub
@@ -62,29 +57,20 @@ Namespace DevExpress.XtraPivotGrid
                 If f IsNot Nothing AndAlso Not Contains(f) Then Add(f)
             Next
         End Sub
-        Default Public Overloads ReadOnly Property Item(fieldName As String) As PivotGridField
-            Get
-                Return Me.FirstOrDefault(Function(f) f.FieldName = fieldName OrElse f.Name = fieldName)
-            End Get
-        End Property
     End Class
 
     Partial Public Class PivotGridOptionsView
         Public Property ShowColumnHeaders As Boolean = True
         Public Property ShowColumnTotals As Boolean = True
-        Public Property ShowColumnGrandTotals As Boolean = True
         Public Property ShowDataHeaders As Boolean = True
         Public Property ShowFilterHeaders As Boolean = True
-        Public Property ShowRowHeaders As Boolean = True
         Public Property ShowRowTotals As Boolean = True
-        Public Property ShowRowGrandTotals As Boolean = True
         Public Property RowTreeOffset As Integer
         Public Property RowTreeWidth As Integer
     End Class
 
     Partial Public Class PivotGridOptionsDataField
         Public Property RowHeaderWidth As Integer
-        Public Property Area As Integer
     End Class
 
     Partial Public Class PivotGridControl
@@ -94,7 +80,6 @@ Namespace DevExpress.XtraPivotGrid
         Private ReadOnly _grid As New DataGridView()
         Private _ds As Object
         Private _init As Integer
-        Private _result As DataTable
         Private _dataFields As New List(Of PivotGridField)
 
         Public Sub New()
@@ -113,8 +98,6 @@ Namespace DevExpress.XtraPivotGrid
         Public ReadOnly Property Fields As PivotGridFieldCollection
         Public ReadOnly Property OptionsView As New PivotGridOptionsView()
         Public ReadOnly Property OptionsDataField As New PivotGridOptionsDataField()
-        Public Property DataMember As String = ""
-        Public Property MenuManager As Object
 
         Public Property DataSource As Object
             Get
@@ -132,12 +115,6 @@ Namespace DevExpress.XtraPivotGrid
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             If _init > 0 Then _init -= 1
             RefreshData()
-        End Sub
-        Public Sub BeginUpdate()
-            BeginInit()
-        End Sub
-        Public Sub EndUpdate()
-            EndInit()
         End Sub
 
         Private Function SourceRows() As List(Of Func(Of String, Object))
@@ -215,7 +192,6 @@ Namespace DevExpress.XtraPivotGrid
                 Next
                 t.Rows.Add(dr)
             Next
-            _result = t
             _grid.DataSource = Nothing
             _grid.Columns.Clear()
             _grid.AutoGenerateColumns = True
@@ -239,64 +215,6 @@ Namespace DevExpress.XtraPivotGrid
                 e.Value = f.CellFormat.GetDisplayText(e.Value)
                 e.FormattingApplied = True
             End If
-        End Sub
-
-        ' Cells of the summary: columnIndex counts the data columns, rowIndex the row groups.
-        Public ReadOnly Property RowCount As Integer
-            Get
-                Return If(_result Is Nothing, 0, _result.Rows.Count)
-            End Get
-        End Property
-        Public ReadOnly Property ColumnCount As Integer
-            Get
-                Return If(_result Is Nothing, 0, _result.Columns.Count - AreaFields(PivotArea.RowArea).Count)
-            End Get
-        End Property
-        Public Function GetCellValue(columnIndex As Integer, rowIndex As Integer) As Object
-            If _result Is Nothing OrElse rowIndex < 0 OrElse rowIndex >= _result.Rows.Count Then Return Nothing
-            Dim ci = columnIndex + AreaFields(PivotArea.RowArea).Count
-            If ci < 0 OrElse ci >= _result.Columns.Count Then Return Nothing
-            Return _result.Rows(rowIndex)(ci)
-        End Function
-        Public Function GetFieldValue(field As PivotGridField, index As Integer) As Object
-            Dim rowF = AreaFields(PivotArea.RowArea)
-            Dim i = rowF.IndexOf(field)
-            If _result Is Nothing OrElse i < 0 OrElse index < 0 OrElse index >= _result.Rows.Count Then Return Nothing
-            Return _result.Rows(index)(i)
-        End Function
-
-        ' Exports write the summary as separated text, whatever the file's extension.
-        Private Sub WriteExport(filePath As String, sep As String)
-            Dim sb As New StringBuilder()
-            If _result IsNot Nothing Then
-                sb.AppendLine(String.Join(sep, _result.Columns.Cast(Of DataColumn)().Select(Function(c) c.Caption)))
-                For Each r As DataRow In _result.Rows
-                    sb.AppendLine(String.Join(sep, _result.Columns.Cast(Of DataColumn)().Select(Function(c)
-                                                                                                   Dim f = TryCast(c.ExtendedProperties("field"), PivotGridField)
-                                                                                                   If f IsNot Nothing AndAlso f.CellFormat.FormatString <> "" AndAlso Not IsDBNull(r(c)) Then Return f.CellFormat.GetDisplayText(r(c))
-                                                                                                   Return Convert.ToString(r(c))
-                                                                                               End Function)))
-                Next
-            End If
-            File.WriteAllText(filePath, sb.ToString(), Encoding.UTF8)
-        End Sub
-        Public Sub ExportToXlsx(filePath As String)
-            WriteExport(filePath, vbTab)
-        End Sub
-        Public Sub ExportToXls(filePath As String)
-            WriteExport(filePath, vbTab)
-        End Sub
-        Public Sub ExportToCsv(filePath As String)
-            WriteExport(filePath, ";")
-        End Sub
-        Public Sub ExportToPdf(filePath As String)
-            WriteExport(filePath, vbTab)
-        End Sub
-        Public Sub ExportToHtml(filePath As String)
-            WriteExport(filePath, vbTab)
-        End Sub
-        Public Sub ExportToText(filePath As String)
-            WriteExport(filePath, vbTab)
         End Sub
     End Class
 End Namespace

@@ -11,24 +11,17 @@ Namespace DevExpress.XtraEditors.Controls
         Close = 1
         Right = 2
         Left = 3
-        Up = 4
         Down = 5
         OK = 6
         Plus = 7
         Minus = 8
-        Redo = 9
-        Undo = 10
         Combo = 11
         SpinUp = 12
-        SpinDown = 13
-        SpinRight = 14
-        SpinLeft = 15
         Ellipsis = 16
         Delete = 17
         DropDown = 18
         Search = 19
         Clear = 20
-        Separator = 21
         OpenText = 22
     End Enum
     Public Enum TextEditStyles
@@ -41,9 +34,6 @@ Namespace DevExpress.XtraEditors.Controls
         NoBorder = 1
         Simple = 2
         Flat = 3
-        HotFlat = 4
-        UltraFlat = 5
-        Style3D = 6
         Office2003 = 7
     End Enum
     Public Enum PictureSizeMode
@@ -51,28 +41,16 @@ Namespace DevExpress.XtraEditors.Controls
         Stretch = 1
         Zoom = 2
         Squeeze = 3
-        StretchHorizontal = 4
-        StretchVertical = 5
     End Enum
     Public Enum CameraMenuItemVisibility
         Auto = 0
         Always = 1
         Never = 2
     End Enum
-    Public Enum ShowDropDown
-        Never = 0
-        SingleClick = 1
-        DoubleClick = 2
-    End Enum
 
     Partial Public Class EditorButtonImageOptions
         Public Property Image As Image
-        Public Property ImageIndex As Integer = -1
-        Public Property Images As Object
-        Public Property SvgImage As Object
-        Public Property SvgImageSize As Size
         Public Property Location As Integer
-        Public Property ImageToTextAlignment As Integer
     End Class
 
     Partial Public Class EditorButton
@@ -157,12 +135,6 @@ Namespace DevExpress.XtraEditors.Controls
             MyBase.ClearItems()
             RaiseEvent CollectionChanged(Me, EventArgs.Empty)
         End Sub
-        Public Sub Assign(other As EditorButtonCollection)
-            Clear()
-            For Each b In other
-                Add(b)
-            Next
-        End Sub
     End Class
 
     Partial Public Class ButtonPressedEventArgs
@@ -174,39 +146,10 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
     Public Delegate Sub ButtonPressedEventHandler(sender As Object, e As ButtonPressedEventArgs)
 
-    Partial Public Class ChangingEventArgs
-        Inherits CancelEventArgs
-        Public Sub New(oldValue As Object, newValue As Object)
-            Me.OldValue = oldValue
-            Me.NewValue = newValue
-        End Sub
-        Public ReadOnly Property OldValue As Object
-        Public Property NewValue As Object
-    End Class
-    Partial Public Class CustomDisplayTextEventArgs
-        Inherits EventArgs
-        Public Sub New(value As Object, displayText As String)
-            Me.Value = value
-            Me.DisplayText = displayText
-        End Sub
-        Public ReadOnly Property Value As Object
-        Public Property DisplayText As String
-    End Class
-    Public Delegate Sub ChangingEventHandler(sender As Object, e As ChangingEventArgs)
-
     Partial Public Class LookUpColumnInfo
-        Public Sub New()
-        End Sub
-        Public Sub New(fieldName As String)
-            Me.FieldName = fieldName
-        End Sub
         Public Sub New(fieldName As String, caption As String)
             Me.FieldName = fieldName
             Me.Caption = caption
-        End Sub
-        Public Sub New(fieldName As String, width As Integer)
-            Me.FieldName = fieldName
-            Me.Width = width
         End Sub
         Public Sub New(fieldName As String, caption As String, width As Integer)
             Me.FieldName = fieldName
@@ -243,11 +186,6 @@ Namespace DevExpress.XtraEditors.Controls
                 Return Me.FirstOrDefault(Function(c) String.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase))
             End Get
         End Property
-        Public ReadOnly Property VisibleCount As Integer
-            Get
-                Return Me.Where(Function(c) c.Visible).Count()
-            End Get
-        End Property
     End Class
 
     Partial Public Class ComboBoxItemCollection
@@ -257,10 +195,6 @@ Namespace DevExpress.XtraEditors.Controls
             For Each o In items
                 Add(o)
             Next
-        End Sub
-        Public Sub BeginUpdate()
-        End Sub
-        Public Sub EndUpdate()
         End Sub
         Protected Overrides Sub InsertItem(index As Integer, item As Object)
             MyBase.InsertItem(index, item)
@@ -277,19 +211,9 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Partial Public Class RadioGroupItem
-        Public Sub New()
-        End Sub
         Public Sub New(value As Object, description As String)
             Me.Value = value
             Me.Description = description
-        End Sub
-        Public Sub New(value As Object, description As String, enabled As Boolean)
-            Me.New(value, description)
-            Me.Enabled = enabled
-        End Sub
-        Public Sub New(value As Object, description As String, enabled As Boolean, tag As Object)
-            Me.New(value, description, enabled)
-            Me.Tag = tag
         End Sub
         Public Property Value As Object
         Public Property Description As String
@@ -315,18 +239,12 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Partial Public Class CheckedListBoxItem
-        Public Sub New()
-        End Sub
         Public Sub New(value As Object)
             Me.Value = value
         End Sub
         Public Sub New(value As Object, description As String)
             Me.Value = value
             Me.Description = description
-        End Sub
-        Public Sub New(value As Object, description As String, checkState As CheckState)
-            Me.New(value, description)
-            Me.CheckState = checkState
         End Sub
         Public Property Value As Object
         Public Property Description As String
@@ -341,12 +259,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Overloads Sub Add(value As Object)
             MyBase.Add(New CheckedListBoxItem(value))
         End Sub
-        Public Overloads Sub Add(value As Object, description As String)
-            MyBase.Add(New CheckedListBoxItem(value, description))
-        End Sub
-        Public Overloads Sub Add(value As Object, description As String, state As CheckState, enabled As Boolean)
-            MyBase.Add(New CheckedListBoxItem(value, description, state))
-        End Sub
         Public Sub AddRange(items As CheckedListBoxItem())
             For Each o In items
                 MyBase.Add(o)
@@ -359,10 +271,8 @@ Namespace DevExpress.XtraEditors.Mask
     Public Enum MaskType
         None = 0
         DateTime = 1
-        DateTimeAdvancingCaret = 2
         Numeric = 3
         RegEx = 4
-        Regular = 5
         Simple = 6
         Custom = 7
         TimeSpan = 8
@@ -371,13 +281,6 @@ Namespace DevExpress.XtraEditors.Mask
         Public Property MaskType As MaskType
         Public Property EditMask As String = ""
         Public Property UseMaskAsDisplayFormat As Boolean
-        Public Property IgnoreMaskBlank As Boolean = True
-        Public Property SaveLiteral As Boolean = True
-        Public Property ShowPlaceHolders As Boolean = True
-        Public Property AutoComplete As Integer
-        Public Property BeepOnError As Boolean
-        Public Property PlaceHolder As Char = "_"c
-        Public Property Culture As Globalization.CultureInfo
     End Class
 End Namespace
 
@@ -391,12 +294,8 @@ Namespace DevExpress.XtraEditors.Repository
             RaiseEvent PropertiesChanged(Me, EventArgs.Empty)
         End Sub
         Public Event EditValueChanged As EventHandler
-        Public Event EditValueChanging As ChangingEventHandler
         Public Event ButtonClick As ButtonPressedEventHandler
-        Public Event ButtonPressed As ButtonPressedEventHandler
-        Public Event CustomDisplayText As EventHandler(Of CustomDisplayTextEventArgs)
         Public Event KeyDown As KeyEventHandler
-        Public Event Validating As CancelEventHandler
         Public Event Click As EventHandler
         Public Event DoubleClick As EventHandler
         Public Property Name As String = ""
@@ -427,7 +326,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property BorderStyle As BorderStyles
         Public Property AllowFocused As Boolean = True
         Public Property Tag As Object
-        Public Property AllowHtmlDraw As DefaultBoolean
         Public Property Appearance As New AppearanceObject()
         Public Property AppearanceReadOnly As New AppearanceObject()
         Public Property AppearanceFocused As New AppearanceObject()
@@ -436,7 +334,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property EditFormat As New FormatInfo()
         Public Property Mask As New DevExpress.XtraEditors.Mask.MaskProperties()
         Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
-        Public Property ExportMode As Integer
         Public ReadOnly Property Buttons As New EditorButtonCollection()
         Private _textEditStyle As TextEditStyles
         Public Property TextEditStyle As TextEditStyles
@@ -449,11 +346,6 @@ Namespace DevExpress.XtraEditors.Repository
             End Set
         End Property
         Public Property OwnerEdit As BaseEdit
-        Public Overridable ReadOnly Property EditorTypeName As String
-            Get
-                Return "TextEdit"
-            End Get
-        End Property
         ' Makes a stand-alone editor for this setting (grid in-place editing).
         Public Overridable Function CreateEditor() As BaseEdit
             Dim e As New TextEdit()
@@ -468,35 +360,18 @@ Namespace DevExpress.XtraEditors.Repository
             End If
             Dim t As String
             If f IsNot Nothing Then t = f.GetDisplayText(value) Else t = Convert.ToString(value)
-            Dim a As New CustomDisplayTextEventArgs(value, t)
-            RaiseEvent CustomDisplayText(Me, a)
-            Return a.DisplayText
+            Return t
         End Function
-        Public Overridable Function GetDisplayText(format As FormatInfo, value As Object) As String
-            Return GetDisplayText(value)
-        End Function
-        Public Sub BeginUpdate()
-        End Sub
-        Public Sub EndUpdate()
-        End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             NotifyChanged()
         End Sub
-        Public Overridable Sub Assign(item As RepositoryItem)
-        End Sub
         Friend Sub OnEditValueChanged(sender As Object, e As EventArgs)
             RaiseEvent EditValueChanged(sender, e)
         End Sub
-        Friend Sub OnEditValueChanging(sender As Object, e As ChangingEventArgs)
-            RaiseEvent EditValueChanging(sender, e)
-        End Sub
         Friend Sub OnButtonClick(sender As Object, e As ButtonPressedEventArgs)
             RaiseEvent ButtonClick(sender, e)
-        End Sub
-        Friend Sub OnButtonPressed(sender As Object, e As ButtonPressedEventArgs)
-            RaiseEvent ButtonPressed(sender, e)
         End Sub
         Friend Sub OnKeyDown(sender As Object, e As KeyEventArgs)
             RaiseEvent KeyDown(sender, e)
@@ -507,16 +382,10 @@ Namespace DevExpress.XtraEditors.Repository
         Friend Sub OnDoubleClick(sender As Object, e As EventArgs)
             RaiseEvent DoubleClick(sender, e)
         End Sub
-        Friend Sub OnValidating(sender As Object, e As CancelEventArgs)
-            RaiseEvent Validating(sender, e)
-        End Sub
     End Class
 
     Partial Public Class RepositoryItemTextEdit
         Inherits RepositoryItem
-        Public Property CharacterCasing As CharacterCasing
-        Public Property PasswordChar As Char
-        Public Property UseSystemPasswordChar As Boolean
         Public Property HideSelection As Boolean = True
         Public Property ContextImageOptions As New ContextImageOptions()
         Public Property AllowGlyphSkinning As DefaultBoolean
@@ -527,7 +396,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property Alignment As ContextImageAlignment
         Public Property AllowGlyphSkinning As DefaultBoolean
         Public Property AllowChangeAnimation As DefaultBoolean
-        Public Property SvgImage As Object
     End Class
 
     Partial Public Class RepositoryItemButtonEdit
@@ -556,14 +424,8 @@ Namespace DevExpress.XtraEditors.Repository
             Return ButtonPredefines.Combo
         End Function
         Public Property PopupSizeable As Boolean = True
-        Public Property ShowDropDown As ShowDropDown = ShowDropDown.SingleClick
-        Public Property PopupFormSize As Size
-        Public Property PopupFormMinSize As Size
-        Public Property CloseUpKey As KeyShortcut
-        Public Property ImmediatePopup As Boolean
         Public Event Closed As EventHandler
         Public Event Popup As EventHandler
-        Public Event QueryPopUp As CancelEventHandler
         Friend Sub OnPopup(sender As Object)
             RaiseEvent Popup(sender, EventArgs.Empty)
         End Sub
@@ -588,13 +450,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ValueMember As String = ""
         Public Property DisplayMember As String = ""
         Public Property ShowHeader As Boolean = True
-        Public Property ShowFooter As Boolean = True
-        Public Property BestFitMode As Integer
-        Public Property SearchMode As Integer
-        Public Property AutoSearchColumnIndex As Integer
-        Public Property DropDownRows As Integer = 7
-        Public Property ProcessNewValue As Boolean
-        Public Event ProcessNewValueEvent As EventHandler
         ' The rows of the data source as DataRowView / objects.
         Public Function GetRows() As IList
             Dim ds = _dataSource
@@ -659,42 +514,8 @@ Namespace DevExpress.XtraEditors.Repository
     Partial Public Class RepositoryItemLookUpEdit
         Inherits RepositoryItemLookUpEditBase
         Public ReadOnly Property Columns As New LookUpColumnInfoCollection()
-        Public Property PopupWidth As Integer
-        Public Property ShowLines As Boolean = True
-        Public Property AllowNullInput As DefaultBoolean
-        Public Property HeaderClickMode As Integer
-        Public Overrides ReadOnly Property EditorTypeName As String
-            Get
-                Return "LookUpEdit"
-            End Get
-        End Property
         Public Overrides Function CreateEditor() As BaseEdit
             Dim e As New LookUpEdit()
-            e.AttachProperties(Me)
-            Return e
-        End Function
-        Public Sub PopulateColumns()
-            Columns.Clear()
-            Dim t = TryCast(GetRows(), DataView)
-            If t Is Nothing Then Return
-            For Each c As DataColumn In t.Table.Columns
-                Columns.Add(New LookUpColumnInfo(c.ColumnName, c.ColumnName))
-            Next
-        End Sub
-    End Class
-
-    Partial Public Class RepositoryItemGridLookUpEdit
-        Inherits RepositoryItemLookUpEditBase
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New GridLookUpEdit()
-            e.AttachProperties(Me)
-            Return e
-        End Function
-    End Class
-    Partial Public Class RepositoryItemSearchLookUpEdit
-        Inherits RepositoryItemGridLookUpEdit
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New SearchLookUpEdit()
             e.AttachProperties(Me)
             Return e
         End Function
@@ -709,16 +530,7 @@ Namespace DevExpress.XtraEditors.Repository
             EditFormat.FormatString = "d"
         End Sub
         Public Property CalendarTimeProperties As New RepositoryItemTimeEdit()
-        Public Property VistaDisplayMode As DefaultBoolean
-        Public Property VistaEditTime As DefaultBoolean
-        Public Property CalendarView As Integer
         Public Property MinValue As DateTime
-        Public Property MaxValue As DateTime
-        Public Overrides ReadOnly Property EditorTypeName As String
-            Get
-                Return "DateEdit"
-            End Get
-        End Property
         Public Overrides Function CreateEditor() As BaseEdit
             Dim e As New DateEdit()
             e.AttachProperties(Me)
@@ -731,23 +543,15 @@ Namespace DevExpress.XtraEditors.Repository
         Public Overrides Function DefaultButtonKind() As ButtonPredefines
             Return ButtonPredefines.SpinUp
         End Function
-        Public Property TimeEditStyle As Integer
     End Class
 
     Partial Public Class RepositoryItemComboBox
         Inherits RepositoryItemPopupBase
         Public ReadOnly Property Items As New ComboBoxItemCollection()
-        Public Property Sorted As Boolean
-        Public Property DropDownRows As Integer = 7
         Public Event SelectedIndexChanged As EventHandler
         Friend Sub OnSelectedIndexChanged(sender As Object)
             RaiseEvent SelectedIndexChanged(sender, EventArgs.Empty)
         End Sub
-        Public Overrides ReadOnly Property EditorTypeName As String
-            Get
-                Return "ComboBoxEdit"
-            End Get
-        End Property
         Public Overrides Function CreateEditor() As BaseEdit
             Dim e As New ComboBoxEdit()
             e.AttachProperties(Me)
@@ -762,8 +566,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property DataSource As Object
         Public Property ValueMember As String = ""
         Public Property DisplayMember As String = ""
-        Public Property SelectAllItemVisible As Boolean = True
-        Public Property AllowMultiSelect As Boolean
         Public Overrides Function CreateEditor() As BaseEdit
             Dim e As New CheckedComboBoxEdit()
             e.AttachProperties(Me)
@@ -793,22 +595,10 @@ Namespace DevExpress.XtraEditors.Repository
         End Function
     End Class
 
-    Partial Public Class RepositoryItemImageComboBox
-        Inherits RepositoryItemComboBox
-    End Class
-
     Partial Public Class RepositoryItemMemoEdit
         Inherits RepositoryItemButtonEdit
         Public Property ScrollBars As ScrollBars
-        Public Property WordWrap As Boolean = True
         Public Property AcceptsReturn As Boolean = True
-        Public Property AcceptsTab As Boolean
-        Public Property LinesCount As Integer
-        Public Overrides ReadOnly Property EditorTypeName As String
-            Get
-                Return "MemoEdit"
-            End Get
-        End Property
         Public Overrides Function CreateEditor() As BaseEdit
             Dim e As New MemoEdit()
             e.AttachProperties(Me)
@@ -821,14 +611,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property SizeMode As PictureSizeMode
         Public Property ShowMenu As Boolean = True
         Public Property ShowCameraMenuItem As CameraMenuItemVisibility
-        Public Property PictureAlignment As ContentAlignment = ContentAlignment.MiddleCenter
-        Public Property ZoomAccelerationFactor As Double = 1
-        Public Property PictureStoreMode As Integer
-        Public Overrides ReadOnly Property EditorTypeName As String
-            Get
-                Return "PictureEdit"
-            End Get
-        End Property
         Public Overrides Function CreateEditor() As BaseEdit
             Dim e As New PictureEdit()
             e.AttachProperties(Me)
@@ -840,23 +622,13 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItem
         Public Property Caption As String = ""
         Public Property GlyphAlignment As HorzAlignment
-        Public Property CheckStyle As Integer
         Public Property ValueChecked As Object = True
         Public Property ValueUnchecked As Object = False
-        Public Property ValueGrayed As Object
-        Public Property AllowGrayed As Boolean
-        Public Property NullStyle As Integer
-        Public Property RadioGroupIndex As Integer = -1
         Public Property GroupIndex As Integer = -1
         Public Event CheckedChanged As EventHandler
         Friend Sub OnCheckedChanged(sender As Object)
             RaiseEvent CheckedChanged(sender, EventArgs.Empty)
         End Sub
-        Public Overrides ReadOnly Property EditorTypeName As String
-            Get
-                Return "CheckEdit"
-            End Get
-        End Property
         Public Overrides Function CreateEditor() As BaseEdit
             Dim e As New CheckEdit()
             e.AttachProperties(Me)
@@ -877,46 +649,15 @@ Namespace DevExpress.XtraEditors.Repository
         End Function
     End Class
 
-    Partial Public Class RepositoryItemSpinEdit
-        Inherits RepositoryItemButtonEdit
-        Public Property MinValue As Decimal
-        Public Property MaxValue As Decimal
-        Public Property Increment As Decimal = 1
-        Public Property IsFloatValue As Boolean = True
-        Public Overrides Function CreateEditor() As BaseEdit
-            Dim e As New SpinEdit()
-            e.AttachProperties(Me)
-            Return e
-        End Function
-    End Class
-
     Partial Public Class RepositoryItemRadioGroup
         Inherits RepositoryItem
         Public ReadOnly Property Items As New RadioGroupItemCollection()
         Public Property Columns As Integer
-        Public Property ItemsLayout As Integer
-        Public Property GlyphAlignment As HorzAlignment
         Public Overrides Function CreateEditor() As BaseEdit
             Dim e As New RadioGroup()
             e.AttachProperties(Me)
             Return e
         End Function
-    End Class
-
-    Partial Public Class RepositoryItemHyperLinkEdit
-        Inherits RepositoryItemButtonEdit
-    End Class
-
-    Partial Public Class RepositoryItemProgressBar
-        Inherits RepositoryItem
-        Public Property Minimum As Integer
-        Public Property Maximum As Integer = 100
-        Public Property ShowTitle As Boolean
-    End Class
-
-    Partial Public Class PersistentRepository
-        Inherits Component
-        Public ReadOnly Property Items As New RepositoryItemCollection()
     End Class
 
     Partial Public Class RepositoryItemCollection

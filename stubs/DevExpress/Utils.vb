@@ -20,20 +20,6 @@ Namespace DevExpress.Utils
         Center = 2
         Bottom = 3
     End Enum
-    Public Enum WordWrap
-        [Default] = 0
-        Wrap = 1
-        NoWrap = 2
-    End Enum
-    Public Enum Trimming
-        [Default] = 0
-        None = 1
-        Character = 2
-        Word = 3
-        EllipsisCharacter = 4
-        EllipsisWord = 5
-        EllipsisPath = 6
-    End Enum
     Public Enum FormatType
         None = 0
         Numeric = 1
@@ -49,18 +35,14 @@ Namespace DevExpress.Utils
     Public Enum ToolTipIconType
         None = 0
         Application = 1
-        Asterisk = 2
         [Error] = 3
-        Exclamation = 4
         Hand = 5
         Information = 6
         Question = 7
         Warning = 8
-        WindLogo = 9
     End Enum
     Public Enum GroupElementLocation
         [Default] = 0
-        BeforeText = 1
         AfterText = 2
     End Enum
     Public Enum GroupStyle
@@ -68,8 +50,6 @@ Namespace DevExpress.Utils
         Standard = 1
         Light = 2
         Title = 3
-        Inherited = 4
-        Card = 5
     End Enum
     Public Enum Locations
         [Default] = 0
@@ -82,23 +62,6 @@ Namespace DevExpress.Utils
     Partial Public Class TextOptions
         Public Property HAlignment As HorzAlignment
         Public Property VAlignment As VertAlignment
-        Public Property WordWrap As WordWrap
-        Public Property Trimming As Trimming
-        Public ReadOnly Property StringFormat As StringFormat
-            Get
-                Dim f As New StringFormat()
-                Select Case HAlignment
-                    Case HorzAlignment.Center : f.Alignment = StringAlignment.Center
-                    Case HorzAlignment.Far : f.Alignment = StringAlignment.Far
-                End Select
-                Select Case VAlignment
-                    Case VertAlignment.Top : f.LineAlignment = StringAlignment.Near
-                    Case VertAlignment.Bottom : f.LineAlignment = StringAlignment.Far
-                    Case Else : f.LineAlignment = StringAlignment.Center
-                End Select
-                Return f
-            End Get
-        End Property
     End Class
 
     Partial Public Class AppearanceOptions
@@ -149,13 +112,7 @@ Namespace DevExpress.Utils
         End Property
         Public Property BackColor2 As Color = Color.Empty
         Public Property BorderColor As Color = Color.Empty
-        Public Property GradientMode As Drawing2D.LinearGradientMode
         Public Property Image As Image
-        Public Sub Reset()
-            _backColor = Color.Empty
-            _foreColor = Color.Empty
-            _font = Nothing
-        End Sub
         Public Sub Assign(source As AppearanceObject)
             If source Is Nothing Then Return
             _backColor = source._backColor
@@ -178,21 +135,13 @@ Namespace DevExpress.Utils
             If Not _foreColor.IsEmpty AndAlso _foreColor.A = 255 Then c.ForeColor = _foreColor
             If _font IsNot Nothing Then c.Font = _font
         End Sub
-        Public Sub FillRectangle(cache As Object, r As Rectangle)
-        End Sub
     End Class
 
     Partial Public Class SerializableAppearanceObject
         Inherits AppearanceObject
     End Class
 
-    Partial Public Class AppearanceDefault
-        Inherits AppearanceObject
-    End Class
-
     Partial Public Class KeyShortcut
-        Public Sub New()
-        End Sub
         Public Sub New(key As Keys)
             Me.Key = key
         End Sub
@@ -219,9 +168,6 @@ Namespace DevExpress.Utils
     End Class
     Partial Public Class ToolTipItemImageOptions
         Public Property Image As Image
-        Public Property ImageIndex As Integer = -1
-        Public Property Images As Object
-        Public Property SvgImage As Object
     End Class
     Partial Public Class ToolTipItem
         Inherits BaseToolTipItem
@@ -229,26 +175,12 @@ Namespace DevExpress.Utils
     Partial Public Class ToolTipTitleItem
         Inherits BaseToolTipItem
     End Class
-    Partial Public Class ToolTipSeparatorItem
-        Inherits BaseToolTipItem
-    End Class
 
     Partial Public Class SuperToolTip
         Public ReadOnly Property Items As New List(Of BaseToolTipItem)
-        Public Property FixedTooltipWidth As Boolean
-        Public Property MaxWidth As Integer
-        Public Property AllowHtmlText As DefaultBoolean
         Public Overrides Function ToString() As String
             Return String.Join(Environment.NewLine, Items.Select(Function(i) i.Text).Where(Function(t) Not String.IsNullOrEmpty(t)))
         End Function
-    End Class
-
-    Partial Public Class ToolTipControllerShowEventArgs
-        Inherits EventArgs
-        Public Property ToolTip As String
-        Public Property Title As String
-        Public Property SuperTip As SuperToolTip
-        Public Property ToolTipType As Integer
     End Class
 
     Partial Public Class ToolTipController
@@ -256,66 +188,11 @@ Namespace DevExpress.Utils
         Private ReadOnly _tip As New ToolTip()
         Public Sub New()
         End Sub
-        Public Sub New(container As IContainer)
-            container.Add(Me)
-        End Sub
-        Public Property AllowHtmlText As Boolean
-        Public Property Rounded As Boolean
-        Public Property ShowBeak As Boolean
-        Public Property ToolTipType As Integer
         Public Property Appearance As New AppearanceObject()
-        Public Property AppearanceTitle As New AppearanceObject()
-        Public Property InitialDelay As Integer
-        Public Property AutoPopDelay As Integer
         Public Sub SetToolTip(c As Control, text As String)
             _tip.SetToolTip(c, text)
         End Sub
-        Public Sub SetSuperTip(c As Control, tip As SuperToolTip)
-            _tip.SetToolTip(c, If(tip Is Nothing, Nothing, tip.ToString()))
-        End Sub
-        Public Sub HideHint()
-            _tip.RemoveAll()
-        End Sub
         Public Shared ReadOnly Property DefaultController As New ToolTipController()
-    End Class
-
-    Partial Public Class ImageCollection
-        Inherits Component
-        Implements ISupportInitialize
-        Public Sub New()
-        End Sub
-        Public Sub New(container As IContainer)
-            container.Add(Me)
-        End Sub
-        Public ReadOnly Property Images As New List(Of Image)
-        Public Property ImageSize As New Size(16, 16)
-        Public Property ImageStream As Object
-        Public Sub AddImage(img As Image)
-            Images.Add(img)
-        End Sub
-        Public Sub AddImage(img As Image, name As String)
-            Images.Add(img)
-        End Sub
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
-    End Class
-
-    Partial Public Class DXMouseEventArgs
-        Inherits MouseEventArgs
-        Public Sub New(buttons As MouseButtons, clicks As Integer, x As Integer, y As Integer, delta As Integer)
-            MyBase.New(buttons, clicks, x, y, delta)
-        End Sub
-        Public Property Handled As Boolean
-        Public Shared Function GetMouseArgs(e As EventArgs) As DXMouseEventArgs
-            Dim m = TryCast(e, DXMouseEventArgs)
-            If m IsNot Nothing Then Return m
-            Dim me2 = TryCast(e, MouseEventArgs)
-            If me2 IsNot Nothing Then Return New DXMouseEventArgs(me2.Button, me2.Clicks, me2.X, me2.Y, me2.Delta)
-            Dim p = Control.MousePosition
-            Return New DXMouseEventArgs(Control.MouseButtons, 1, p.X, p.Y, 0)
-        End Function
     End Class
 
     Partial Public Class FormatInfo
@@ -347,24 +224,12 @@ Namespace DevExpress.Data
     Public Enum ColumnSortOrder
         None = 0
         Ascending = 1
-        Descending = 2
-    End Enum
-    Public Enum UnboundColumnType
-        Bound = 0
-        [Integer] = 1
-        [Decimal] = 2
-        DateTime = 3
-        [String] = 4
-        [Boolean] = 5
-        [Object] = 6
     End Enum
 End Namespace
 
 Namespace DevExpress.LookAndFeel
     Public Enum LookAndFeelStyle
         Flat = 0
-        UltraFlat = 1
-        Style3D = 2
         Office2003 = 3
         Skin = 4
     End Enum
@@ -373,19 +238,7 @@ Namespace DevExpress.LookAndFeel
         Public Property Style As LookAndFeelStyle
         Public Property UseDefaultLookAndFeel As Boolean = True
         Public Property UseWindowsXPTheme As Boolean
-        Public Sub SetSkinStyle(name As String)
-            SkinName = name
-        End Sub
         Public Shared ReadOnly Property [Default] As New UserLookAndFeel()
-    End Class
-    Partial Public Class DefaultLookAndFeel
-        Inherits System.ComponentModel.Component
-        Public Sub New()
-        End Sub
-        Public Sub New(container As System.ComponentModel.IContainer)
-            container.Add(Me)
-        End Sub
-        Public ReadOnly Property LookAndFeel As UserLookAndFeel = UserLookAndFeel.Default
     End Class
     Partial Public Class DXSkinColors
         Partial Public Class ForeColors
@@ -394,12 +247,6 @@ Namespace DevExpress.LookAndFeel
             Public Shared ReadOnly Property Warning As Color = Color.DarkOrange
             Public Shared ReadOnly Property Critical As Color = Color.Red
             Public Shared ReadOnly Property Information As Color = Color.SteelBlue
-            Public Shared ReadOnly Property DisabledText As Color = SystemColors.GrayText
-        End Class
-        Partial Public Class FillColors
-            Public Shared ReadOnly Property Question As Color = Color.RoyalBlue
-            Public Shared ReadOnly Property Warning As Color = Color.DarkOrange
-            Public Shared ReadOnly Property Critical As Color = Color.Red
         End Class
     End Class
 End Namespace

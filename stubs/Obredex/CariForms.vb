@@ -25,10 +25,8 @@ Namespace ObredexCariForms
             .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False, .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill}
         Public WithEvents btnTamam As Button
         Public Result As New List(Of CarKartSecim)
-        Private ReadOnly Secim As Object
 
         Public Sub New(secim As Object)
-            Me.Secim = secim
             Dim t = Duzen(Me, "Cari Kart Listesi", 560, 420)
             Satir(t, "Ara", txtAra)
             t.RowCount += 1
