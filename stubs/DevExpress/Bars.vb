@@ -357,8 +357,7 @@ Namespace DevExpress.XtraBars
     End Interface
 
     Partial Public Class BarItemLinkCollection
-        Inherits Collection(Of BarItemLink)
-        Public Event CollectionChanged As EventHandler
+        Inherits NotifyingCollection(Of BarItemLink)
         Public Overloads Function Add(item As BarItem) As BarItemLink
             Dim l As New BarItemLink(item)
             MyBase.Add(l)
@@ -378,18 +377,6 @@ Namespace DevExpress.XtraBars
             For i = Count - 1 To 0 Step -1
                 If Me(i).Item Is item Then RemoveAt(i)
             Next
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As BarItemLink)
-            MyBase.InsertItem(index, item)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
         End Sub
     End Class
 

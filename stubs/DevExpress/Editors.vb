@@ -1323,22 +1323,16 @@ Namespace DevExpress.XtraEditors.ButtonPanel
         End Function
     End Class
     Partial Public Class BaseButtonCollection
-        Inherits System.Collections.ObjectModel.Collection(Of IBaseButton)
-        Public Event CollectionChanged As EventHandler
+        Inherits NotifyingCollection(Of IBaseButton)
         Public Sub AddRange(buttons As Object())
             For Each b In buttons
                 Add(DirectCast(b, IBaseButton))
             Next
         End Sub
         Protected Overrides Sub InsertItem(index As Integer, item As IBaseButton)
-            MyBase.InsertItem(index, item)
             Dim bb = TryCast(item, BaseButton)
             If bb IsNot Nothing Then bb.Collection = Me
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+            MyBase.InsertItem(index, item)
         End Sub
     End Class
 End Namespace

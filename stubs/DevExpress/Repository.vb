@@ -115,8 +115,7 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Partial Public Class EditorButtonCollection
-        Inherits Collection(Of EditorButton)
-        Public Event CollectionChanged As EventHandler
+        Inherits NotifyingCollection(Of EditorButton)
         Public Sub AddRange(buttons As EditorButton())
             For Each b In buttons
                 Add(b)
@@ -125,15 +124,6 @@ Namespace DevExpress.XtraEditors.Controls
         Protected Overrides Sub InsertItem(index As Integer, item As EditorButton)
             item.Collection = Me
             MyBase.InsertItem(index, item)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
         End Sub
     End Class
 
@@ -189,24 +179,11 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Partial Public Class ComboBoxItemCollection
-        Inherits Collection(Of Object)
-        Public Event CollectionChanged As EventHandler
+        Inherits NotifyingCollection(Of Object)
         Public Sub AddRange(items As Object())
             For Each o In items
                 Add(o)
             Next
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As Object)
-            MyBase.InsertItem(index, item)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
         End Sub
     End Class
 
@@ -221,20 +198,11 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Tag As Object
     End Class
     Partial Public Class RadioGroupItemCollection
-        Inherits Collection(Of RadioGroupItem)
-        Public Event CollectionChanged As EventHandler
+        Inherits NotifyingCollection(Of RadioGroupItem)
         Public Sub AddRange(items As RadioGroupItem())
             For Each o In items
                 Add(o)
             Next
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As RadioGroupItem)
-            MyBase.InsertItem(index, item)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
         End Sub
     End Class
 

@@ -3,6 +3,24 @@
 Imports System.ComponentModel
 
 Namespace DevExpress.Utils
+    ' A collection that raises CollectionChanged when an item is added or removed, so its owner redraws.
+    Public Class NotifyingCollection(Of T)
+        Inherits System.Collections.ObjectModel.Collection(Of T)
+        Public Event CollectionChanged As EventHandler
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            MyBase.InsertItem(index, item)
+            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
+        Protected Overrides Sub RemoveItem(index As Integer)
+            MyBase.RemoveItem(index)
+            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
+    End Class
+
     Public Enum DefaultBoolean
         [True] = 0
         [False] = 1
