@@ -5,32 +5,6 @@ Imports System.Reflection
 ' rebuilt: each test puts its nests, parts and operations into Lantek's tables as the host would.
 Public Class LantekTests
 
-    Private Shared Function Anahtar() As String
-        Return Guid.NewGuid.ToString("N").Substring(0, 8).ToUpperInvariant
-    End Function
-
-    ' Runs islem; the first form of type T it shows modally is handed to isle and then closed.
-    Private Shared Function Diyalog(Of T As Form)(islem As Action, Optional isle As Action(Of T) = Nothing) As T
-        Dim bulunan As T = Nothing
-        Dim zaman As New Timer With {.Interval = 50}
-        AddHandler zaman.Tick, Sub()
-                                   Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
-                                   If f Is Nothing Then Exit Sub
-                                   zaman.Stop()
-                                   bulunan = f
-                                   If isle IsNot Nothing Then isle(f)
-                                   If Not f.IsDisposed AndAlso f.Visible Then f.Close()
-                               End Sub
-        zaman.Start()
-        Try
-            islem()
-        Finally
-            zaman.Stop()
-            zaman.Dispose()
-        End Try
-        Return bulunan
-    End Function
-
     ' Raises a control's event as the user's action would (OnKeyDown, OnDoubleClick, OnDragEnter...).
     Private Shared Sub Olay(c As Object, ad As String, e As EventArgs)
         c.GetType.GetMethod(ad, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public, Nothing, {e.GetType}, Nothing).Invoke(c, {e})
@@ -43,13 +17,6 @@ Public Class LantekTests
             Threading.Thread.Sleep(20)
         End While
     End Sub
-
-    Private Shared Function Satir(v As DevExpress.XtraGrid.Views.Grid.GridView, alan As String, deger As Object) As Integer
-        For i = 0 To v.DataRowCount - 1
-            If v.GetRowCellValue(i, alan).ToString = deger.ToString Then Return i
-        Next
-        Return -1
-    End Function
 
     Private Shared Function Adlar(v As DevExpress.XtraGrid.Views.Grid.GridView) As List(Of String)
         Return Enumerable.Range(0, v.DataRowCount).Select(Function(i) v.GetRowCellValue(i, "name").ToString).ToList

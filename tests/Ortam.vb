@@ -57,4 +57,52 @@ Public Module TestOrtam
                                                               Return cevap
                                                           End Function
     End Sub
+
+    ' A key unique to the calling test.
+    Public Function Anahtar() As String
+        Return Guid.NewGuid.ToString("N").Substring(0, 10).ToUpperInvariant
+    End Function
+
+    ' Calls a form's private handler as its event would.
+    Public Sub Cagir(nesne As Object, ad As String, ParamArray a() As Object)
+        nesne.GetType().GetMethod(ad, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Public).Invoke(nesne, a)
+    End Sub
+
+    ' Handle of the row whose cell alan equals deger (trimmed); InvalidRowHandle when there is none.
+    Public Function Satir(gv As DevExpress.XtraGrid.Views.Grid.GridView, alan As String, deger As Object) As Integer
+        For h = 0 To gv.DataRowCount - 1
+            If gv.GetRowCellValue(h, alan).ToString.Trim = deger.ToString.Trim Then Return h
+        Next
+        Return DevExpress.XtraGrid.GridControl.InvalidRowHandle
+    End Function
+
+    ' Runs islem; the form of type T it shows modally is handed to isle (from a timer inside the modal
+    ' loop) and then closed. Gives back that form, Nothing when none showed; an exception in isle is
+    ' thrown again once islem returns.
+    Public Function Diyalog(Of T As Form)(islem As Action, Optional isle As Action(Of T) = Nothing) As T
+        Dim bulunan As T = Nothing
+        Dim hata As Exception = Nothing
+        Dim zaman As New Timer With {.Interval = 50}
+        AddHandler zaman.Tick, Sub()
+                                   Dim f = Application.OpenForms.OfType(Of T).LastOrDefault(Function(x) x.Visible)
+                                   If f Is Nothing Then Exit Sub
+                                   zaman.Stop()
+                                   bulunan = f
+                                   Try
+                                       If isle IsNot Nothing Then isle(f)
+                                   Catch ex As Exception
+                                       hata = ex
+                                   End Try
+                                   If Not f.IsDisposed AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then f.Close()
+                               End Sub
+        zaman.Start()
+        Try
+            islem()
+        Finally
+            zaman.Stop()
+            zaman.Dispose()
+        End Try
+        If hata IsNot Nothing Then System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(hata).Throw()
+        Return bulunan
+    End Function
 End Module

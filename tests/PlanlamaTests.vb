@@ -1,32 +1,9 @@
-Imports System.Reflection
 Imports ObredexCariForms
 
 ' Issue 8: frm_planlama_teklif, frm_planlama_teklif_list, frm_lantek_list, FrmPlanlamaNestingEmri.
 Public Class PlanlamaTests
     Const Lan As String = "LANTEK.."
     Const Sir As String = "SIRKET.."
-
-    ' Runs a handler of the form the way its event would (handlers are private).
-    Private Shared Sub Cagir(o As Object, ad As String, ParamArray a() As Object)
-        o.GetType().GetMethod(ad, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(o, a)
-    End Sub
-
-    Private Shared Function Anahtar() As String
-        Return Guid.NewGuid.ToString("N").Substring(0, 8).ToUpperInvariant
-    End Function
-
-    ' When a modal window of type T shows, runs islem on it (ShowDialog would otherwise wait).
-    Private Shared Sub Acilinca(Of T As Form)(islem As Action(Of T))
-        Dim tm As New Timer With {.Interval = 50}
-        AddHandler tm.Tick, Sub()
-                                Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault
-                                If f IsNot Nothing AndAlso f.Visible Then
-                                    tm.Stop()
-                                    islem(f)
-                                End If
-                            End Sub
-        tm.Start()
-    End Sub
 
     Private Shared Function YeniPlan() As frm_planlama_teklif
         TestOrtam.Hazirla()
@@ -246,13 +223,13 @@ Public Class PlanlamaTests
         Assert.Equal("Aday B", f.txtcarunvan.Text)
         Assert.Equal("Kayıtsız", f.txtkarttipi.Text)
         Dim aranan As String = Nothing
-        Acilinca(Of FrmListCarKart)(Sub(liste)
-                                        aranan = liste.txtAra.Text
-                                        liste.Result.Add(New CarKartSecim With {.CarKod = "CK" & k})
-                                        liste.DialogResult = DialogResult.OK
-                                    End Sub)
         f.txtcarkod.Text = "YOK" & k
-        f.txtcarkod.SendKey(New KeyEventArgs(Keys.Enter))
+        Diyalog(Of FrmListCarKart)(Sub() f.txtcarkod.SendKey(New KeyEventArgs(Keys.Enter)),
+                                   Sub(liste)
+                                       aranan = liste.txtAra.Text
+                                       liste.Result.Add(New CarKartSecim With {.CarKod = "CK" & k})
+                                       liste.DialogResult = DialogResult.OK
+                                   End Sub)
         Assert.Equal("YOK" & k, aranan)
         Assert.Equal("CK" & k, f.txtcarkod.Text)
         Assert.Equal("Kayıtlı", f.txtkarttipi.Text)
@@ -375,11 +352,11 @@ Public Class PlanlamaTests
         Assert.Equal(0, yeniNot.SiraNo)
         yeniNot.Close()
         Dim acilan As Integer = -1
-        Acilinca(Of FrmMusteriTeknikNot)(Sub(n)
-                                             acilan = n.SiraNo
-                                             n.Close()
-                                         End Sub)
-        f.BarButtonItem11.PerformClick()
+        Diyalog(Of FrmMusteriTeknikNot)(Sub() f.BarButtonItem11.PerformClick(),
+                                        Sub(n)
+                                            acilan = n.SiraNo
+                                            n.Close()
+                                        End Sub)
         Assert.Equal(4, acilan)
         ' drawing preview
         Dim png = Path.Combine(TestOrtam.Klasor, "cizim" & k & ".png")
@@ -405,13 +382,13 @@ Public Class PlanlamaTests
         Assert.EndsWith(talep, f.txtyol.Text)
         ' linked quotation
         Dim planNo As String = Nothing
-        Acilinca(Of FrmTeklifDuz)(Sub(t)
-                                      planNo = t.txtplanlamaid.Text
-                                      t.Close()
-                                  End Sub)
         f.txtrefno.Text = "55"
         f.txtteklifrefno.Text = "123"
-        f.BarButtonItem9.PerformClick()
+        Diyalog(Of FrmTeklifDuz)(Sub() f.BarButtonItem9.PerformClick(),
+                                 Sub(t)
+                                     planNo = t.txtplanlamaid.Text
+                                     t.Close()
+                                 End Sub)
         Assert.Equal("55", planNo)
         ' print: nothing saved, then unsaved work asks, then the design list for this plan
         f.txtrefno.Text = ""
@@ -424,20 +401,20 @@ Public Class PlanlamaTests
         f.btnYazdir.PerformClick()
         Assert.Single(TestOrtam.Mesajlar)
         Dim yazilan As String = Nothing
-        Acilinca(Of ObredexForms.FrmListDizaynTip)(Sub(d)
-                                                       yazilan = d.KayitNo
-                                                       d.Close()
-                                                   End Sub)
         f.bekle = False
-        f.btnYazdir.PerformClick()
+        Diyalog(Of ObredexForms.FrmListDizaynTip)(Sub() f.btnYazdir.PerformClick(),
+                                                  Sub(d)
+                                                      yazilan = d.KayitNo
+                                                      d.Close()
+                                                  End Sub)
         Assert.Equal("55", yazilan)
         ' export
         Dim aktar As Boolean = False
-        Acilinca(Of ObredexForms.FrmExport)(Sub(x)
-                                                aktar = True
-                                                x.Close()
-                                            End Sub)
-        f.GroupControl1.RaiseCustomButtonClick(f.GroupControl1.CustomHeaderButtons(0))
+        Diyalog(Of ObredexForms.FrmExport)(Sub() f.GroupControl1.RaiseCustomButtonClick(f.GroupControl1.CustomHeaderButtons(0)),
+                                           Sub(x)
+                                               aktar = True
+                                               x.Close()
+                                           End Sub)
         Assert.True(aktar)
         f.Close()
     End Sub

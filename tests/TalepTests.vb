@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports ObredexCommon.Obredex.Enums
 
 ' Customer requests (issue 6): FrmMusteriTalep, FrmListMusteriTalep and the request mail.
@@ -23,11 +22,6 @@ Public Class TalepTests
         Return kod
     End Function
 
-    ' Calls a form's private handler.
-    Private Shared Sub Cagir(nesne As Object, ad As String, ParamArray a() As Object)
-        nesne.GetType().GetMethod(ad, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(nesne, a)
-    End Sub
-
     Private Sub Enter(frm As FrmMusteriTalep, kod As String)
         frm.txtcarkod.Text = kod
         Cagir(frm, "txtcarkod_KeyDown", frm.txtcarkod, New KeyEventArgs(Keys.Enter))
@@ -43,30 +37,6 @@ Public Class TalepTests
         frm.BarButtonItem1.PerformClick()
         Return kod
     End Function
-
-    ' Handles a modal dialog of type T when it shows (from a timer inside its message loop).
-    Private Class Diyalog(Of T As Form)
-        Implements IDisposable
-        Public Acildi As Boolean
-        Private ReadOnly Zaman As New Windows.Forms.Timer With {.Interval = 100}
-        Sub New(islem As Action(Of T))
-            AddHandler Zaman.Tick, Sub()
-                                       Dim f = Application.OpenForms.OfType(Of T)().LastOrDefault()
-                                       If f Is Nothing OrElse Not f.Visible Then Exit Sub
-                                       Zaman.Stop()
-                                       Acildi = True
-                                       Try
-                                           islem(f)
-                                       Finally
-                                           If Not f.IsDisposed AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then f.Close()
-                                       End Try
-                                   End Sub
-            Zaman.Start()
-        End Sub
-        Sub Dispose() Implements IDisposable.Dispose
-            Zaman.Dispose()
-        End Sub
-    End Class
 
     Private Shared Sub ListedenSec(l As FrmListMusteriTalep, talepNo As String)
         For i = 0 To l.GridView1.DataRowCount - 1
@@ -102,10 +72,8 @@ Public Class TalepTests
         Dim tarih = frm.txttarih.Text
         frm.BarButtonItem2.PerformClick()
         Assert.Equal("", frm.txtcarkod.Text)
-        Using d As New Diyalog(Of FrmListMusteriTalep)(Sub(l) ListedenSec(l, talepNo))
-            frm.BarButtonItem5.PerformClick()
-            Assert.True(d.Acildi)
-        End Using
+        Assert.NotNull(Diyalog(Of FrmListMusteriTalep)(Sub() frm.BarButtonItem5.PerformClick(),
+                                                       Sub(l) ListedenSec(l, talepNo)))
         Assert.Equal(talepNo, frm.txttalepno.Text)
         Assert.Equal(tarih, frm.txttarih.Text)
         Assert.Equal("10:20:30", frm.txtsaat.Text)
@@ -191,22 +159,18 @@ Public Class TalepTests
         Dim onek = "TLC" & Guid.NewGuid.ToString("N").Substring(0, 6).ToUpperInvariant
         Dim kod1 = Cari(onek:=onek), kod2 = Cari(onek:=onek)
         Dim ara As String = Nothing
-        Using d As New Diyalog(Of ObredexCariForms.FrmListCarKart)(Sub(l)
-                                                                        ara = l.txtAra.Text
-                                                                        l.Sec(0)
-                                                                    End Sub)
-            Enter(frm, onek)
-            Assert.True(d.Acildi)
-        End Using
+        Assert.NotNull(Diyalog(Of ObredexCariForms.FrmListCarKart)(Sub() Enter(frm, onek),
+                                                                   Sub(l)
+                                                                       ara = l.txtAra.Text
+                                                                       l.Sec(0)
+                                                                   End Sub))
         Assert.Equal(onek, ara)
         Assert.Equal({kod1, kod2}.Min, frm.txtcarkod.Text)
         Assert.Equal("Ünvan " & frm.txtcarkod.Text, frm.txtcarunvan.Text)
 
         Dim yok = "YOK" & Guid.NewGuid.ToString("N")
-        Using d As New Diyalog(Of ObredexCariForms.FrmListCarKart)(Sub(l) ara = l.txtAra.Text)
-            Enter(frm, yok)
-            Assert.True(d.Acildi)
-        End Using
+        Assert.NotNull(Diyalog(Of ObredexCariForms.FrmListCarKart)(Sub() Enter(frm, yok),
+                                                                   Sub(l) ara = l.txtAra.Text))
         Assert.Equal(yok, ara)
         frm.Close()
     End Sub
@@ -217,10 +181,8 @@ Public Class TalepTests
         frm.txtcarkod.Text = "ARA"
         For Each kutu In {frm.txtcarkod, frm.txtcarunvan, frm.txtcaryetkili}
             Dim ara As String = Nothing
-            Using d As New Diyalog(Of ObredexCariForms.FrmListCarKart)(Sub(l) ara = l.txtAra.Text)
-                kutu.PerformClick(kutu.Properties.Buttons(0))
-                Assert.True(d.Acildi)
-            End Using
+            Assert.NotNull(Diyalog(Of ObredexCariForms.FrmListCarKart)(Sub() kutu.PerformClick(kutu.Properties.Buttons(0)),
+                                                                       Sub(l) ara = l.txtAra.Text))
             Assert.Equal("ARA", ara)
         Next
         frm.Close()
@@ -340,38 +302,32 @@ Public Class TalepTests
     Public Sub MusteriKartlari_YeniVeSeciliMusteriCariKartlaAcilir()
         Dim frm = Ac()
         Dim modul As Moduller, kartKod As String = Nothing
-        Using d As New Diyalog(Of ObredexCariForms.FrmCariKart)(Sub(k)
-                                                                     modul = k.Modul
-                                                                     kartKod = k.Alan("CARKOD").Text
-                                                                 End Sub)
-            frm.BarButtonItem10.PerformClick()
-            Assert.True(d.Acildi)
-        End Using
+        Assert.NotNull(Diyalog(Of ObredexCariForms.FrmCariKart)(Sub() frm.BarButtonItem10.PerformClick(),
+                                                                Sub(k)
+                                                                    modul = k.Modul
+                                                                    kartKod = k.Alan("CARKOD").Text
+                                                                End Sub))
         Assert.Equal(Moduller.Gelir, modul)
         Assert.Equal("", kartKod)
 
         Dim kod = Cari()
         Enter(frm, kod)
-        Using d As New Diyalog(Of ObredexCariForms.FrmCariKart)(Sub(k)
-                                                                     modul = k.Modul
-                                                                     kartKod = k.Alan("CARKOD").Text
-                                                                 End Sub)
-            frm.BarButtonItem11.PerformClick()
-            Assert.True(d.Acildi)
-        End Using
+        Assert.NotNull(Diyalog(Of ObredexCariForms.FrmCariKart)(Sub() frm.BarButtonItem11.PerformClick(),
+                                                                Sub(k)
+                                                                    modul = k.Modul
+                                                                    kartKod = k.Alan("CARKOD").Text
+                                                                End Sub))
         Assert.Equal(Moduller.Gelir, modul)
         Assert.Equal(kod, kartKod)
 
         Dim sat = "TSA" & Guid.NewGuid.ToString("N").Substring(0, 10).ToUpperInvariant
         TestOrtam.Calistir("INSERT INTO SATKART(SATKOD,SATUNVAN,SATCALFLAG,SATOZELKARTNO) VALUES(@p0,'Aday',1,'')", sat)
         Enter(frm, sat)
-        Using d As New Diyalog(Of ObredexCariForms.FrmCariKart)(Sub(k)
-                                                                     modul = k.Modul
-                                                                     kartKod = k.Alan("SATKOD").Text
-                                                                 End Sub)
-            frm.BarButtonItem11.PerformClick()
-            Assert.True(d.Acildi)
-        End Using
+        Assert.NotNull(Diyalog(Of ObredexCariForms.FrmCariKart)(Sub() frm.BarButtonItem11.PerformClick(),
+                                                                Sub(k)
+                                                                    modul = k.Modul
+                                                                    kartKod = k.Alan("SATKOD").Text
+                                                                End Sub))
         Assert.Equal(Moduller.Satis, modul)
         Assert.Equal(sat, kartKod)
         frm.Close()
@@ -394,10 +350,8 @@ Public Class TalepTests
         Dim talepNo = frm.txttalepno.Text
         frm.Close()
         Dim lt As New FrmLantekTeklif(0)
-        Using d As New Diyalog(Of FrmListMusteriTalep)(Sub(l) ListedenSec(l, talepNo))
-            lt.txttalepno.PerformClick(lt.txttalepno.Properties.Buttons(0))
-            Assert.True(d.Acildi)
-        End Using
+        Assert.NotNull(Diyalog(Of FrmListMusteriTalep)(Sub() lt.txttalepno.PerformClick(lt.txttalepno.Properties.Buttons(0)),
+                                                       Sub(l) ListedenSec(l, talepNo)))
         Assert.Equal(talepNo, lt.txttalepno.Text)
         Assert.Equal(kod, lt.txtcarkod.Text)
         lt.Dispose()

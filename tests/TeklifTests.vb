@@ -32,10 +32,6 @@ Public Class TeklifTests
     End Sub
 
 #Region "Yardımcılar"
-    Private Shared Function Yeni() As String
-        Return Guid.NewGuid.ToString("N").Substring(0, 10).ToUpperInvariant
-    End Function
-
     ' A designer control (Friend WithEvents) or a private field of a form.
     Private Shared Function Al(Of T)(nesne As Object, ad As String) As T
         Dim b = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
@@ -44,48 +40,9 @@ Public Class TeklifTests
         Return CType(nesne.GetType().GetField(ad, b).GetValue(nesne), T)
     End Function
 
-    ' Calls a form's event handler as the event would.
-    Private Shared Sub Cagir(nesne As Object, ad As String, ParamArray args() As Object)
-        nesne.GetType().GetMethod(ad, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(nesne, args)
-    End Sub
-
     Private Shared Sub Tikla(frm As Object, ad As String)
         Al(Of BarItem)(frm, ad).PerformClick()
     End Sub
-
-    ' Does islem on the dialog of type T once it is shown (inside its modal loop), then closes it.
-    Private Class Dialog(Of T As Form)
-        Public Goruldu As Boolean
-        Public Hata As Exception
-        Private ReadOnly tm As New System.Windows.Forms.Timer With {.Interval = 30}
-        Public Sub New(islem As Action(Of T))
-            AddHandler tm.Tick, Sub()
-                                    Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
-                                    If f Is Nothing Then Exit Sub
-                                    tm.Stop()
-                                    Goruldu = True
-                                    Try
-                                        islem(f)
-                                    Catch ex As Exception
-                                        Hata = ex
-                                    End Try
-                                    If f.Visible Then f.Close()
-                                End Sub
-            tm.Start()
-        End Sub
-        Public Sub Bitti()
-            tm.Stop()
-            If Hata IsNot Nothing Then Throw New Exception("Dialog: " & Hata.Message, Hata)
-            Assert.True(Goruldu, GetType(T).Name & " açılmadı")
-        End Sub
-    End Class
-
-    Private Shared Function Satir(gv As GridView, alan As String, deger As Object) As Integer
-        For h = 0 To gv.DataRowCount - 1
-            If gv.GetRowCellValue(h, alan).ToString.Trim = deger.ToString.Trim Then Return h
-        Next
-        Return GridControl.InvalidRowHandle
-    End Function
 
     Private Shared Function Teklif(carkod As String, Optional kartTipi As Integer = 1, Optional tip As Integer = 1, Optional unvan As String = "Deneme A.Ş.",
                                    Optional talepTar As Object = Nothing, Optional evrakNo As String = Nothing) As Integer
@@ -123,7 +80,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
     ' Job 1: status from the latest activity, row colours, 1900 dates blank, Yenile reloads.
     <Fact>
     Public Sub Liste_DurumSonAktivitedenRenkler1900BosYenileYeniKaydiGetirir()
-        Dim k = Yeni()
+        Dim k = Anahtar()
         Dim kaz = Teklif(k, talepTar:=New Date(1900, 1, 1))
         Aktivite(kaz, 1, "Oluşturuldu") : Aktivite(kaz, 2, "Kazanıldı")
         Dim kay = Teklif(k, talepTar:=New Date(2024, 3, 5))
@@ -156,7 +113,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
     ' Job 2: the focused quotation's module-101 activities, then the focused activity's participants.
     <Fact>
     Public Sub TeklifOdaklaninca_AktiviteGecmisiVeKatilimcilarGelir()
-        Dim r = Teklif(Yeni())
+        Dim r = Teklif(Anahtar())
         Aktivite(r, 1, "Oluşturuldu", metin:="ilk")
         Aktivite(r, 2, "Teklif Verildi", metin:="ikinci")
         Aktivite(r, 3, "Görüşüldü", modul:=102)
@@ -180,7 +137,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
     ' Job 3: open the quotation (button, double-click), pick in dialog mode, Escape closes.
     <Fact>
     Public Sub TeklifAcma_PencerededDialogdaVeEscapeIleKapatma()
-        Dim k = Yeni()
+        Dim k = Anahtar()
         Dim r = Teklif(k, tip:=2, unvan:="Açılan Ltd.")
         TestOrtam.Calistir("INSERT INTO " & TAL & "TSACTEKHAR (TEKHARREFNO,TEKHARSTKCINS,TEKHARPROSES,TEKHARMIKTAR,TEKHARFIYAT,TEKHARTUTAR) VALUES (@p0,'Sac','Lazer',2,50,100)", r)
 
@@ -210,7 +167,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
     ' Job 4: new plain / process quotation for the focused row's customer, or empty with no row.
     <Fact>
     Public Sub YeniDuzVeProsesliTeklif_OdaktakiMusteriIleYaDaBos()
-        Dim k = Yeni()
+        Dim k = Anahtar()
         Cari(k, "Yeni Teklif Ltd.")
         Dim r = Teklif(k)
         Dim frm = Liste()
@@ -237,7 +194,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
     ' FrmTeklifDuz's customer lookup: a candidate comes from SATKART; an unknown code or quotation says so.
     <Fact>
     Public Sub TeklifDuz_AdayMusteriSatkarttan_BilinmeyenKodVeTeklifUyarir()
-        Dim k = Yeni()
+        Dim k = Anahtar()
         TestOrtam.Calistir("INSERT INTO SIRKET..SATKART (SATKOD,SATUNVAN,SATYETKILI,SATCALFLAG) VALUES (@p0,'Aday Ltd.','Ayşe',1)", k)
         Dim frm As New FrmTeklifDuz(1)
         frm.Yeni_teklifduz(2)
@@ -257,7 +214,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
     ' Job 5: add an activity to the focused quotation and open one by double-click, through FrmAktivite.
     <Fact>
     Public Sub Aktivite_SecimYoksaUyarir_EklenirVeCiftTiklaAcilir()
-        Dim r = Teklif(Yeni())
+        Dim r = Teklif(Anahtar())
         Dim frm = Liste()
         Dim gv = Odakla(frm, r)
 
@@ -266,14 +223,13 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Contains("Lütfen Teklif Seçimi Yapınız ...", TestOrtam.Mesajlar)
 
         gv = Odakla(frm, r)
-        Dim ekle As New Dialog(Of FrmAktivite)(Sub(a)
+        Assert.NotNull(Diyalog(Of FrmAktivite)(Sub() Tikla(frm, "BarButtonItem3"),
+                                               Sub(a)
                                                    Assert.Equal(101, a.Modul)
                                                    a.txtdurum.SelectedItem = "Kazanıldı"
                                                    a.txtnot.Text = "sipariş geldi"
                                                    Assert.True(a.Kaydet())
-                                               End Sub)
-        Tikla(frm, "BarButtonItem3")
-        ekle.Bitti()
+                                               End Sub))
         Dim dt = TestOrtam.Tablo("SELECT TEKAKTSIRANO,TEKAKTDURUMU,TEKAKTEKLEYEN FROM " & TAL & "TEKAKT WHERE TEKAKTREFNO=@p0 AND TEKAKTMODUL=101", r)
         Assert.Equal(1, dt.Rows.Count)
         Assert.Equal("Kazanıldı", dt.Rows(0)("TEKAKTDURUMU"))
@@ -281,21 +237,20 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Tikla(frm, "BarButtonItem8")
         Odakla(frm, r)
         Assert.Equal("Kazanıldı", gv.GetFocusedRowCellValue("Durumu"))
-        Dim ac As New Dialog(Of FrmAktivite)(Sub(a)
-                                                 Assert.Equal(1, a.SiraNo)
-                                                 Assert.Equal("sipariş geldi", a.txtnot.Text)
-                                                 a.txtnot.Text = "sipariş onaylandı"
-                                                 Assert.True(a.Kaydet())
-                                             End Sub)
-        Cagir(frm, "GridControl3_DoubleClick", Al(Of Object)(frm, "GridControl3"), EventArgs.Empty)
-        ac.Bitti()
+        Assert.NotNull(Diyalog(Of FrmAktivite)(Sub() Cagir(frm, "GridControl3_DoubleClick", Al(Of Object)(frm, "GridControl3"), EventArgs.Empty),
+                                               Sub(a)
+                                                   Assert.Equal(1, a.SiraNo)
+                                                   Assert.Equal("sipariş geldi", a.txtnot.Text)
+                                                   a.txtnot.Text = "sipariş onaylandı"
+                                                   Assert.True(a.Kaydet())
+                                               End Sub))
         Assert.Equal("sipariş onaylandı", TestOrtam.Calistir("SELECT TEKAKTNOT FROM " & TAL & "TEKAKT WHERE TEKAKTREFNO=@p0 AND TEKAKTSIRANO=1", r))
     End Sub
 
     ' Job 6: the customer card opens in the Firma module for card type 1, in the Cari module otherwise.
     <Fact>
     Public Sub MusteriKarti_KartTipineGoreFirmaYaDaCari()
-        Dim k1 = Yeni(), k2 = Yeni()
+        Dim k1 = Anahtar(), k2 = Anahtar()
         Cari(k1, "Kayıtlı Ltd.")
         TestOrtam.Calistir("INSERT INTO SIRKET..SATKART (SATKOD,SATUNVAN,SATCALFLAG) VALUES (@p0,'Aday Ltd.',1)", k2)
         Dim r1 = Teklif(k1, kartTipi:=1)
@@ -303,27 +258,25 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Dim frm = Liste()
 
         Odakla(frm, r1)
-        Dim kart1 As New Dialog(Of FrmCariKart)(Sub(c)
-                                                    Assert.Equal(Moduller.Firma, c.Modul)
-                                                    Assert.Equal("Kayıtlı Ltd.", c.Alan("CARUNVAN").Text)
-                                                End Sub)
-        Tikla(frm, "BarButtonItem12")
-        kart1.Bitti()
+        Assert.NotNull(Diyalog(Of FrmCariKart)(Sub() Tikla(frm, "BarButtonItem12"),
+                                               Sub(c)
+                                                   Assert.Equal(Moduller.Firma, c.Modul)
+                                                   Assert.Equal("Kayıtlı Ltd.", c.Alan("CARUNVAN").Text)
+                                               End Sub))
 
         Odakla(frm, r2)
-        Dim kart2 As New Dialog(Of FrmCariKart)(Sub(c)
-                                                    Assert.Equal(Moduller.Cari, c.Modul)
-                                                    Assert.True(c.Aday)
-                                                    Assert.Equal("Aday Ltd.", c.Alan("SATUNVAN").Text)
-                                                End Sub)
-        Tikla(frm, "BarButtonItem12")
-        kart2.Bitti()
+        Assert.NotNull(Diyalog(Of FrmCariKart)(Sub() Tikla(frm, "BarButtonItem12"),
+                                               Sub(c)
+                                                   Assert.Equal(Moduller.Cari, c.Modul)
+                                                   Assert.True(c.Aday)
+                                                   Assert.Equal("Aday Ltd.", c.Alan("SATUNVAN").Text)
+                                               End Sub))
     End Sub
 
     ' Job 7: export the list, the grid tools on GroupControl1, the dock layout under users/.
     <Fact>
     Public Sub DisaAktarma_GridAraclari_DockDuzeniKaydi()
-        Dim k = Yeni()
+        Dim k = Anahtar()
         Dim r = Teklif(k, unvan:="Aktarılan " & k)
         Dim frm = Liste()
         Tikla(frm, "btnDisaVer")
@@ -392,28 +345,27 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
     ' Job 8: BarButtonItem1 on the list turns the focused plain quotation into a new set quotation.
     <Fact>
     Public Sub TakimTeklifi_DuzTekliftenDonusturme()
-        Dim k = Yeni()
+        Dim k = Anahtar()
         Dim r = Teklif(k, unvan:="Dönüşen Ltd.")
         Dim frm = Liste()
         Odakla(frm, r)
-        Dim d As New Dialog(Of frm_teklif_takim)(Sub(t)
-                                                     Assert.Equal(k, t.txtcarkod.Text)
-                                                     Assert.Equal("TKL-" & k, t.txttalepno.Text)
-                                                     Assert.Equal("Dönüşen Ltd.", t.txtcarunvan.Text)
-                                                     Assert.Equal("Kayıtlı", t.txtkarttipi.Text)
-                                                     Assert.Equal("Çek", t.txtodemesekli.Text)
-                                                     Assert.Equal("20.02.2025", t.txttermintar.Text)
-                                                     Assert.Equal("Bursa", t.txtadres.Text)
-                                                     Assert.Equal(51, Al(Of GridView)(t, "GridView1").DataRowCount)
-                                                 End Sub)
-        Tikla(frm, "BarButtonItem1")
-        d.Bitti()
+        Assert.NotNull(Diyalog(Of frm_teklif_takim)(Sub() Tikla(frm, "BarButtonItem1"),
+                                                    Sub(t)
+                                                        Assert.Equal(k, t.txtcarkod.Text)
+                                                        Assert.Equal("TKL-" & k, t.txttalepno.Text)
+                                                        Assert.Equal("Dönüşen Ltd.", t.txtcarunvan.Text)
+                                                        Assert.Equal("Kayıtlı", t.txtkarttipi.Text)
+                                                        Assert.Equal("Çek", t.txtodemesekli.Text)
+                                                        Assert.Equal("20.02.2025", t.txttermintar.Text)
+                                                        Assert.Equal("Bursa", t.txtadres.Text)
+                                                        Assert.Equal(51, Al(Of GridView)(t, "GridView1").DataRowCount)
+                                                    End Sub))
     End Sub
 
     ' Job 8: the customer by code with Enter (payment, delivery, address) or by the list button.
     <Fact>
     Public Sub TakimTeklifi_MusteriKoduEnterIleVeListeDugmesiyle()
-        Dim k = Yeni()
+        Dim k = Anahtar()
         Cari(k, "Enter Ltd.")
         TestOrtam.Calistir("INSERT INTO SIRKET..MUHKONTROL (MUHKONTMODUL,MUHKONTISLEM,MUHKONTITEMNO,MUHKONTKOD,MUHKONTSTR) VALUES ('2',7,2,@p0,'Senet')", k)
         TestOrtam.Calistir("INSERT INTO SIRKET..MUHKONTROL (MUHKONTMODUL,MUHKONTISLEM,MUHKONTITEMNO,MUHKONTKOD,MUHKONTSTR) VALUES ('2',7,3,@p0,'Müşteri Teslim')", k)
@@ -431,13 +383,12 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Equal("İstanbul/Tuzla", frm.txtadres.Text)
 
         frm.yeni_takim_teklifi()
-        Dim liste As New Dialog(Of FrmListCarKart)(Sub(l)
-                                                       l.txtAra.Text = k
-                                                       l.Listele()
-                                                       l.Sec(0)
-                                                   End Sub)
-        Cagir(frm, "txtcarkod_ButtonClick", frm.txtcarkod, Nothing)
-        liste.Bitti()
+        Assert.NotNull(Diyalog(Of FrmListCarKart)(Sub() Cagir(frm, "txtcarkod_ButtonClick", frm.txtcarkod, Nothing),
+                                                  Sub(l)
+                                                      l.txtAra.Text = k
+                                                      l.Listele()
+                                                      l.Sec(0)
+                                                  End Sub))
         Assert.Equal(k, frm.txtcarkod.Text)
         Assert.Equal("Enter Ltd.", frm.txtcarunvan.Text)
     End Sub
@@ -465,7 +416,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
     ' Job 8: save (F2) numbers TAK-nnnnnn, keeps the lock row, writes header and lines; a second save updates.
     <Fact>
     Public Sub TakimTeklifi_KaydetNumaraVerirSonraGunceller()
-        Dim k = Yeni()
+        Dim k = Anahtar()
         Dim frm = DoluTakim(k)
         Dim onceki = TestOrtam.Calistir("SELECT MAX(TAKFISEVRAKNO) FROM " & TAL & "TAKFIS WHERE TAKFISEVRAKNO LIKE 'TAK-%'")
         Dim beklenen = "TAK-" & (If(IsDBNull(onceki), 0, CInt(onceki.ToString.Substring(4))) + 1).ToString("000000")
@@ -499,7 +450,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
     ' quotation of another customer, and "no" to the question.
     <Fact>
     Public Sub TakimTeklifi_KaydetKontrolleriYazmadanDurur()
-        Dim k = Yeni()
+        Dim k = Anahtar()
         Dim frm = DoluTakim(k)
         Dim sayi = Function() CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM " & TAL & "TAKFIS WHERE TAKFISCARKOD=@p0", k))
 
@@ -507,7 +458,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Tikla(frm, "BarButtonItem1")
         Assert.Contains("Lütfen Takım Teklifini Prosesli/Düz Teklif İle Eşleştiriniz ...", TestOrtam.Mesajlar)
 
-        Dim baska = Yeni()
+        Dim baska = Anahtar()
         Teklif(baska)
         frm.txttalepno.Text = "TKL-" & baska
         TestOrtam.Cevapla(DialogResult.OK)
@@ -529,7 +480,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
     ' Job 8: "Teklif Listesi" lists saved set quotations; the pick loads it into the form and closes.
     <Fact>
     Public Sub TakimTeklifListesi_SecilenTeklifFormaYuklenir()
-        Dim k = Yeni()
+        Dim k = Anahtar()
         Dim refNo = CInt(TestOrtam.Calistir("INSERT INTO " & TAL & "TAKFIS (TAKFISTAR,TAKFISEVRAKNO,TAKFISKARTTIPI,TAKFISCARKOD,TAKFISCARUNVAN,TAKFISTEKLIFNO,TAKFISTERMINTAR,
 TAKFISODEMETIPI,TAKFISVADETAR,TAKFISTESLIMATSEKLI,TAKFISDOVTURU,TAKFISDOVFIYAT,TAKFISMALTOP,TAKFISKDVTOP,TAKFISGENTOP)
 VALUES ('2025-01-10','LST-' + @p1,'Kayıtlı',@p0,'Liste Ltd.','TKL-' + @p0,'2025-02-20','Çek','2025-03-31','Fabrika Teslim','TL',1,150,30,180) SELECT SCOPE_IDENTITY()", k, k.Substring(0, 5)))
@@ -539,13 +490,12 @@ VALUES ('2025-01-10','LST-' + @p1,'Kayıtlı',@p0,'Liste Ltd.','TKL-' + @p0,'202
         Dim frm As New frm_teklif_takim
         frm.yeni_takim_teklifi()
         frm.Show()
-        Dim d As New Dialog(Of frm_tekliftakim_list)(Sub(l)
-                                                         Dim gv = Al(Of GridView)(l, "GridView1")
-                                                         gv.FocusedRowHandle = Satir(gv, "TAKFISREFNO", refNo)
-                                                         Cagir(l, "GridControl1_KeyDown", Al(Of Object)(l, "GridControl1"), New KeyEventArgs(Keys.Enter))
-                                                     End Sub)
-        Tikla(frm, "BarButtonItem5")
-        d.Bitti()
+        Assert.NotNull(Diyalog(Of frm_tekliftakim_list)(Sub() Tikla(frm, "BarButtonItem5"),
+                                                        Sub(l)
+                                                            Dim gv = Al(Of GridView)(l, "GridView1")
+                                                            gv.FocusedRowHandle = Satir(gv, "TAKFISREFNO", refNo)
+                                                            Cagir(l, "GridControl1_KeyDown", Al(Of Object)(l, "GridControl1"), New KeyEventArgs(Keys.Enter))
+                                                        End Sub))
         Assert.False(Application.OpenForms.OfType(Of frm_tekliftakim_list).Any)
         Assert.Equal(refNo.ToString, frm.txtrefno.Text)
         Assert.Equal("Liste Ltd.", frm.txtcarunvan.Text)
@@ -560,32 +510,28 @@ VALUES ('2025-01-10','LST-' + @p1,'Kayıtlı',@p0,'Liste Ltd.','TKL-' + @p0,'202
     ' Job 8: customer cards (new candidate, new customer, this customer), export of the lines, close with the question.
     <Fact>
     Public Sub TakimTeklifi_MusteriKartlariDisaAktarmaVeKapatmaSorusu()
-        Dim k = Yeni()
+        Dim k = Anahtar()
         Dim frm = DoluTakim(k)
-        Dim aday As New Dialog(Of FrmCariKart)(Sub(c)
+        Assert.NotNull(Diyalog(Of FrmCariKart)(Sub() Tikla(frm, "BarButtonItem12"),
+                                               Sub(c)
                                                    Assert.Equal(Moduller.Ihracat, c.Modul)
                                                    Assert.True(c.Aday)
-                                               End Sub)
-        Tikla(frm, "BarButtonItem12")
-        aday.Bitti()
-        Dim yeniKart As New Dialog(Of FrmCariKart)(Sub(c)
-                                                       Assert.Equal(Moduller.Taldelor, c.Modul)
-                                                       Assert.False(c.Aday)
-                                                   End Sub)
-        Tikla(frm, "BarButtonItem13")
-        yeniKart.Bitti()
-        Dim bu As New Dialog(Of FrmCariKart)(Sub(c) Assert.Equal("Takım Ltd.", c.Alan("CARUNVAN").Text))
-        Tikla(frm, "BarButtonItem11")
-        bu.Bitti()
+                                               End Sub))
+        Assert.NotNull(Diyalog(Of FrmCariKart)(Sub() Tikla(frm, "BarButtonItem13"),
+                                               Sub(c)
+                                                   Assert.Equal(Moduller.Taldelor, c.Modul)
+                                                   Assert.False(c.Aday)
+                                               End Sub))
+        Assert.NotNull(Diyalog(Of FrmCariKart)(Sub() Tikla(frm, "BarButtonItem11"),
+                                               Sub(c) Assert.Equal("Takım Ltd.", c.Alan("CARUNVAN").Text)))
 
         Dim gc = Al(Of DevExpress.XtraEditors.GroupControl)(frm, "GroupControl2")
         Dim dosya = Path.Combine(Path.GetTempPath(), "takim" & k & ".csv")
-        Dim ex As New Dialog(Of ObredexForms.FrmExport)(Sub(x)
-                                                            Assert.Equal("Takım Teklifi Kalemleri", x.Baslik)
-                                                            x.Aktar(dosya)
-                                                        End Sub)
-        gc.RaiseCustomButtonClick(gc.CustomHeaderButtons.Cast(Of DevExpress.XtraEditors.ButtonPanel.IBaseButton).Single(Function(b) b.Properties.GroupIndex = 4))
-        ex.Bitti()
+        Assert.NotNull(Diyalog(Of ObredexForms.FrmExport)(Sub() gc.RaiseCustomButtonClick(gc.CustomHeaderButtons.Cast(Of DevExpress.XtraEditors.ButtonPanel.IBaseButton).Single(Function(b) b.Properties.GroupIndex = 4)),
+                                                          Sub(x)
+                                                              Assert.Equal("Takım Teklifi Kalemleri", x.Baslik)
+                                                              x.Aktar(dosya)
+                                                          End Sub))
         Assert.Contains("Set A", File.ReadAllText(dosya))
 
         TestOrtam.Cevapla(DialogResult.Cancel)
