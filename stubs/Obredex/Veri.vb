@@ -6,14 +6,19 @@ Namespace ObredexVeri
             Return New SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
         End Function
 
+        ' The SQL on the connection, with its parameters given as name, value, name, value, ...
+        Private Function Komut(sql As String, cnn As SqlConnection, p() As Object) As SqlCommand
+            Dim cmd As New SqlCommand(sql, cnn)
+            For i = 0 To p.Length - 2 Step 2
+                cmd.Parameters.AddWithValue(CStr(p(i)), If(p(i + 1), DBNull.Value))
+            Next
+            Return cmd
+        End Function
+
         Friend Function Tablo(sql As String, ParamArray p() As Object) As DataTable
             Using cnn = Baglanti()
-                Dim cmd As New SqlCommand(sql, cnn)
-                For i = 0 To p.Length - 2 Step 2
-                    cmd.Parameters.AddWithValue(CStr(p(i)), If(p(i + 1), DBNull.Value))
-                Next
                 Dim dt As New DataTable
-                Call New SqlDataAdapter(cmd).Fill(dt)
+                Call New SqlDataAdapter(Komut(sql, cnn, p)).Fill(dt)
                 Return dt
             End Using
         End Function
@@ -68,11 +73,7 @@ Namespace ObredexVeri
         Friend Function Calistir(sql As String, ParamArray p() As Object) As Integer
             Using cnn = Baglanti()
                 cnn.Open()
-                Dim cmd As New SqlCommand(sql, cnn)
-                For i = 0 To p.Length - 2 Step 2
-                    cmd.Parameters.AddWithValue(CStr(p(i)), If(p(i + 1), DBNull.Value))
-                Next
-                Return cmd.ExecuteNonQuery()
+                Return Komut(sql, cnn, p).ExecuteNonQuery()
             End Using
         End Function
 
