@@ -6,7 +6,8 @@ Module Program
     Sub Main()
         Application.EnableVisualStyles()
         Dim ayar = My.Settings
-        ObredexCommon.Islemler.Giris(ayar.ConnectionString, ayar.SirketName, ayar.TaldelorName, ayar.LantekName, ayar.KulKod, ayar.LayoutPath, ayar.CustomerFilePath, ayar.MailHost, ayar.MailPort)
+        ' The screens add "\" & ... to the folders, which Mono maps only in a full path.
+        ObredexCommon.Islemler.Giris(ayar.ConnectionString, ayar.SirketName, ayar.TaldelorName, ayar.LantekName, ayar.KulKod, IO.Path.GetFullPath(ayar.LayoutPath), IO.Path.GetFullPath(ayar.CustomerFilePath), ayar.MailHost, ayar.MailPort)
         Islemler.MdiForm = New FrmAna
         Application.Run(Islemler.MdiForm)
     End Sub
@@ -22,7 +23,7 @@ Public Class FrmAna
         Size = New Size(1280, 860)
         WindowState = FormWindowState.Maximized
         Ekle("Teklif Listesi", Function() New FrmListTeklifDuz(False))
-        Ekle("Takım Teklifi", Function() New frm_teklif_takim)
+        Ekle("Takım Teklifi", AddressOf YeniTakimTeklifi)
         Ekle("Kg Fiyatlı Teklif", Function() New frm_teklif_agirlik)
         Ekle("Maliyet Teklifi", Function() New frm_teklif_maliyet)
         Ekle("Müşteri Talebi", AddressOf YeniTalep)
@@ -49,10 +50,25 @@ Public Class FrmAna
         Return frm
     End Function
 
-    ' The nesting order's constructor needs the customer order's reference number.
+    Private Function YeniTakimTeklifi() As Form
+        Dim frm As New frm_teklif_takim
+        frm.yeni_takim_teklifi()
+        Return frm
+    End Function
+
+    ' The nesting order's constructor needs the reference number of a customer order that exists.
     Private Function NestingEmri() As Form
         Dim refNo As Integer
         If Not Integer.TryParse(InputBox("Sipariş Referans No", Text), refNo) Then Return Nothing
+        Using cnn As New SqlClient.SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
+            Dim cmd As New SqlClient.SqlCommand("select count(*) from SIPFIS WITH(NOLOCK) WHERE SIPFISREFNO=@SipFisRefNo", cnn)
+            cmd.Parameters.AddWithValue("@SipFisRefNo", refNo)
+            cnn.Open()
+            If CInt(cmd.ExecuteScalar) = 0 Then
+                Call New ObredexCommon.Obredex.Editors.Messages(ObredexCommon.Islemler.ApplicationName).Mesaj("Sipariş Bulunamadı ...", True)
+                Return Nothing
+            End If
+        End Using
         Return New FrmPlanlamaNestingEmri(refNo)
     End Function
 End Class

@@ -36,5 +36,18 @@ Public Class BaslangicTests
         ana.Menuler.Items(6).PerformClick()
         Assert.IsType(Of FrmLantekMakine)(ana.MdiChildren.Last)
         ana.MdiChildren.Last.Close()
+        ' the set quotation opens as a new one; an order that doesn't exist opens nothing
+        ana.Menuler.Items(1).PerformClick()
+        Assert.Equal(51, CType(ana.MdiChildren.Last, frm_teklif_takim).GridView1.DataRowCount)
+        ana.MdiChildren.Last.Close()
+        TestOrtam.Cevapla(DialogResult.OK)
+        Dim sayi = ana.MdiChildren.Length
+        TestOrtam.Diyalog(Of Form)(Sub() ana.Menuler.Items(8).PerformClick(),
+                                   Sub(d)
+                                       d.Controls.OfType(Of TextBox).Single.Text = "987654321"
+                                       d.AcceptButton.PerformClick()
+                                   End Sub)
+        Assert.Contains("Sipariş Bulunamadı ...", TestOrtam.Mesajlar)
+        Assert.Equal(sayi, ana.MdiChildren.Length)
     End Sub
 End Class
