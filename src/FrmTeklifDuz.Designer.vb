@@ -74,6 +74,10 @@ Partial Class FrmTeklifDuz
         Me.txtkdvtop = New DevExpress.XtraEditors.TextEdit()
         Me.LabelControl20 = New DevExpress.XtraEditors.LabelControl()
         Me.txtgentoplam = New DevExpress.XtraEditors.TextEdit()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
+        Me.Bar1 = New DevExpress.XtraBars.Bar()
+        Me.BarButtonItem1 = New DevExpress.XtraBars.BarButtonItem()
+        Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
         CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupControl1.SuspendLayout()
         CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -102,6 +106,7 @@ Partial Class FrmTeklifDuz
         CType(Me.txttoplam.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtkdvtop.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtgentoplam.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'GroupControl1
@@ -186,7 +191,7 @@ Partial Class FrmTeklifDuz
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn1, Me.GridColumn2, Me.GridColumn3, Me.GridColumn4, Me.GridColumn5, Me.GridColumn6, Me.GridColumn7, Me.GridColumn8, Me.GridColumn9})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
-        Me.GridView1.OptionsBehavior.Editable = False
+        Me.GridView1.OptionsView.NewItemRowPosition = DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.Bottom
         Me.GridView1.OptionsView.ShowGroupPanel = False
         '
         'GridColumn1
@@ -234,6 +239,7 @@ Partial Class FrmTeklifDuz
         Me.GridColumn6.Caption = "Tutar"
         Me.GridColumn6.FieldName = "TEKHARTUTAR"
         Me.GridColumn6.Name = "GridColumn6"
+        Me.GridColumn6.OptionsColumn.AllowEdit = False
         Me.GridColumn6.Visible = True
         Me.GridColumn6.VisibleIndex = 5
         '
@@ -542,6 +548,40 @@ Partial Class FrmTeklifDuz
         Me.txtgentoplam.Size = New System.Drawing.Size(135, 20)
         Me.txtgentoplam.TabIndex = 39
         '
+        'BarManager1
+        '
+        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar1})
+        Me.BarManager1.DockControls.Add(Me.barDockControlTop)
+        Me.BarManager1.Form = Me
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.BarButtonItem1})
+        Me.BarManager1.MainMenu = Me.Bar1
+        Me.BarManager1.MaxItemId = 1
+        '
+        'Bar1
+        '
+        Me.Bar1.BarName = "Main menu"
+        Me.Bar1.DockCol = 0
+        Me.Bar1.DockRow = 0
+        Me.Bar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
+        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(DevExpress.XtraBars.BarLinkUserDefines.PaintStyle, Me.BarButtonItem1, DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph)})
+        Me.Bar1.Text = "Main menu"
+        '
+        'BarButtonItem1
+        '
+        Me.BarButtonItem1.Caption = "Kaydet"
+        Me.BarButtonItem1.Id = 0
+        Me.BarButtonItem1.ImageOptions.Image = My.Resources.Resources.save_16x16
+        Me.BarButtonItem1.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F2)
+        Me.BarButtonItem1.Name = "BarButtonItem1"
+        '
+        'barDockControlTop
+        '
+        Me.barDockControlTop.CausesValidation = False
+        Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.barDockControlTop.Location = New System.Drawing.Point(0, 0)
+        Me.barDockControlTop.Manager = Me.BarManager1
+        Me.barDockControlTop.Size = New System.Drawing.Size(1000, 24)
+        '
         'FrmTeklifDuz
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -550,6 +590,7 @@ Partial Class FrmTeklifDuz
         Me.Controls.Add(Me.GroupControl2)
         Me.Controls.Add(Me.PanelControl1)
         Me.Controls.Add(Me.GroupControl1)
+        Me.Controls.Add(Me.barDockControlTop)
         Me.Name = "FrmTeklifDuz"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Düz Teklif"
@@ -583,6 +624,7 @@ Partial Class FrmTeklifDuz
         CType(Me.txttoplam.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtkdvtop.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtgentoplam.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
@@ -640,4 +682,8 @@ Partial Class FrmTeklifDuz
     Friend WithEvents txtkdvtop As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtgentoplam As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
 End Class

@@ -191,6 +191,98 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Equal(0, Al(Of GridView)(pro, "GridView1").DataRowCount)
     End Sub
 
+    ' FrmTeklifDuz opened as "Teklif Oluştur" does: refused without a customer; two lines saved with a
+    ' number, shown by the list after Yenile and reopened whole; an edit saved with F2 updates it.
+    <Fact>
+    Public Sub TeklifDuz_KaydetListedenGeriAcilirDuzenlemeGunceller()
+        Dim k = Anahtar()
+        Cari(k, "Kayıt Ltd.")
+        Dim frm As New FrmTeklifDuz(1)
+        frm.Yeni_teklifduz(2)
+        frm.Carigetir_teklif(k, "Kayıtlı")
+        frm.txttalepno.Text = "TLP-" & k
+        frm.txtteslimtar.Text = "20.02.2025"
+        frm.Show()
+        frm.txtodemesekli.Text = "Çek"
+        frm.txtnot.Text = "not " & k
+        Dim gv = Al(Of GridView)(frm, "GridView1")
+        For Each s In {New Object() {"Sac", 2, 50D}, New Object() {"Boru", 3, 10D}}
+            gv.AddNewRow()
+            gv.SetRowCellValue(gv.FocusedRowHandle, "TEKHARSTKCINS", s(0))
+            gv.SetRowCellValue(gv.FocusedRowHandle, "TEKHARMIKTAR", s(1))
+            gv.SetRowCellValue(gv.FocusedRowHandle, "TEKHARFIYAT", s(2))
+        Next
+        Assert.Equal(156D, CDec(frm.txtgentoplam.Text))
+        frm.txtcarkod.Text = ""
+        Tikla(frm, "BarButtonItem1")
+        Assert.Equal({"Lütfen Müşteri Seçimi Yapınız ..."}, TestOrtam.Mesajlar)
+        frm.txtcarkod.Text = k
+        Dim lst = Liste()
+        Tikla(frm, "BarButtonItem1")
+        Assert.Contains("Kayıt İşlemi Başarıyla Tamamlanmıştır ...", TestOrtam.Mesajlar)
+        Dim refNo = CInt(frm.txtrefno.Text)
+        Assert.StartsWith("TEK-", frm.txtevrakno.Text)
+
+        Tikla(lst, "BarButtonItem8")
+        Assert.Equal(156D, CDec(Odakla(lst, refNo).GetFocusedRowCellValue("TEKFISGENTOPLAM")))
+        Tikla(lst, "BarButtonItem2")
+        Dim acilan = Application.OpenForms.OfType(Of FrmTeklifDuz).Last
+        For Each ad In {"txtevrakno", "txttarih", "txtcarkod", "txtcarunvan", "txtkarttipi", "txtcaryetkili", "txttalepno", "txtteslimtar", "txtodemesekli", "txtdovkod", "txtnot", "txttoplam", "txtgentoplam"}
+            Assert.Equal(Al(Of Control)(frm, ad).Text, Al(Of Control)(acilan, ad).Text)
+        Next
+        Dim agv = Al(Of GridView)(acilan, "GridView1")
+        Assert.Equal({"Sac", "Boru"}, Enumerable.Range(0, agv.DataRowCount).Select(Function(i) agv.GetRowCellValue(i, "TEKHARSTKCINS").ToString).ToArray)
+        Assert.Equal(30D, CDec(agv.GetRowCellValue(1, "TEKHARTUTAR")))
+
+        agv.FocusedRowHandle = 1
+        Cagir(acilan, "GridControl1_KeyDown", Al(Of Object)(acilan, "GridControl1"), New KeyEventArgs(Keys.Delete))
+        agv.SetRowCellValue(0, "TEKHARMIKTAR", 4)
+        Assert.True(Al(Of BarManager)(acilan, "BarManager1").ProcessShortcut(Keys.F2))
+        Assert.Equal(refNo.ToString, acilan.txtrefno.Text)
+        Dim fis = TestOrtam.Tablo("SELECT * FROM " & TAL & "TSACTEKFIS WHERE TEKFISCARKOD=@p0", k)
+        Assert.Equal(1, fis.Rows.Count)
+        Assert.Equal(frm.txtevrakno.Text, fis.Rows(0)("TEKFISEVRAKNO"))
+        Assert.Equal(200D, CDec(fis.Rows(0)("TEKFISTOPTUTAR2")))
+        Assert.Equal("ADMIN", fis.Rows(0)("TEKFISEKLEYEN"))
+        Assert.Equal(200D, CDec(TestOrtam.Calistir("SELECT SUM(TEKHARTUTAR) FROM " & TAL & "TSACTEKHAR WHERE TEKHARREFNO=@p0", refNo)))
+    End Sub
+
+    ' A save with a plan number locks that plan (its Kaydet refuses); the plan's "linked quotation"
+    ' opens the quotation, and the quotation opened shows its plan.
+    <Fact>
+    Public Sub TeklifDuz_PlanNumarasiPlaniKilitlerPlandanAcilir()
+        Dim k = Anahtar()
+        Cari(k)
+        Dim plan = CInt(TestOrtam.Calistir("SELECT ISNULL(MAX(PLNTEKREFNO),0)+1 FROM LANTEK..TSACPLNTEK"))
+        TestOrtam.Calistir("INSERT INTO LANTEK..TSACPLNTEK(PLNTEKREFNO,PLNTEKSIRANO,PLNTEKISLEM,PLNTEKDURUM,PLNTEKCARKOD,PLNTEKTAR) VALUES(@p0,1,'LAZER','Oluşturuldu',@p1,@p2)", plan, k, Now)
+        Dim frm As New FrmTeklifDuz(2)
+        frm.Yeni_teklifduz(2)
+        frm.Carigetir_teklif(k, "Kayıtlı")
+        frm.txtplanlamaid.Text = plan.ToString
+        frm.Show()
+        Dim gv = Al(Of GridView)(frm, "GridView1")
+        gv.AddNewRow()
+        gv.SetRowCellValue(0, "TEKHARPROSES", "Lazer")
+        Tikla(frm, "BarButtonItem1")
+        Dim refNo = CInt(frm.txtrefno.Text)
+
+        Dim p As New frm_planlama_teklif
+        p.Show()
+        p.Eski_planlama_teklif(plan)
+        TestOrtam.Cevapla(DialogResult.OK)
+        p.BarButtonItem1.PerformClick()
+        Assert.Equal({"Teklif Oluşturulmuş Değişiklik Yapılamaz ..."}, TestOrtam.Mesajlar)
+        Assert.NotNull(Diyalog(Of FrmTeklifDuz)(Sub() p.BarButtonItem9.PerformClick(),
+                                                Sub(t)
+                                                    Assert.Equal(refNo.ToString, t.txtrefno.Text)
+                                                    Assert.Equal("Prosesli Teklif", t.Text)
+                                                End Sub))
+        Dim acilan As New FrmTeklifDuz
+        acilan.Eski_teklifduz(refNo)
+        Assert.Equal(plan.ToString, acilan.txtplanlamaid.Text)
+        acilan.Dispose()
+    End Sub
+
     ' FrmTeklifDuz's customer lookup: a candidate comes from SATKART; an unknown code or quotation says so.
     <Fact>
     Public Sub TeklifDuz_AdayMusteriSatkarttan_BilinmeyenKodVeTeklifUyarir()
