@@ -485,13 +485,15 @@ Public Class LantekTests
         Dim k = Anahtar()
         Dim id = TeklifYaz(k, TalepYaz(k, 0))
         Dim teklif As New FrmLantekTeklif(id)
+        teklif.Show()
+        teklif.XtraTabControl1.SelectedTabPage = teklif.XtraTabPage6
         Dim dosya = Path.Combine(TestOrtam.Klasor, "ozet" & k & ".csv")
         Diyalog(Of ObredexForms.FrmExport)(Sub() teklif.DışaVerToolStripMenuItem.PerformClick(),
                                            Sub(f)
                                                f.txtDosya.Text = dosya
                                                f.btnAktar.PerformClick()
                                            End Sub)
-        Assert.Contains("ST37", File.ReadAllText(dosya))
+        Assert.StartsWith("Kalite;İşlem;Kalınlık;Toplam Süre;Miktar;Net;Brüt" & Environment.NewLine & "ST37;LAZER1;3;240;8;20,00;25,00", File.ReadAllText(dosya))
 
         Dim ihtiyac As DataTable = Nothing
         Diyalog(Of FrmListLantekIhtiyac)(Sub() teklif.btnsacihtiyaclist.PerformClick(),

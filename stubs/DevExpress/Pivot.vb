@@ -92,6 +92,7 @@ Namespace DevExpress.XtraPivotGrid
             _grid.BackgroundColor = SystemColors.Window
             AddHandler _grid.DataError, Sub(s, e) e.ThrowException = False
             AddHandler _grid.CellFormatting, AddressOf Grid_CellFormatting
+            AddHandler _grid.DataBindingComplete, AddressOf Grid_DataBindingComplete
             Controls.Add(_grid)
         End Sub
 
@@ -152,7 +153,9 @@ Namespace DevExpress.XtraPivotGrid
             _dataFields = AreaFields(PivotArea.DataArea)
             Dim t As New DataTable()
             For Each f In rowF
-                t.Columns.Add("R" & t.Columns.Count, GetType(Object)).Caption = f.GetCaption()
+                Dim rc = t.Columns.Add("R" & t.Columns.Count, GetType(Object))
+                rc.Caption = f.GetCaption()
+                rc.ExtendedProperties("field") = f
             Next
             Dim rows = SourceRows()
             Dim key = Function(r As Func(Of String, Object), fs As List(Of PivotGridField)) String.Join(ChrW(1), fs.Select(Function(f) Convert.ToString(r(f.FieldName))))
@@ -196,16 +199,22 @@ Namespace DevExpress.XtraPivotGrid
             _grid.Columns.Clear()
             _grid.AutoGenerateColumns = True
             _grid.DataSource = t
+            _grid.ColumnHeadersVisible = True
+        End Sub
+
+        ' The grid makes its columns when it binds (a pivot on a tab not yet shown binds later): head each
+        ' with its field's caption and keep the field for the cell format.
+        Private Sub Grid_DataBindingComplete(sender As Object, e As EventArgs)
+            Dim t = TryCast(_grid.DataSource, DataTable)
+            If t Is Nothing Then Return
             For Each dc As DataColumn In t.Columns
                 Dim gc = _grid.Columns(dc.ColumnName)
                 If gc Is Nothing Then Continue For
                 gc.HeaderText = dc.Caption
                 Dim f = TryCast(dc.ExtendedProperties("field"), PivotGridField)
-                If f Is Nothing AndAlso dc.Ordinal < rowF.Count Then f = rowF(dc.Ordinal)
                 If f IsNot Nothing Then gc.Width = Math.Max(f.Width, f.MinWidth)
                 gc.Tag = f
             Next
-            _grid.ColumnHeadersVisible = True
         End Sub
 
         Private Sub Grid_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
