@@ -169,7 +169,7 @@ Namespace DevExpress.XtraLayout
                 host.Controls.Add(box)
                 box.SendToBack()
                 For Each it In g.Items
-                    PlaceItem(it, box, New Point(-g.Location.X + 0, -g.Location.Y + 0), g)
+                    PlaceItem(it, box, box.DisplayRectangle.Location, g)
                 Next
                 Return
             End If
