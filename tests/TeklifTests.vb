@@ -300,7 +300,9 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
 
         Dim duzen = Path.Combine(Environment.CurrentDirectory, "users", "ADMIN_teklif_dockpanel2")
         If File.Exists(duzen) Then File.Delete(duzen)
-        Cagir(frm, "DockManager1_DestroyAutoHideContainer", Al(Of Object)(frm, "DockManager1"), Nothing)
+        Dim panel = Al(Of DevExpress.XtraBars.Docking.DockPanel)(frm, "DockPanel2")
+        panel.Visibility = DevExpress.XtraBars.Docking.DockVisibility.AutoHide
+        panel.Visibility = DevExpress.XtraBars.Docking.DockVisibility.Visible
         Assert.Contains("DockPanel2", File.ReadAllText(duzen))
     End Sub
 

@@ -92,6 +92,7 @@ Namespace DevExpress.XtraBars.Docking
     Public Enum DockVisibility
         Visible = 0
         Hidden = 1
+        AutoHide = 2
     End Enum
 
     Partial Public Class CustomHeaderButtonImageOptions
@@ -123,7 +124,7 @@ Namespace DevExpress.XtraBars.Docking
         Public Property Image As Image
     End Class
 
-    ' A docked panel with its caption (and close button) on top.
+    ' A docked panel with its caption (pin and close buttons) on top; auto-hidden, it shrinks to its caption.
     Partial Public Class DockPanel
         Inherits Panel
         Public Event CustomButtonClick As DevExpress.XtraBars.Docking2010.ButtonEventHandler
@@ -131,6 +132,8 @@ Namespace DevExpress.XtraBars.Docking
         Private ReadOnly _caption As New Label() With {.Dock = Windows.Forms.DockStyle.Fill, .TextAlign = ContentAlignment.MiddleLeft, .ForeColor = SystemColors.ActiveCaptionText}
         Private ReadOnly _buttons As New FlowLayoutPanel() With {.Dock = Windows.Forms.DockStyle.Right, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False, .Margin = Padding.Empty}
         Private ReadOnly _close As New Button() With {.Text = "x", .Size = New Size(20, 20), .FlatStyle = FlatStyle.Flat, .Margin = New Padding(1), .Padding = Padding.Empty, .TabStop = False, .Font = New Font(FontFamily.GenericSansSerif, 7.0F)}
+        Private ReadOnly _pin As New Button() With {.Text = "-", .Size = New Size(20, 20), .FlatStyle = FlatStyle.Flat, .Margin = New Padding(1), .Padding = Padding.Empty, .TabStop = False, .Font = New Font(FontFamily.GenericSansSerif, 7.0F)}
+        Private _pinnedSize As Size
         Private _dock As DockingStyle = DockingStyle.Left
         Private _visibility As DockVisibility = DockVisibility.Visible
         Private _tabs As TabControl
@@ -140,9 +143,11 @@ Namespace DevExpress.XtraBars.Docking
         Public Sub New()
             _captionBar.Controls.Add(_caption)
             _captionBar.Controls.Add(_buttons)
+            _buttons.Controls.Add(_pin)
             _buttons.Controls.Add(_close)
             Controls.Add(_captionBar)
             AddHandler _close.Click, Sub(s, e) Close()
+            AddHandler _pin.Click, Sub(s, e) Visibility = If(_visibility = DockVisibility.AutoHide, DockVisibility.Visible, DockVisibility.AutoHide)
             AddHandler CustomHeaderButtons.CollectionChanged, Sub(s, e) RebuildButtons()
             MyBase.Dock = Windows.Forms.DockStyle.Left
             Width = 200
@@ -206,9 +211,17 @@ Namespace DevExpress.XtraBars.Docking
             End Get
             Set(value As DockVisibility)
                 If _visibility = value Then Return
+                Dim pinnedBack = _visibility = DockVisibility.AutoHide
+                If pinnedBack Then Size = _pinnedSize
                 _visibility = value
                 MyBase.Visible = value <> DockVisibility.Hidden
+                _pin.Text = If(value = DockVisibility.AutoHide, "+", "-")
+                If value = DockVisibility.AutoHide Then
+                    _pinnedSize = Size
+                    If Dock = DockingStyle.Top OrElse Dock = DockingStyle.Bottom Then Height = _captionBar.Height Else Width = _buttons.Width
+                End If
                 If _container IsNot Nothing Then _container.SyncChildren()
+                If pinnedBack AndAlso Manager IsNot Nothing Then Manager.OnDestroyAutoHideContainer()
             End Set
         End Property
         Public Overloads Sub Show()
@@ -218,7 +231,7 @@ Namespace DevExpress.XtraBars.Docking
             Visibility = DockVisibility.Hidden
         End Sub
         Private Sub RebuildButtons()
-            For Each c In _buttons.Controls.Cast(Of Control)().Where(Function(x) x IsNot _close).ToList()
+            For Each c In _buttons.Controls.Cast(Of Control)().Where(Function(x) x IsNot _close AndAlso x IsNot _pin).ToList()
                 _buttons.Controls.Remove(c)
             Next
             For Each b In CustomHeaderButtons
@@ -354,6 +367,8 @@ Namespace DevExpress.XtraBars.Docking
             For Each p In RootPanels
                 p.Manager = Me
                 p.ArrangeChildren()
+                ' The form lays out its last-placed control first: a panel filling the rest goes after the edge panels.
+                If p.Dock = DockingStyle.Fill Then p.BringToFront()
             Next
             For Each p In Panels
                 p.Manager = Me
@@ -361,6 +376,10 @@ Namespace DevExpress.XtraBars.Docking
                     Dim b = p.Controls.OfType(Of Panel)().FirstOrDefault()
                 End If
             Next
+        End Sub
+        ' An auto-hidden panel pinned back destroys its auto-hide container.
+        Friend Sub OnDestroyAutoHideContainer()
+            RaiseEvent DestroyAutoHideContainer(Me, New AutoHideContainerEventArgs())
         End Sub
         ' Writes each panel's dock, size and visibility to an XML file.
         Public Sub SaveLayoutToXml(path As String)
