@@ -41,6 +41,8 @@ End Namespace
 
 Namespace ObredexCommon.Obredex.IO
     Public Class FileSystem
+        ''' <summary>The blank 16 x 16 placeholder that the program's own listing shows for a folder or file.</summary>
+        Private Shared ReadOnly Resim As Image = New Bitmap(16, 16)
         ''' <summary>
         ''' The subfolders (size 0, no extension) and then the files (size in KB) of path, in the
         ''' columns that Islemler.klasoryukle gives, so the same grid shows both.
@@ -55,10 +57,10 @@ Namespace ObredexCommon.Obredex.IO
             dt.Columns.Add("fullname", GetType(String))
             dt.Columns.Add("fullname2", GetType(String))
             For Each d In New DirectoryInfo(path).GetDirectories()
-                dt.Rows.Add(d.Name, 0D, d.CreationTime, "", Nothing, d.FullName, d.LastWriteTime.ToString)
+                dt.Rows.Add(d.Name, 0D, d.CreationTime, "", Resim, d.FullName, d.LastWriteTime.ToString)
             Next
             For Each f In New DirectoryInfo(path).GetFiles()
-                dt.Rows.Add(f.Name, CDec(f.Length / 1024), f.CreationTime, f.Extension, Nothing, f.FullName, f.LastWriteTime.ToString)
+                dt.Rows.Add(f.Name, CDec(f.Length / 1024), f.CreationTime, f.Extension, Resim, f.FullName, f.LastWriteTime.ToString)
             Next
             Return dt
         End Function
