@@ -284,7 +284,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Equal("Teklif Listesi", ex.Baslik)
         Dim dosya = Path.Combine(Path.GetTempPath(), "teklif" & k & ".csv")
         ex.Aktar(dosya)
-        Assert.Contains("Aktarılan " & k, File.ReadAllText(dosya))
+        Assert.Contains("Kayıtlı Müşteri;" & k & ";Aktarılan " & k, File.ReadAllText(dosya))
         ex.Close()
 
         Dim gc = Al(Of DevExpress.XtraEditors.GroupControl)(frm, "GroupControl1")

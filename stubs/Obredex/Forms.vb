@@ -60,7 +60,7 @@ Namespace ObredexForms
             End Try
         End Sub
 
-        ''' <summary>The captions and the rows' values as shown (grid view, or a pivot grid's summary grid), else the data source's.</summary>
+        ''' <summary>The captions and the rows' texts as shown (grid view, or a pivot grid's summary grid), else the data source's.</summary>
         Public Function Tablo() As List(Of String())
             Dim sonuc As New List(Of String())
             Dim k = Kaynak
@@ -74,8 +74,7 @@ Namespace ObredexForms
                 For i = 0 To CInt(k.DataRowCount) - 1
                     Dim satir As New List(Of String)
                     For Each c In kolonlar
-                        Dim v As Object = k.GetRowCellValue(i, CStr(c.FieldName))
-                        satir.Add(If(v Is Nothing OrElse IsDBNull(v), "", v.ToString))
+                        satir.Add(CStr(k.GetRowCellDisplayText(i, c)))
                     Next
                     sonuc.Add(satir.ToArray)
                 Next
