@@ -247,7 +247,8 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Equal("sipariş onaylandı", TestOrtam.Calistir("SELECT TEKAKTNOT FROM " & TAL & "TEKAKT WHERE TEKAKTREFNO=@p0 AND TEKAKTSIRANO=1", r))
     End Sub
 
-    ' Job 6: the customer card opens in the Firma module for card type 1, in the Cari module otherwise.
+    ' Job 6: the customer card opens in the Firma module for card type 1, in the Cari module otherwise;
+    ' the module alone picks the table, so a registered code under card type 2 is not found.
     <Fact>
     Public Sub MusteriKarti_KartTipineGoreFirmaYaDaCari()
         Dim k1 = Anahtar(), k2 = Anahtar()
@@ -255,6 +256,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         TestOrtam.Calistir("INSERT INTO SIRKET..SATKART (SATKOD,SATUNVAN,SATCALFLAG) VALUES (@p0,'Aday Ltd.',1)", k2)
         Dim r1 = Teklif(k1, kartTipi:=1)
         Dim r2 = Teklif(k2, kartTipi:=2)
+        Dim r3 = Teklif(k1, kartTipi:=2)
         Dim frm = Liste()
 
         Odakla(frm, r1)
@@ -271,6 +273,15 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
                                                    Assert.True(c.Aday)
                                                    Assert.Equal("Aday Ltd.", c.Alan("SATUNVAN").Text)
                                                End Sub))
+
+        Odakla(frm, r3)
+        TestOrtam.Cevapla(DialogResult.OK)
+        Assert.NotNull(Diyalog(Of FrmCariKart)(Sub() Tikla(frm, "BarButtonItem12"),
+                                               Sub(c)
+                                                   Assert.True(c.Aday)
+                                                   Assert.Equal("", c.Alan("SATUNVAN").Text)
+                                               End Sub))
+        Assert.Contains("Cari Kart Bulunamadı: " & k1, TestOrtam.Mesajlar)
     End Sub
 
     ' Job 7: export the list, the grid tools on GroupControl1, the dock layout under users/.

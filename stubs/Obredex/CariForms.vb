@@ -80,8 +80,8 @@ Namespace ObredexCariForms
     End Class
 
     ''' <summary>
-    ''' The customer card. The Satis and Ihracat modules keep candidates (SATKART), the others
-    ''' registered customers (CARKART); Eski_carkart finds a code in the other table too.
+    ''' The customer card. The Cari, Satis and Ihracat modules keep candidates (SATKART), the others
+    ''' registered customers (CARKART).
     ''' </summary>
     Public Class FrmCariKart
         Inherits Form
@@ -104,7 +104,7 @@ Namespace ObredexCariForms
             Kart = New Kart(Alanlar)
             btnKaydet = Buton(Me, "btnKaydet", "Kaydet")
             AddHandler Buton(Me, "btnKapat", "Kapat").Click, Sub() Close()
-            Kur(Modul = Moduller.Satis OrElse Modul = Moduller.Ihracat)
+            Kur({Moduller.Cari, Moduller.Satis, Moduller.Ihracat}.Contains(Modul))
         End Sub
 
         ''' <summary>True when the card shows a candidate (SATKART).</summary>
@@ -134,20 +134,15 @@ Namespace ObredexCariForms
 
         ''' <summary>Opens an empty card for a new customer.</summary>
         Public Sub Yeni_carkart()
-            Kur(Modul = Moduller.Satis OrElse Modul = Moduller.Ihracat)
+            Kur({Moduller.Cari, Moduller.Satis, Moduller.Ihracat}.Contains(Modul))
         End Sub
 
-        ''' <summary>Shows the customer with this code (looked up in both tables).</summary>
+        ''' <summary>Shows the customer with this code from the module's table.</summary>
         Public Sub Eski_carkart(kod As String)
-            Dim aday = Modul = Moduller.Satis OrElse Modul = Moduller.Ihracat
-            Kur(aday)
+            Kur({Moduller.Cari, Moduller.Satis, Moduller.Ihracat}.Contains(Modul))
             If Not Kart.Oku(kod) Then
-                Kur(Not aday)
-                If Not Kart.Oku(kod) Then
-                    Kur(aday)
-                    Vt.Msg.Mesaj("Cari Kart Bulunamadı: " & kod, True)
-                    Exit Sub
-                End If
+                Vt.Msg.Mesaj("Cari Kart Bulunamadı: " & kod, True)
+                Exit Sub
             End If
             Dim dt = Vt.Tablo("SELECT ADREMAIL1 FROM " & Islemler.SirketName & "..ADRESLER WHERE ADRMODUL=@m AND ADRKONU=1 AND ADRTIP=1 AND ADRKOD1=@kod AND ADRITEMNO=1",
                               "@m", AdresModul, "@kod", kod)
