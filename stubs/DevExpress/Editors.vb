@@ -1063,6 +1063,10 @@ Namespace DevExpress.XtraEditors
                 MyBase.Text = If(_showCaption, value, "")
             End Set
         End Property
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            If e.Control IsNot _header Then _header.SendToBack()
+        End Sub
         Private Sub RebuildHeader()
             _header.Controls.Clear()
             For Each b In CustomHeaderButtons
