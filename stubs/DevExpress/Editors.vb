@@ -393,7 +393,7 @@ Namespace DevExpress.XtraEditors
     ' ---------- popup editors ----------
     Partial Public Class PopupBaseEdit
         Inherits ButtonEdit
-        Private _drop As ToolStripDropDown
+        Private _drop As PopupDropDown
         Public Event Popup As EventHandler
         Public Event Closed As EventHandler
         Public Sub New()
@@ -432,7 +432,7 @@ Namespace DevExpress.XtraEditors
             Dim c = CreatePopupControl()
             If c Is Nothing Then Return
             ClosePopup()
-            _drop = New ToolStripDropDown() With {.AutoClose = True, .Padding = Padding.Empty}
+            _drop = New PopupDropDown() With {.AutoClose = True, .Padding = Padding.Empty}
             Dim host As New ToolStripControlHost(c) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = False, .Size = c.Size}
             _drop.Items.Add(host)
             AddHandler _drop.Closed, Sub(s, e)
@@ -452,6 +452,14 @@ Namespace DevExpress.XtraEditors
                 d.Dispose()
             End If
         End Sub
+        ' Mono keeps a shown drop-down as the keyboard's target until an item click lets it go: let it go when it closes.
+        Private Class PopupDropDown
+            Inherits ToolStripDropDown
+            Protected Overrides Sub OnClosed(e As ToolStripDropDownClosedEventArgs)
+                OnItemClicked(New ToolStripItemClickedEventArgs(Nothing))
+                MyBase.OnClosed(e)
+            End Sub
+        End Class
     End Class
 
     Partial Public Class LookUpEditBase
