@@ -166,6 +166,7 @@ Namespace DevExpress.XtraGrid
             AddHandler Grid.CurrentCellDirtyStateChanged, AddressOf Grid_DirtyStateChanged
             AddHandler Grid.SelectionChanged, AddressOf Grid_SelectionChanged
             AddHandler Grid.MouseDown, AddressOf Grid_MouseDown
+            AddHandler Grid.MouseUp, Sub(s, e) OnMouseUp(e)
             AddHandler Grid.DoubleClick, Sub(s, e) OnDoubleClick(e)
             AddHandler Grid.Click, Sub(s, e) OnClick(e)
             AddHandler Grid.KeyDown, Sub(s, e) OnKeyDown(e)
