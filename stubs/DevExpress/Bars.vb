@@ -630,9 +630,10 @@ Namespace DevExpress.XtraBars
                     End If
                 End If
                 If host Is Nothing Then Continue For
-                If b.DockStyle = BarDockStyle.Left OrElse b.DockStyle = BarDockStyle.Right Then
+                If b.DockStyle = BarDockStyle.Left OrElse b.DockStyle = BarDockStyle.Right OrElse (TypeOf host Is StandaloneBarDockControl AndAlso DirectCast(host, StandaloneBarDockControl).IsVertical) Then
                     b.Strip.Dock = DockStyle.Left
                     b.Strip.LayoutStyle = ToolStripLayoutStyle.VerticalStackWithOverflow
+                    b.Render() ' Mono stacks the items by the layout they were added under
                 Else
                     b.Strip.Dock = DockStyle.Top
                 End If
