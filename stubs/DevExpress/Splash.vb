@@ -1,4 +1,4 @@
-' Stand-in for the DevExpress WinForms controls (DevExpress.XtraSplashScreen, DevExpress.XtraWaitForm): wait forms as a small non-modal window that never blocks.
+' Stand-in for the DevExpress WinForms controls (DevExpress.XtraSplashScreen, DevExpress.XtraWaitForm, DevExpress.Utils.VisualEffects): wait forms as a small non-modal window that never blocks; a badge's text beside its tab page's caption.
 Imports System.ComponentModel
 
 Namespace DevExpress.XtraWaitForm
@@ -120,7 +120,17 @@ Namespace DevExpress.Utils.VisualEffects
         Control = 2
     End Enum
     Partial Public Class BadgeProperties
+        Friend Changed As Action
+        Private _text As String
         Public Property Text As String
+            Get
+                Return _text
+            End Get
+            Set(value As String)
+                _text = value
+                Changed?.Invoke()
+            End Set
+        End Property
         Public Property PaintStyle As Nullable(Of BadgePaintStyle)
         Public Property Location As Nullable(Of ContentAlignment)
     End Class
@@ -128,12 +138,35 @@ Namespace DevExpress.Utils.VisualEffects
         Inherits Component
         Public Property TargetElement As Object
         Public Property TargetElementRegion As TargetElementRegion
-        Public Property Visible As Boolean = True
+        Private _visible As Boolean = True
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(value As Boolean)
+                _visible = value
+                OnChanged()
+            End Set
+        End Property
+        Protected Overridable Sub OnChanged()
+        End Sub
     End Class
-    ' A badge: its text is put in the target page's tooltip while it is visible.
+    ' A badge: while it is visible its text follows the target page's caption, in brackets.
     Partial Public Class Badge
         Inherits AdornerElement
+        Private _shown As String = ""
+        Public Sub New()
+            Properties.Changed = AddressOf OnChanged
+        End Sub
         Public ReadOnly Property Properties As New BadgeProperties()
+        Protected Overrides Sub OnChanged()
+            Dim page = TryCast(TargetElement, TabPage)
+            If page Is Nothing Then Return
+            Dim caption = page.Text
+            If _shown <> "" AndAlso caption.EndsWith(_shown) Then caption = caption.Substring(0, caption.Length - _shown.Length)
+            _shown = If(Visible AndAlso Properties.Text <> "", " (" & Properties.Text & ")", "")
+            page.Text = caption & _shown
+        End Sub
     End Class
     Partial Public Class AdornerUIManager
         Inherits Component
