@@ -131,6 +131,7 @@ Namespace DevExpress.XtraGrid
 
         Friend ReadOnly Grid As New GridDisplay()
         Private ReadOnly _footer As New Label()
+        Private ReadOnly _groupPanel As New Label() With {.Dock = DockStyle.Top, .Height = 26, .TextAlign = ContentAlignment.MiddleLeft, .BackColor = SystemColors.ControlDark, .Text = "Drag a column header here to group by that column", .Visible = False}
         Private _ds As Object
         Private _mainView As BaseView
         Private _dirty As Boolean = True
@@ -155,6 +156,7 @@ Namespace DevExpress.XtraGrid
             _footer.Visible = False
             Controls.Add(Grid)
             Controls.Add(_footer)
+            Controls.Add(_groupPanel)
             AddHandler Grid.CurrentCellChanged, AddressOf Grid_CurrentCellChanged
             AddHandler Grid.CellValueChanged, AddressOf Grid_CellValueChanged
             AddHandler Grid.CellValueNeeded, AddressOf Grid_CellValueNeeded
@@ -288,6 +290,7 @@ Namespace DevExpress.XtraGrid
                     Grid.Columns.Add(dc)
                 Next
                 Grid.RowHeadersVisible = gv Is Nothing OrElse gv.OptionsView.ShowIndicator
+                _groupPanel.Visible = gv IsNot Nothing AndAlso gv.OptionsView.ShowGroupPanel
                 If gv IsNot Nothing AndAlso gv.IndicatorWidth > 20 Then Grid.RowHeadersWidth = gv.IndicatorWidth
                 If gv IsNot Nothing Then
                     Grid.ColumnHeadersVisible = gv.OptionsView.ShowColumnHeaders

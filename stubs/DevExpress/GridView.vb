@@ -36,7 +36,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
     End Enum
 
     Partial Public Class GridOptionsView
-        Public Property ShowGroupPanel As Boolean = True
+        Friend Changed As Action
+        Private _showGroupPanel As Boolean = True
+        Public Property ShowGroupPanel As Boolean
+            Get
+                Return _showGroupPanel
+            End Get
+            Set(value As Boolean)
+                _showGroupPanel = value
+                Changed?.Invoke()
+            End Set
+        End Property
         Public Property ShowFooter As Boolean
         Public Property ColumnAutoWidth As Boolean = True
         Public Property ShowAutoFilterRow As Boolean
@@ -134,6 +144,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Public Event RowStyle As EventHandler(Of RowStyleEventArgs)
         Public Event CustomDrawRowIndicator As EventHandler(Of RowIndicatorCustomDrawEventArgs)
+        Public Sub New()
+            OptionsView.Changed = Sub() GridControl?.RefreshDisplayLater()
+        End Sub
 
         Public ReadOnly Property OptionsView As New GridOptionsView()
         Public ReadOnly Property OptionsSelection As New GridOptionsSelection()
