@@ -304,12 +304,13 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Contains("DockPanel2", File.ReadAllText(duzen))
     End Sub
 
-    ' Job 8: a new set quotation has 51 empty lines; line amounts and totals with 20% VAT.
+    ' Job 8: a new set quotation has 51 empty lines, also when made again on the shown screen; line amounts and totals with 20% VAT.
     <Fact>
     Public Sub TakimTeklifi_Yeni51SatirTutarVeKdvliToplam()
         Dim frm As New frm_teklif_takim
         frm.yeni_takim_teklifi()
         frm.Show()
+        frm.yeni_takim_teklifi()
         Dim gv = Al(Of GridView)(frm, "GridView1")
         Assert.Equal(51, gv.DataRowCount)
         Assert.Equal("TL", frm.txtdovtip.Text)

@@ -189,6 +189,8 @@ Namespace DevExpress.XtraGrid
                 Return _ds
             End Get
             Set(value As Object)
+                ' Mono's grid would carry a new row being edited over to the new list and add rows to it from there.
+                GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(Grid, False)
                 _ds = value
                 Dim v = TryCast(_mainView, ColumnView)
                 If v IsNot Nothing Then v.SetDataSource(value, DataMember)
