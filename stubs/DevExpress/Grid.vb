@@ -131,6 +131,7 @@ Namespace DevExpress.XtraGrid
 
         Friend ReadOnly Grid As New GridDisplay()
         Private ReadOnly _footer As New Label()
+        Private ReadOnly _groupPanel As New Label() With {.Dock = DockStyle.Top, .Height = 26, .TextAlign = ContentAlignment.MiddleLeft, .BackColor = SystemColors.ControlDark, .Text = "Drag a column header here to group by that column", .Visible = False}
         Private _ds As Object
         Private _mainView As BaseView
         Private _dirty As Boolean = True
@@ -155,6 +156,7 @@ Namespace DevExpress.XtraGrid
             _footer.Visible = False
             Controls.Add(Grid)
             Controls.Add(_footer)
+            Controls.Add(_groupPanel)
             AddHandler Grid.CurrentCellChanged, AddressOf Grid_CurrentCellChanged
             AddHandler Grid.CellValueChanged, AddressOf Grid_CellValueChanged
             AddHandler Grid.CellValueNeeded, AddressOf Grid_CellValueNeeded
@@ -166,6 +168,7 @@ Namespace DevExpress.XtraGrid
             AddHandler Grid.CurrentCellDirtyStateChanged, AddressOf Grid_DirtyStateChanged
             AddHandler Grid.SelectionChanged, AddressOf Grid_SelectionChanged
             AddHandler Grid.MouseDown, AddressOf Grid_MouseDown
+            AddHandler Grid.MouseUp, Sub(s, e) OnMouseUp(e)
             AddHandler Grid.DoubleClick, Sub(s, e) OnDoubleClick(e)
             AddHandler Grid.Click, Sub(s, e) OnClick(e)
             AddHandler Grid.KeyDown, Sub(s, e) OnKeyDown(e)
@@ -186,6 +189,8 @@ Namespace DevExpress.XtraGrid
                 Return _ds
             End Get
             Set(value As Object)
+                ' Mono's grid would carry a new row being edited over to the new list and add rows to it from there.
+                GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(Grid, False)
                 _ds = value
                 Dim v = TryCast(_mainView, ColumnView)
                 If v IsNot Nothing Then v.SetDataSource(value, DataMember)
@@ -287,6 +292,7 @@ Namespace DevExpress.XtraGrid
                     Grid.Columns.Add(dc)
                 Next
                 Grid.RowHeadersVisible = gv Is Nothing OrElse gv.OptionsView.ShowIndicator
+                _groupPanel.Visible = gv IsNot Nothing AndAlso gv.OptionsView.ShowGroupPanel
                 If gv IsNot Nothing AndAlso gv.IndicatorWidth > 20 Then Grid.RowHeadersWidth = gv.IndicatorWidth
                 If gv IsNot Nothing Then
                     Grid.ColumnHeadersVisible = gv.OptionsView.ShowColumnHeaders
