@@ -503,14 +503,21 @@ Namespace DevExpress.XtraGrid
             Grid.Controls.Add(ed)
             AddHandler ed.Leave, Sub(s, a) CloseActiveEditor(True)
             AddHandler ed.KeyDown, AddressOf ActiveEditor_KeyDown
+            ' Tab and Enter reach the editor (not the grid behind it), which closes and moves on.
+            For Each k As Control In ed.Controls
+                AddHandler k.PreviewKeyDown, Sub(s, a) a.IsInputKey = a.IsInputKey OrElse a.KeyCode = Keys.Tab OrElse a.KeyCode = Keys.Enter
+            Next
             ed.Focus()
         End Sub
 
         Private Sub ActiveEditor_KeyDown(sender As Object, e As KeyEventArgs)
             RaiseEvent EditorKeyDown(sender, e)
-            If e.KeyCode = Keys.Enter Then
+            If e.KeyCode = Keys.Enter OrElse e.KeyCode = Keys.Tab Then
+                Dim ci = If(Grid.CurrentCell Is Nothing, -1, Grid.CurrentCell.ColumnIndex)
                 CloseActiveEditor(True)
                 Grid.Focus()
+                If e.KeyCode = Keys.Tab AndAlso ci >= 0 AndAlso ci + 1 < Grid.ColumnCount Then Grid.CurrentCell = Grid(ci + 1, Grid.CurrentCell.RowIndex)
+                e.Handled = True
             ElseIf e.KeyCode = Keys.Escape Then
                 CloseActiveEditor(False)
                 Grid.Focus()
