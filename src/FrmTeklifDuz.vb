@@ -214,24 +214,9 @@ Partial Public Class FrmTeklifDuz
                 SQL.CommandText = "DELETE FROM " & tal & "..LOCKTABLE WHERE LOCKMODUL=101"
                 SQL.ExecuteNonQuery()
                 If evrakno = "" Then
-                    SQL.CommandText = "DECLARE @KULKOD VARCHAR(40),@EVRNO AS INT
-SET @KULKOD='TEK'   + '-'
-SET  @EVRNO=(select  CAST(ISNULL(SUBSTRING(MAX(TEKFISEVRAKNO),LEN(@KULKOD)+1,LEN(MAX(TEKFISEVRAKNO))),0) AS INT)+1 
-froM " & tal & "..TSACTEKFIS WHERE TEKFISEVRAKNO LIKE @KULKOD + '%')
-SELECT CASE WHEN LEN(@EVRNO)=1 THEN	
-@KULKOD +  '00000' + CAST(@EVRNO AS varchar(10))
-WHEN LEN(@EVRNO)=2 THEN	
-@KULKOD +  '0000' + CAST(@EVRNO AS varchar(10))
-WHEN LEN(@EVRNO)=3 THEN	
-@KULKOD +  '000' + CAST(@EVRNO AS varchar(10))
-WHEN LEN(@EVRNO)=4 THEN	
-@KULKOD +  '00' + CAST(@EVRNO AS varchar(10))
-WHEN LEN(@EVRNO)=5 THEN	
-@KULKOD +  '0' + CAST(@EVRNO AS varchar(10))
-ELSE
-@KULKOD + CAST(@EVRNO AS varchar(10))
-END as EVRNO"
-                    evrakno = SQL.ExecuteScalar.ToString().Trim()
+                    ' TEK- and the highest number so far plus one, six digits, as the set quotation's TAK- numbers.
+                    SQL.CommandText = "SELECT MAX(TEKFISEVRAKNO) FROM " & tal & "..TSACTEKFIS WHERE TEKFISEVRAKNO LIKE 'TEK-%'"
+                    evrakno = "TEK-" & (CInt(Val(Mid(Convert.ToString(SQL.ExecuteScalar), 5))) + 1).ToString("000000")
                 End If
                 SQL.Parameters.AddWithValue("@TIP", TeklifTipi)
                 SQL.Parameters.AddWithValue("@TAR", If(txttarih.Text.Trim() = "", Now, CDate(txttarih.Text.Trim())))

@@ -131,8 +131,8 @@ Namespace DevExpress.XtraBars.Docking
         Private ReadOnly _captionBar As New Panel() With {.Dock = Windows.Forms.DockStyle.Top, .Height = 22, .BackColor = SystemColors.ActiveCaption}
         Private ReadOnly _caption As New Label() With {.Dock = Windows.Forms.DockStyle.Fill, .TextAlign = ContentAlignment.MiddleLeft, .ForeColor = SystemColors.ActiveCaptionText}
         Private ReadOnly _buttons As New FlowLayoutPanel() With {.Dock = Windows.Forms.DockStyle.Right, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False, .Margin = Padding.Empty}
-        Private ReadOnly _close As New Button() With {.Text = "x", .Size = New Size(20, 20), .FlatStyle = FlatStyle.Flat, .Margin = New Padding(1), .Padding = Padding.Empty, .TabStop = False, .Font = New Font(FontFamily.GenericSansSerif, 7.0F)}
-        Private ReadOnly _pin As New Button() With {.Text = "-", .Size = New Size(20, 20), .FlatStyle = FlatStyle.Flat, .Margin = New Padding(1), .Padding = Padding.Empty, .TabStop = False, .Font = New Font(FontFamily.GenericSansSerif, 7.0F)}
+        Private ReadOnly _close As New Button() With {.Text = "x", .Size = New Size(20, 20), .FlatStyle = FlatStyle.Flat, .Margin = New Padding(1), .Padding = Padding.Empty, .TabStop = False, .Font = DevExpress.XtraEditors.ButtonEdit.ButtonFont}
+        Private ReadOnly _pin As New Button() With {.Text = "-", .Size = New Size(20, 20), .FlatStyle = FlatStyle.Flat, .Margin = New Padding(1), .Padding = Padding.Empty, .TabStop = False, .Font = DevExpress.XtraEditors.ButtonEdit.ButtonFont}
         Private _pinnedSize As Size
         Private _dock As DockingStyle = DockingStyle.Left
         Private _visibility As DockVisibility = DockVisibility.Visible

@@ -324,6 +324,9 @@ Namespace DevExpress.XtraEditors
     Partial Public Class ButtonEdit
         Inherits TextEdit
         Public Event ButtonClick As ButtonPressedEventHandler
+        ' One font for every editor button: fonts dropped by the hundred are freed by the finalizer while the
+        ' screen makes others, which libgdiplus can't take (a double free ends mono now and then).
+        Friend Shared ReadOnly ButtonFont As New Font(FontFamily.GenericSansSerif, 7.0F)
         Private ReadOnly _buttonPanel As New FlowLayoutPanel() With {.Dock = DockStyle.Right, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False, .Margin = Padding.Empty, .Padding = Padding.Empty}
         Private _hooked As EditorButtonCollection
         Public Sub New()
@@ -360,7 +363,7 @@ Namespace DevExpress.XtraEditors
             Dim rb = TryCast(MyBase.Properties, RepositoryItemButtonEdit)
             For Each eb In If(rb Is Nothing, MyBase.Properties.Buttons, rb.ShownButtons())
                 If Not eb.Visible Then Continue For
-                Dim btn As New Button() With {.Text = eb.DisplayCaption(), .Image = eb.Image, .Enabled = eb.Enabled, .Margin = Padding.Empty, .Padding = Padding.Empty, .Tag = eb, .TabStop = False, .FlatStyle = FlatStyle.Flat, .Font = New Font(FontFamily.GenericSansSerif, 7.0F)}
+                Dim btn As New Button() With {.Text = eb.DisplayCaption(), .Image = eb.Image, .Enabled = eb.Enabled, .Margin = Padding.Empty, .Padding = Padding.Empty, .Tag = eb, .TabStop = False, .FlatStyle = FlatStyle.Flat, .Font = ButtonFont}
                 btn.Size = New Size(If(eb.Width > 0, eb.Width, If(String.IsNullOrEmpty(eb.Caption), 20, TextRenderer.MeasureText(eb.Caption, Font).Width + 10)), 20)
                 Dim cur = eb
                 AddHandler btn.Click, Sub(s, e) PerformClick(cur)
