@@ -121,6 +121,9 @@ Namespace DevExpress.XtraGrid
             If (k = Keys.Enter OrElse k = Keys.Escape) AndAlso Seen(e.KeyData) Then Return
             MyBase.OnKeyDown(e)
         End Sub
+        ' Mono would add a pending row to the list as soon as its new-row line is entered (and go on adding from it after a new data source); a row is added only when a value is typed there (GridControl's CellBeginEdit).
+        Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
+        End Sub
     End Class
 
     Partial Public Class GridControl
@@ -189,8 +192,6 @@ Namespace DevExpress.XtraGrid
                 Return _ds
             End Get
             Set(value As Object)
-                ' Mono's grid would carry a new row being edited over to the new list and add rows to it from there.
-                GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(Grid, False)
                 _ds = value
                 Dim v = TryCast(_mainView, ColumnView)
                 If v IsNot Nothing Then v.SetDataSource(value, DataMember)
@@ -481,6 +482,14 @@ Namespace DevExpress.XtraGrid
         Private Sub Grid_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
             Dim v = TryCast(_mainView, ColumnView)
             If v Is Nothing OrElse IsSelector(e.ColumnIndex) Then Return
+            If e.RowIndex = Grid.NewRowIndex Then
+                ' Typing into the new item row adds a row to the list and edits that row's cell.
+                e.Cancel = True
+                v.AddNewRow()
+                Grid.CurrentCell = Grid(e.ColumnIndex, v.FocusedRowHandle)
+                Grid.BeginEdit(True)
+                Return
+            End If
             Dim c = ColumnOf(e.ColumnIndex)
             If c Is Nothing Then Return
             Dim ri = c.ColumnEdit

@@ -427,12 +427,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim dv = TryCast(_list, DataView)
             If dv IsNot Nothing Then
                 Dim dr = dv.Table.NewRow()
-                ' With its new-row line on, Mono's grid would start (and later keep) a pending row of its own here.
-                Dim g = GridControl?.Grid
-                Dim allow = g IsNot Nothing AndAlso g.AllowUserToAddRows
-                If allow Then g.AllowUserToAddRows = False
                 dv.Table.Rows.Add(dr)
-                If allow Then g.AllowUserToAddRows = True
                 added = dr
             ElseIf TypeOf _list Is IBindingList AndAlso DirectCast(_list, IBindingList).AllowNew Then
                 added = DirectCast(_list, IBindingList).AddNew()
