@@ -47,11 +47,6 @@ Partial Public Class FrmTeklifDuz
             Dim adapter As New SqlDataAdapter(cmd)
             adapter.Fill(dt)
             GridControl1.DataSource = dt
-            ' Blank lines to type into, as on the set quotation; the save skips them.
-            For i = 0 To 50
-                GridView1.AddNewRow()
-            Next
-            GridView1.FocusedRowHandle = 0
             If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
 
             txtrefno.Text = ""
@@ -127,10 +122,6 @@ Partial Public Class FrmTeklifDuz
             Dim har As New DataTable
             adapter.Fill(har)
             GridControl1.DataSource = har
-            For i = 0 To 50
-                GridView1.AddNewRow()
-            Next
-            GridView1.FocusedRowHandle = 0
             ' The plan that holds this quotation (frm_planlama_teklif's PLNTEKTEKLIFNO).
             cmd.CommandText = "select TOP 1 PLNTEKREFNO from " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACPLNTEK WITH(NOLOCK) WHERE PLNTEKTEKLIFNO=@refno"
             txtplanlamaid.Text = Convert.ToString(cmd.ExecuteScalar)

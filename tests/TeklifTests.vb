@@ -148,7 +148,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Equal(r.ToString, Al(Of Control)(acilan, "txtrefno").Text)
         Assert.Equal("Açılan Ltd.", Al(Of Control)(acilan, "txtcarunvan").Text)
         Assert.Equal("Prosesli Teklif", acilan.Text)
-        Assert.Equal(1 + 51, Al(Of GridView)(acilan, "GridView1").DataRowCount)
+        Assert.Equal(1, Al(Of GridView)(acilan, "GridView1").DataRowCount)
         Assert.Equal("Lazer", Al(Of GridView)(acilan, "GridView1").GetRowCellValue(0, "TEKHARPROSES").ToString)
 
         Dim sec = Liste(True)
@@ -188,7 +188,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.NotSame(duz, pro)
         Assert.Equal("Prosesli Teklif", pro.Text)
         Assert.Equal("", pro.txtcarkod.Text)
-        Assert.Equal(51, Al(Of GridView)(pro, "GridView1").DataRowCount)
+        Assert.Equal(0, Al(Of GridView)(pro, "GridView1").DataRowCount)
     End Sub
 
     ' FrmTeklifDuz opened as "Teklif Oluştur" does: refused without a customer; two lines saved with a
@@ -206,10 +206,11 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         frm.txtodemesekli.Text = "Çek"
         frm.txtnot.Text = "not " & k
         Dim gv = Al(Of GridView)(frm, "GridView1")
-        For Each s In {New Object() {0, "Sac", 2, 50D}, New Object() {1, "Boru", 3, 10D}}
-            gv.SetRowCellValue(s(0), "TEKHARSTKCINS", s(1))
-            gv.SetRowCellValue(s(0), "TEKHARMIKTAR", s(2))
-            gv.SetRowCellValue(s(0), "TEKHARFIYAT", s(3))
+        For Each s In {New Object() {"Sac", 2, 50D}, New Object() {"Boru", 3, 10D}}
+            gv.AddNewRow()
+            gv.SetRowCellValue(gv.FocusedRowHandle, "TEKHARSTKCINS", s(0))
+            gv.SetRowCellValue(gv.FocusedRowHandle, "TEKHARMIKTAR", s(1))
+            gv.SetRowCellValue(gv.FocusedRowHandle, "TEKHARFIYAT", s(2))
         Next
         Assert.Equal(156D, CDec(frm.txtgentoplam.Text))
         frm.txtcarkod.Text = ""
@@ -230,7 +231,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
             Assert.Equal(Al(Of Control)(frm, ad).Text, Al(Of Control)(acilan, ad).Text)
         Next
         Dim agv = Al(Of GridView)(acilan, "GridView1")
-        Assert.Equal({"Sac", "Boru", ""}, Enumerable.Range(0, 3).Select(Function(i) agv.GetRowCellValue(i, "TEKHARSTKCINS").ToString).ToArray)
+        Assert.Equal({"Sac", "Boru"}, Enumerable.Range(0, agv.DataRowCount).Select(Function(i) agv.GetRowCellValue(i, "TEKHARSTKCINS").ToString).ToArray)
         Assert.Equal(30D, CDec(agv.GetRowCellValue(1, "TEKHARTUTAR")))
 
         agv.FocusedRowHandle = 1
@@ -260,6 +261,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         frm.txtplanlamaid.Text = plan.ToString
         frm.Show()
         Dim gv = Al(Of GridView)(frm, "GridView1")
+        gv.AddNewRow()
         gv.SetRowCellValue(0, "TEKHARPROSES", "Lazer")
         Tikla(frm, "BarButtonItem1")
         Dim refNo = CInt(frm.txtrefno.Text)
