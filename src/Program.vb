@@ -65,7 +65,7 @@ Public Class FrmAna
             cmd.Parameters.AddWithValue("@SipFisRefNo", refNo)
             cnn.Open()
             If CInt(cmd.ExecuteScalar) = 0 Then
-                Call New ObredexCommon.Obredex.Editors.Messages(ObredexCommon.Islemler.ApplicationName).Mesaj("Sipariş Bulunamadı ...", True)
+                Islemler.Msg.Mesaj("Sipariş Bulunamadı ...", True)
                 Return Nothing
             End If
         End Using

@@ -104,7 +104,7 @@ Namespace ObredexCariForms
             Kart = New Kart(Alanlar)
             btnKaydet = Buton(Me, "btnKaydet", "Kaydet")
             AddHandler Buton(Me, "btnKapat", "Kapat").Click, Sub() Close()
-            Kur({Moduller.Cari, Moduller.Satis, Moduller.Ihracat}.Contains(Modul))
+            Kur()
         End Sub
 
         ''' <summary>True when the card shows a candidate (SATKART).</summary>
@@ -121,7 +121,9 @@ Namespace ObredexCariForms
             End Get
         End Property
 
-        Private Sub Kur(aday As Boolean)
+        ' The module alone picks the table.
+        Private Sub Kur()
+            Dim aday = {Moduller.Cari, Moduller.Satis, Moduller.Ihracat}.Contains(Modul)
             Dim p = If(aday, "SAT", "CAR")
             Dim alan As New List(Of String) From {p & "KOD", "Kodu", p & "UNVAN", "Ünvanı", p & "YETKILI", "Yetkili", p & "UYARI", "Uyarı",
                 p & "CALFLAG", "Çalışma Açık", p & "KARALISTEFLAG", "Kara Liste"}
@@ -134,12 +136,12 @@ Namespace ObredexCariForms
 
         ''' <summary>Opens an empty card for a new customer.</summary>
         Public Sub Yeni_carkart()
-            Kur({Moduller.Cari, Moduller.Satis, Moduller.Ihracat}.Contains(Modul))
+            Kur()
         End Sub
 
         ''' <summary>Shows the customer with this code from the module's table.</summary>
         Public Sub Eski_carkart(kod As String)
-            Kur({Moduller.Cari, Moduller.Satis, Moduller.Ihracat}.Contains(Modul))
+            Kur()
             If Not Kart.Oku(kod) Then
                 Vt.Msg.Mesaj("Cari Kart Bulunamadı: " & kod, True)
                 Exit Sub
