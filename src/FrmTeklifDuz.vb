@@ -171,7 +171,8 @@ Partial Public Class FrmTeklifDuz
     ''' in one transaction. A new quotation gets the next TEK-nnnnnn number (the LOCKTABLE row of
     ''' module 101 serializes numbering, as 107 does for set quotations); an opened one keeps its
     ''' number, its header is updated and its lines replaced. A plan number in txtplanlamaid gets
-    ''' the quotation's TEKFISREFNO in PLNTEKTEKLIFNO, which locks that plan.
+    ''' the quotation's TEKFISREFNO in PLNTEKTEKLIFNO, which locks that plan; a number that names no
+    ''' plan, or a plan that holds another quotation, is refused before anything is written.
     ''' </summary>
     Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
         Try
@@ -188,10 +189,30 @@ Partial Public Class FrmTeklifDuz
                 Msg.Mesaj("Kayıt Edilecek Kalem Bilgisi Bulunamadı ...", True)
                 Exit Sub
             End If
+            Dim refno As Integer = CInt(Val(txtrefno.Text.Trim()))
+            If Val(txtplanlamaid.Text.Trim()) <> 0 Then
+                ' The plan must exist and hold no quotation but this one.
+                If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
+                Baglanti.Open()
+                Dim plncmd As New SqlCommand("select PLNTEKTEKLIFNO from " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACPLNTEK WITH(NOLOCK) WHERE PLNTEKREFNO=@PLANNO", Baglanti)
+                plncmd.Parameters.AddWithValue("@PLANNO", CInt(Val(txtplanlamaid.Text.Trim())))
+                Dim plnrd As SqlDataReader = plncmd.ExecuteReader
+                Dim planvar As Boolean = plnrd.Read()
+                Dim plnteklif As Integer = If(planvar, CInt(Val(Convert.ToString(plnrd(0)))), 0)
+                plnrd.Close()
+                Baglanti.Close()
+                If Not planvar Then
+                    Msg.Mesaj("Planlama Kaydı Bulunamadı ...", True)
+                    Exit Sub
+                End If
+                If plnteklif <> 0 AndAlso plnteklif <> refno Then
+                    Msg.Mesaj("Planlama Başka Bir Teklife Bağlı ...", True)
+                    Exit Sub
+                End If
+            End If
             If Msg.Sor("Ekrandaki Bilgiyi Kayıt Etmek İstediğinizden Emin misiniz ...", False) <> Windows.Forms.DialogResult.OK Then Exit Sub
             ALTTOPLA()
             Dim tal As String = ObredexCommon.Islemler.Taldelor.TaldelorName
-            Dim refno As Integer = CInt(Val(txtrefno.Text.Trim()))
             Dim evrakno As String = txtevrakno.Text.Trim()
             Dim dovkod As String = If(txtdovkod.Text.Trim() = "", "TL", txtdovkod.Text.Trim())
             Dim dovkuru As Decimal = If(txtdovkuru.Text.Trim() = "", 1D, CDec(txtdovkuru.Text.Trim()))

@@ -205,9 +205,7 @@ Partial Public Class frm_teklif_takim
                 ' overwrite the rate from the current rate list. The next line must stay after
                 ' this one so the saved rate wins.
                 txtdovtip.SelectedItem = Dr("TAKFISDOVTURU").ToString.Trim
-                ' The "n" format uses the culture's default decimal count, so a loaded rate may
-                ' show fewer digits than the N4 used when the currency is changed.
-                txtdovizkuru.Text = CDec(Dr("TAKFISDOVFIYAT").ToString.Trim).ToString("n")
+                txtdovizkuru.Text = CDec(Dr("TAKFISDOVFIYAT").ToString.Trim).ToString("N4")
                 txtrefno.Text = refno.ToString.Trim
                 txtnot.Text = Dr("TAKFISNOT").ToString.Trim
                 txtkarttipi.Text = Dr("TAKFISKARTTIPI").ToString.Trim

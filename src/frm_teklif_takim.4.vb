@@ -121,7 +121,9 @@ order by a.CARKOD,a.[Tipi]"
                     If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
                     Dim carliste As New FrmListCarKart(True)
                     carliste.txtAra.Text = txtcarkod.Text.Trim
-                    carliste.ShowDialog()
+                    If carliste.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                        Carigetir_teklif(carliste.Result.Item(0).CarKod, "Kayıtlı")
+                    End If
                 End If
             End If
         Catch ex As Exception

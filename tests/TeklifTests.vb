@@ -247,8 +247,9 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Equal(200D, CDec(TestOrtam.Calistir("SELECT SUM(TEKHARTUTAR) FROM " & TAL & "TSACTEKHAR WHERE TEKHARREFNO=@p0", refNo)))
     End Sub
 
-    ' A save with a plan number locks that plan (its Kaydet refuses); the plan's "linked quotation"
-    ' opens the quotation, and the quotation opened shows its plan.
+    ' A save with a plan number locks that plan (its Kaydet refuses), and refuses a number that names
+    ' no plan or a plan held by another quotation; the plan's "linked quotation" opens the
+    ' quotation, and the quotation opened shows its plan.
     <Fact>
     Public Sub TeklifDuz_PlanNumarasiPlaniKilitlerPlandanAcilir()
         Dim k = Anahtar()
@@ -263,8 +264,27 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Dim gv = Al(Of GridView)(frm, "GridView1")
         gv.AddNewRow()
         gv.SetRowCellValue(0, "TEKHARPROSES", "Lazer")
+        frm.txtplanlamaid.Text = (plan + 1).ToString
+        Tikla(frm, "BarButtonItem1")
+        Assert.Equal({"Planlama Kaydı Bulunamadı ..."}, TestOrtam.Mesajlar)
+        frm.txtplanlamaid.Text = plan.ToString
+        TestOrtam.Cevapla(DialogResult.OK)
         Tikla(frm, "BarButtonItem1")
         Dim refNo = CInt(frm.txtrefno.Text)
+        TestOrtam.Cevapla(DialogResult.OK)
+        Tikla(frm, "BarButtonItem1")
+        Assert.Equal({"Ekrandaki Bilgiyi Kayıt Etmek İstediğinizden Emin misiniz ...", "Kayıt İşlemi Başarıyla Tamamlanmıştır ..."}, TestOrtam.Mesajlar)
+        Dim ikinci As New FrmTeklifDuz(2)
+        ikinci.Yeni_teklifduz(2)
+        ikinci.Carigetir_teklif(k, "Kayıtlı")
+        ikinci.txtplanlamaid.Text = plan.ToString
+        ikinci.Show()
+        TestOrtam.Cevapla(DialogResult.OK)
+        Al(Of GridView)(ikinci, "GridView1").AddNewRow()
+        Al(Of GridView)(ikinci, "GridView1").SetRowCellValue(0, "TEKHARPROSES", "Büküm")
+        Tikla(ikinci, "BarButtonItem1")
+        Assert.Equal({"Planlama Başka Bir Teklife Bağlı ..."}, TestOrtam.Mesajlar)
+        Assert.Equal(1, CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM " & TAL & "TSACTEKFIS WHERE TEKFISCARKOD=@p0", k)))
 
         Dim p As New frm_planlama_teklif
         p.Show()
@@ -497,6 +517,14 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
                                                   End Sub))
         Assert.Equal(k, frm.txtcarkod.Text)
         Assert.Equal("Enter Ltd.", frm.txtcarunvan.Text)
+
+        Cari(k & "B", "İkinci Ltd.")
+        frm.yeni_takim_teklifi()
+        frm.txtcarkod.Text = k
+        Assert.NotNull(Diyalog(Of FrmListCarKart)(Sub() Cagir(frm, "txtcarkod_KeyDown", frm.txtcarkod, New KeyEventArgs(Keys.Enter)),
+                                                  Sub(l) l.Sec(1)))
+        Assert.Equal(k & "B", frm.txtcarkod.Text)
+        Assert.Equal("İkinci Ltd.", frm.txtcarunvan.Text)
     End Sub
 
     Private Shared Function DoluTakim(k As String) As frm_teklif_takim
@@ -524,6 +552,8 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
     Public Sub TakimTeklifi_KaydetNumaraVerirSonraGunceller()
         Dim k = Anahtar()
         Dim frm = DoluTakim(k)
+        frm.txtdovtip.SelectedItem = "USD"
+        frm.txtdovizkuru.Text = "34,5679"
         Dim onceki = TestOrtam.Calistir("SELECT MAX(TAKFISEVRAKNO) FROM " & TAL & "TAKFIS WHERE TAKFISEVRAKNO LIKE 'TAK-%'")
         Dim beklenen = "TAK-" & (If(IsDBNull(onceki), 0, CInt(onceki.ToString.Substring(4))) + 1).ToString("000000")
         Tikla(frm, "BarButtonItem1")
@@ -539,6 +569,11 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Equal(2, TestOrtam.Tablo("SELECT * FROM " & TAL & "TAKHAR WHERE TAKHARFISREFNO=@p0", refNo).Rows.Count)
         Assert.True(CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM " & TAL & "LOCKTABLE WHERE LOCKMODUL=107")) >= 1)
 
+        frm.Close()
+        frm = New frm_teklif_takim
+        frm.Show()
+        frm.eski_takim_teklifi(refNo)
+        Assert.Equal("34,5679", frm.txtdovizkuru.Text)
         Dim gv = Al(Of GridView)(frm, "GridView1")
         gv.FocusedRowHandle = 0
         gv.SetRowCellValue(0, "TAKHARMIKTAR", 3)
@@ -546,6 +581,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Equal(refNo.ToString, frm.txtrefno.Text)
         Assert.Equal(beklenen, frm.txtevrakno.Text)
         Assert.Equal(30D, CDec(TestOrtam.Calistir("SELECT TAKFISMALTOP FROM " & TAL & "TAKFIS WHERE TAKFISREFNO=@p0", refNo)))
+        Assert.Equal(34.5679D, CDec(TestOrtam.Calistir("SELECT TAKFISDOVFIYAT FROM " & TAL & "TAKFIS WHERE TAKFISREFNO=@p0", refNo)))
         Dim har = TestOrtam.Tablo("SELECT TAKHARTAKIMADI,TAKHARMIKTAR,TAKHARTUTAR FROM " & TAL & "TAKHAR WHERE TAKHARFISREFNO=@p0 ORDER BY TAKHARREFNO", refNo)
         Assert.Equal(2, har.Rows.Count)
         Assert.Equal(30D, CDec(har.Rows(0)("TAKHARTUTAR")))
