@@ -478,7 +478,7 @@ Public Class PlanlamaTests
     End Sub
 
     ' Job 8: order type 3: the Lantek parts, sheet needs and planned times of its request; an end
-    ' date before today stops the save.
+    ' date before today stops the save, one typed into the cell is saved.
     <Fact>
     Public Sub NestingEmri_Tip3LantekParcalari_GecmisBitisKaydedilmez()
         TestOrtam.Hazirla()
@@ -499,6 +499,16 @@ Public Class PlanlamaTests
         f.BarButtonItem1.PerformClick()
         Assert.Equal({"Belirtmiş Olduğunuz Bitiş Tarihi Bugünden Küçük Olamaz ..."}, TestOrtam.Mesajlar.ToArray)
         Assert.Equal(once, CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM " & Sir & "NSTFIS")))
+        Dim dgv = f.GridControl4.Controls.OfType(Of DataGridView).First
+        dgv.CurrentCell = dgv.Rows(0).Cells(dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Tag Is f.GridColumn3).Index)
+        dgv.BeginEdit(True)
+        Dim ed = dgv.Controls.OfType(Of DevExpress.XtraEditors.DateEdit).Single
+        ed.Controls.OfType(Of TextBox).Single.Text = Today.AddDays(2).ToString("dd.MM.yyyy")
+        ed.SendKey(New KeyEventArgs(Keys.Enter))
+        TestOrtam.Cevapla(DialogResult.OK)
+        f.BarButtonItem1.PerformClick()
+        Assert.Contains("Kayıt İşlemi Başarıyla Tamamlandı ...", TestOrtam.Mesajlar.ToArray)
+        Assert.Equal(Today.AddDays(2), CDate(TestOrtam.Calistir("SELECT NSTSURBITIS FROM " & Sir & "NSTSURE WHERE NSTSURFISID=@p0", CInt(f.txtRefNo.Text))))
         f.Close()
     End Sub
 End Class

@@ -234,6 +234,12 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Equal({"Sac", "Boru"}, Enumerable.Range(0, agv.DataRowCount).Select(Function(i) agv.GetRowCellValue(i, "TEKHARSTKCINS").ToString).ToArray)
         Assert.Equal(30D, CDec(agv.GetRowCellValue(1, "TEKHARTUTAR")))
 
+        Dim dgv = Al(Of Control)(acilan, "GridControl1").Controls.OfType(Of DataGridView).First
+        ' Down from the last line onto the * row, then Delete: the lines stay.
+        agv.FocusedRowHandle = 1
+        Cagir(dgv, "ProcessDownKey", Keys.Down)
+        Cagir(acilan, "GridControl1_KeyDown", Al(Of Object)(acilan, "GridControl1"), New KeyEventArgs(Keys.Delete))
+        Assert.Equal(2, agv.DataRowCount)
         agv.FocusedRowHandle = 1
         Cagir(acilan, "GridControl1_KeyDown", Al(Of Object)(acilan, "GridControl1"), New KeyEventArgs(Keys.Delete))
         agv.SetRowCellValue(0, "TEKHARMIKTAR", 4)

@@ -592,6 +592,9 @@ Namespace DevExpress.XtraBars
                 If f IsNot Nothing Then
                     f.KeyPreview = True
                     AddHandler f.KeyDown, AddressOf FormKeyDown
+                    Dim filter As New ShortcutFilter(Me)
+                    Application.AddMessageFilter(filter)
+                    AddHandler f.Disposed, Sub(s, e) Application.RemoveMessageFilter(filter)
                     AddHandler f.Load, Sub(s, e) Build()
                 End If
             End Set
@@ -649,6 +652,24 @@ Namespace DevExpress.XtraBars
                 e.SuppressKeyPress = True
             End If
         End Sub
+        ' Item shortcuts work wherever the focus is on the form, before the focused control (a grid cell
+        ' being edited) takes the key. Escape is left to the control first (an editor or a drop-down
+        ' cancels with it) and reaches the bar through the form's key preview, as before.
+        Private Class ShortcutFilter
+            Implements IMessageFilter
+            Private ReadOnly _manager As BarManager
+            Public Sub New(manager As BarManager)
+                _manager = manager
+            End Sub
+            Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+                If m.Msg <> &H100 AndAlso m.Msg <> &H104 Then Return False ' WM_KEYDOWN, WM_SYSKEYDOWN
+                Dim key = CType(m.WParam.ToInt32() And &HFFFF, Keys)
+                If key = Keys.Escape Then Return False
+                Dim c = Control.FromChildHandle(m.HWnd)
+                If c Is Nothing OrElse c.FindForm() IsNot _manager._form Then Return False
+                Return _manager.ProcessShortcut(key Or Control.ModifierKeys)
+            End Function
+        End Class
         Public Function ProcessShortcut(key As Keys) As Boolean
             For Each it In Items.ToList()
                 If it.ItemShortcut IsNot Nothing AndAlso it.ItemShortcut.IsExist AndAlso it.ItemShortcut.Key = key AndAlso it.Enabled AndAlso it.IsVisible Then

@@ -227,6 +227,17 @@ Namespace DevExpress.XtraEditors
         End Function
         Protected Overridable Sub CommitText()
         End Sub
+        ' A grid cell's editor: the text typed so far becomes the value before the grid reads it.
+        Friend Sub PostText()
+            CommitText()
+        End Sub
+        ' A grid cell's editor opened by a key: that key's character replaces the text.
+        Friend Sub TypeChar(c As Char)
+            If Not Box.Visible OrElse Box.ReadOnly Then Return
+            Box.Focus()
+            Box.SelectAll()
+            Box.SelectedText = c
+        End Sub
         Protected Overridable Function DisplayText() As String
             Dim v = EditValue
             If v Is Nothing OrElse IsDBNull(v) Then Return ""
@@ -439,6 +450,8 @@ Namespace DevExpress.XtraEditors
             Dim host As New ToolStripControlHost(c) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = False, .Size = c.Size}
             _drop.Items.Add(host)
             AddHandler _drop.Closed, Sub(s, e)
+                                         ' After a pick or Escape the keyboard comes back to the editor (not after a click elsewhere).
+                                         If Not IsDisposed AndAlso Not Disposing AndAlso e.CloseReason <> ToolStripDropDownCloseReason.AppClicked AndAlso e.CloseReason <> ToolStripDropDownCloseReason.AppFocusChange Then Focus()
                                          RaiseEvent Closed(Me, EventArgs.Empty)
                                          TryCast(MyBase.Properties, RepositoryItemPopupBase)?.OnClosed(Me)
                                      End Sub

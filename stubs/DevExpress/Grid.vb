@@ -131,6 +131,7 @@ Namespace DevExpress.XtraGrid
         Implements ISupportInitialize
 
         Public Const InvalidRowHandle As Integer = Integer.MinValue
+        Public Const NewItemRowHandle As Integer = Integer.MinValue + 1
 
         Friend ReadOnly Grid As New GridDisplay()
         Private ReadOnly _footer As New Label()
@@ -175,6 +176,7 @@ Namespace DevExpress.XtraGrid
             AddHandler Grid.DoubleClick, Sub(s, e) OnDoubleClick(e)
             AddHandler Grid.Click, Sub(s, e) OnClick(e)
             AddHandler Grid.KeyDown, Sub(s, e) OnKeyDown(e)
+            AddHandler Grid.KeyPress, AddressOf Grid_KeyPress
             AddHandler Grid.EditingControlShowing, AddressOf Grid_EditingControlShowing
             AddHandler Grid.ColumnWidthChanged, AddressOf Grid_ColumnWidthChanged
             AddHandler Grid.ColumnDisplayIndexChanged, AddressOf Grid_ColumnDisplayIndexChanged
@@ -366,7 +368,11 @@ Namespace DevExpress.XtraGrid
             If v Is Nothing OrElse cur Is Nothing Then Return
             Dim c = ColumnOf(cur.ColumnIndex)
             If c IsNot Nothing Then v.SetFocusedColumnCore(c)
-            If cur.RowIndex < v.DataRowCount Then v.SetFocusedRowCore(cur.RowIndex, False)
+            If cur.RowIndex < v.DataRowCount Then
+                v.SetFocusedRowCore(cur.RowIndex, False)
+            ElseIf cur.RowIndex = Grid.NewRowIndex Then
+                v.SetFocusedRowCore(NewItemRowHandle, False)
+            End If
         End Sub
 
         Private Sub Grid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
@@ -495,7 +501,17 @@ Namespace DevExpress.XtraGrid
             Dim ri = c.ColumnEdit
             If ri Is Nothing OrElse TypeOf ri Is RepositoryItemCheckEdit OrElse TypeOf ri Is RepositoryItemPictureEdit OrElse ri.GetType() Is GetType(RepositoryItemTextEdit) Then Return
             e.Cancel = True
+            ' Mono asks again for the key's character: the editor open on this cell takes it (Grid_KeyPress).
+            If _editor IsNot Nothing AndAlso _editRow = e.RowIndex AndAlso _editCol Is c Then Return
             ShowActiveEditor(e.RowIndex, e.ColumnIndex, c)
+        End Sub
+
+        ' The character of the key that opened the cell's editor comes to the grid: the editor gets it.
+        Private Sub Grid_KeyPress(sender As Object, e As KeyPressEventArgs)
+            Dim t = TryCast(_editor, DevExpress.XtraEditors.TextEdit)
+            If t Is Nothing OrElse Char.IsControl(e.KeyChar) Then Return
+            t.TypeChar(e.KeyChar)
+            e.Handled = True
         End Sub
 
         Private Sub ShowActiveEditor(row As Integer, colIndex As Integer, c As GridColumn)
@@ -510,7 +526,9 @@ Namespace DevExpress.XtraGrid
             ed.Bounds = Grid.GetCellDisplayRectangle(colIndex, row, False)
             _editor = ed
             Grid.Controls.Add(ed)
-            AddHandler ed.Leave, Sub(s, a) CloseActiveEditor(True)
+            AddHandler ed.Leave, Sub(s, a) CloseWhenLeft(ed)
+            Dim pe = TryCast(ed, DevExpress.XtraEditors.PopupBaseEdit)
+            If pe IsNot Nothing Then AddHandler pe.Closed, Sub(s, a) CloseWhenLeft(ed)
             AddHandler ed.KeyDown, AddressOf ActiveEditor_KeyDown
             ' Tab and Enter reach the editor (not the grid behind it), which closes and moves on.
             For Each k As Control In ed.Controls
@@ -533,11 +551,22 @@ Namespace DevExpress.XtraGrid
             End If
         End Sub
 
+        ' Once the focus has settled (not while the editor's own button handles its click), an editor that
+        ' has lost it, with no drop-down open, posts its value and closes.
+        Private Sub CloseWhenLeft(ed As DevExpress.XtraEditors.BaseEdit)
+            BeginInvoke(New MethodInvoker(Sub()
+                                              Dim pe = TryCast(ed, DevExpress.XtraEditors.PopupBaseEdit)
+                                              If _editor Is ed AndAlso Not ed.ContainsFocus AndAlso Not (pe IsNot Nothing AndAlso pe.IsPopupOpen) Then CloseActiveEditor(True)
+                                          End Sub))
+        End Sub
+
         ' Writes the active editor's value into the row (when asked and changed) and removes the editor.
         Friend Sub CloseActiveEditor(commit As Boolean)
             Dim ed = _editor
             If ed Is Nothing Then Return
             _editor = Nothing
+            ' A typed text (a date) becomes the editor's value first.
+            If commit AndAlso TypeOf ed Is DevExpress.XtraEditors.TextEdit Then DirectCast(ed, DevExpress.XtraEditors.TextEdit).PostText()
             Dim v = TryCast(_mainView, ColumnView)
             If commit AndAlso v IsNot Nothing AndAlso Not Object.Equals(ed.EditValue, _editStart) Then
                 v.SetRowCellValue(_editRow, _editCol, ed.EditValue)

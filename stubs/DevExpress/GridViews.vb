@@ -358,7 +358,9 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Friend Sub SetFocusedRowCore(value As Integer, force As Boolean)
             Dim n = DataRowCount
-            If n = 0 OrElse value < 0 Then
+            If value = GridControl.NewItemRowHandle Then
+                ' The new item row has a handle of its own and no data row.
+            ElseIf n = 0 OrElse value < 0 Then
                 value = GridControl.InvalidRowHandle
             ElseIf value >= n Then
                 value = n - 1
