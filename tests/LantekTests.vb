@@ -42,7 +42,7 @@ Public Class LantekTests
         NestYaz("N2" & k, "J" & k, "M2" & k, "P2" & k)
         Dim menu As New FrmLantekMenu
         menu.Show()
-        If tikla Then menu.GridView2.SelectRow(Satir(menu.GridView2, "NstRef", "N1" & k))
+        If tikla Then HucreyeTikla(menu.GridControl2.Controls.OfType(Of DataGridView).First, 0, Satir(menu.GridView2, "NstRef", "N1" & k))
         menu.TextEdit1.Text = "İş " & k
         menu.txtDosyaAdi.Text = "Dosya " & k
         Dim once = Islemler.MdiForm.MdiChildren.ToList

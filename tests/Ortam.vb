@@ -68,6 +68,15 @@ Public Module TestOrtam
         nesne.GetType().GetMethod(ad, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Public).Invoke(nesne, a)
     End Sub
 
+    ' A left click in the middle of a cell of a grid's display, as the mouse gives it.
+    Public Sub HucreyeTikla(dgv As DataGridView, sutun As Integer, satir As Integer)
+        Dim r = dgv.GetCellDisplayRectangle(sutun, satir, False)
+        Dim m As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+        For Each ad In {"OnMouseDown", "OnMouseClick", "OnMouseUp"}
+            Cagir(dgv, ad, m)
+        Next
+    End Sub
+
     ' Handle of the row whose cell alan equals deger (trimmed); InvalidRowHandle when there is none.
     Public Function Satir(gv As DevExpress.XtraGrid.Views.Grid.GridView, alan As String, deger As Object) As Integer
         For h = 0 To gv.DataRowCount - 1

@@ -138,6 +138,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
     <Fact>
     Public Sub TeklifAcma_PencerededDialogdaVeEscapeIleKapatma()
         Dim k = Anahtar()
+        TestOrtam.Calistir("UPDATE " & TAL & "TSACTEKFIS SET TEKFISTAR='2020-01-01' WHERE TEKFISREFNO=@p0", Teklif(k))
         Dim r = Teklif(k, tip:=2, unvan:="Açılan Ltd.")
         TestOrtam.Calistir("INSERT INTO " & TAL & "TSACTEKHAR (TEKHARREFNO,TEKHARSTKCINS,TEKHARPROSES,TEKHARMIKTAR,TEKHARFIYAT,TEKHARTUTAR) VALUES (@p0,'Sac','Lazer',2,50,100)", r)
 
@@ -150,6 +151,10 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Equal("Prosesli Teklif", acilan.Text)
         Assert.Equal(1, Al(Of GridView)(acilan, "GridView1").DataRowCount)
         Assert.Equal("Lazer", Al(Of GridView)(acilan, "GridView1").GetRowCellValue(0, "TEKHARPROSES").ToString)
+        ' Enter in the list opens the focused quotation and leaves the list on it.
+        Cagir(Al(Of Control)(frm, "GridControl1").Controls.OfType(Of DataGridView).First, "ProcessDialogKey", Keys.Enter)
+        Assert.Equal(r.ToString, Application.OpenForms.OfType(Of FrmTeklifDuz).Last.txtrefno.Text)
+        Assert.Equal(r, CInt(Al(Of GridView)(frm, "GridView1").GetFocusedRowCellValue("TEKFISREFNO")))
 
         Dim sec = Liste(True)
         Assert.False(Al(Of Bar)(sec, "Bar1").Visible)
@@ -235,9 +240,9 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Equal(30D, CDec(agv.GetRowCellValue(1, "TEKHARTUTAR")))
 
         Dim dgv = Al(Of Control)(acilan, "GridControl1").Controls.OfType(Of DataGridView).First
-        ' Down from the last line onto the * row, then Delete: the lines stay.
-        agv.FocusedRowHandle = 1
-        Cagir(dgv, "ProcessDownKey", Keys.Down)
+        ' A click on the * row from the first line, then Delete: the lines stay.
+        agv.FocusedRowHandle = 0
+        HucreyeTikla(dgv, 1, dgv.NewRowIndex)
         Cagir(acilan, "GridControl1_KeyDown", Al(Of Object)(acilan, "GridControl1"), New KeyEventArgs(Keys.Delete))
         Assert.Equal(2, agv.DataRowCount)
         agv.FocusedRowHandle = 1

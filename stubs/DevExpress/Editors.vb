@@ -447,6 +447,8 @@ Namespace DevExpress.XtraEditors
             If c Is Nothing Then Return
             ClosePopup()
             _drop = New PopupDropDown() With {.AutoClose = True, .Padding = Padding.Empty}
+            ' The control takes the drop-down's font before it is measured: a calendar grows with its font.
+            c.Font = _drop.Font
             Dim host As New ToolStripControlHost(c) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = False, .Size = c.Size}
             _drop.Items.Add(host)
             AddHandler _drop.Closed, Sub(s, e)

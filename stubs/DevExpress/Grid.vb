@@ -121,6 +121,17 @@ Namespace DevExpress.XtraGrid
             If (k = Keys.Enter OrElse k = Keys.Escape) AndAlso Seen(e.KeyData) Then Return
             MyBase.OnKeyDown(e)
         End Sub
+        ' Enter with no cell being edited goes to KeyDown only; the current row stays.
+        Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
+            If e.KeyCode = Keys.Enter AndAlso Not IsCurrentCellInEditMode Then Return True
+            Return MyBase.ProcessDataGridViewKey(e)
+        End Function
+        ' The new item row has no item in the list (OnUserAddedRow): the list's position goes to its last item
+        ' first, so that Mono's own move of the position does not take the current cell back from the new row.
+        Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
+            If rowIndex > 0 AndAlso rowIndex = NewRowIndex AndAlso DataSource IsNot Nothing Then BindingContext(DataSource, DataMember).Position = rowIndex - 1
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        End Function
         ' Mono would add a pending row to the list as soon as its new-row line is entered (and go on adding from it after a new data source); a row is added only when a value is typed there (GridControl's CellBeginEdit).
         Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
         End Sub
@@ -170,6 +181,7 @@ Namespace DevExpress.XtraGrid
             AddHandler Grid.DataError, Sub(s, e) e.ThrowException = False
             AddHandler Grid.CellBeginEdit, AddressOf Grid_CellBeginEdit
             AddHandler Grid.CurrentCellDirtyStateChanged, AddressOf Grid_DirtyStateChanged
+            AddHandler Grid.CellContentClick, AddressOf Grid_CellContentClick
             AddHandler Grid.SelectionChanged, AddressOf Grid_SelectionChanged
             AddHandler Grid.MouseDown, AddressOf Grid_MouseDown
             AddHandler Grid.MouseUp, Sub(s, e) OnMouseUp(e)
@@ -410,6 +422,11 @@ Namespace DevExpress.XtraGrid
             If Grid.IsCurrentCellDirty AndAlso TypeOf Grid.CurrentCell Is DataGridViewCheckBoxCell Then
                 Grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
             End If
+        End Sub
+
+        ' Mono ticks a check box on its click without marking the cell dirty: the tick reaches the view at once.
+        Private Sub Grid_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+            If TypeOf Grid.CurrentCell Is DataGridViewCheckBoxCell Then Grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
         End Sub
 
         Private Sub Grid_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
