@@ -75,9 +75,7 @@ order by a.CARKOD,a.[Tipi]"
                     Dim CarListe As New ObredexCariForms.FrmListCarKart(1)
                     CarListe.txtAra.Text = txtcarkod.Text.Trim
                     If CarListe.ShowDialog() = DialogResult.OK Then
-                        ' The chosen row's card type is not returned, so the type already on the
-                        ' form is passed along.
-                        MUSTERITALEP_CARIGETIR(CarListe.Result(0).CarKod, txtkarttipi.Text.Trim)
+                        MUSTERITALEP_CARIGETIR(CarListe.Result(0).CarKod, CarListe.Result(0).Tipi)
                     End If
                 End If
             End If
@@ -105,9 +103,10 @@ SATKART WITH(NOLOCK) WHERE SATKOD=@CARKOD"
             End If
             Dim dr As SqlClient.SqlDataReader = Komut.ExecuteReader
             If dr.Read = True Then
-                ' A flag of "0" stops loading, and the form fields keep their previous values.
+                ' A flag of "0" stops loading and clears the customer from the form.
                 If dr.Item("CARCALFLAG").ToString.Trim = "0" Then
                     dr.Close()
+                    txtcarkod.Text = "" : txtcarunvan.Text = "" : txtcaryetkili.Text = "" : txteposta.Text = ""
                     If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
                     Islemler.Msg.Mesaj("Seçmiş Olduğunuz Müşteri Çalışma Durumu Kapalı Olarak İşaretlenmiş ...", True)
                     Exit Sub
@@ -125,12 +124,12 @@ SATKART WITH(NOLOCK) WHERE SATKOD=@CARKOD"
 WHERE ADRMODUL='" & CStr(If(KARTTIPI = "Kayıtlı", 2, 43)) & "' 
 AND ADRKONU=1 AND ADRTIP=1 AND ADRKOD1=@CARKOD AND ADRITEMNO=1"
                 dr = Komut.ExecuteReader
-                ' If no address is found, the e-mail from the previous customer stays in the
-                ' field.
+                ' If no address is found, the e-mail field is left empty.
                 If dr.Read = True Then
                     txteposta.Text = dr.Item("ADREMAIL1").ToString.Trim
                     dr.Close()
                 Else
+                    txteposta.Text = ""
                     dr.Close()
                 End If
             Else
@@ -152,7 +151,7 @@ AND ADRKONU=1 AND ADRTIP=1 AND ADRKOD1=@CARKOD AND ADRITEMNO=1"
             Dim Carmode As New FrmListCarKart(1)
             Carmode.txtAra.Text = txtcarkod.Text.Trim()
             If Carmode.ShowDialog() = DialogResult.OK Then
-                MUSTERITALEP_CARIGETIR(Carmode.Result(0).CarKod, txtkarttipi.Text.Trim)
+                MUSTERITALEP_CARIGETIR(Carmode.Result(0).CarKod, Carmode.Result(0).Tipi)
             End If
         Catch ex As Exception
 
@@ -207,23 +206,7 @@ AND ADRKONU=1 AND ADRTIP=1 AND ADRKOD1=@CARKOD AND ADRITEMNO=1"
         End Try
     End Sub
 
-    Private Sub ComboBoxEdit1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles txttipi.SelectedIndexChanged
-        Try
-            If txttipi.SelectedIndex <> -1 Then
-                ' Hides the quotation button when "Prosesli" is chosen. No selection leaves it
-                ' unchanged.
-                If txttipi.SelectedItem.ToString.Trim = "Prosesli" Then
-                    BarButtonItem6.Visibility = BarItemVisibility.Never
-                Else
-                    BarButtonItem6.Visibility = BarItemVisibility.Always
-                End If
-            End If
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
-    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs)
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
         Try
             Dim Emir As New FrmCariKart(Obredex.Enums.Moduller.Satis, FrmCariKart.PotType.Normal)
             Emir.Yeni_carkart()
@@ -233,7 +216,7 @@ AND ADRKONU=1 AND ADRTIP=1 AND ADRKOD1=@CARKOD AND ADRITEMNO=1"
         End Try
     End Sub
 
-    Private Sub BarButtonItem9_ItemClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub BarButtonItem9_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem9.ItemClick
         Try
             Dim Emir As New FrmCariKart(Obredex.Enums.Moduller.Satis, FrmCariKart.PotType.Normal)
             Emir.Yeni_carkart()
@@ -327,7 +310,7 @@ AND ADRKONU=1 AND ADRTIP=1 AND ADRKOD1=@CARKOD AND ADRITEMNO=1"
         End Try
     End Sub
 
-    Private Sub frm_musteri_talep_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub frm_musteri_talep_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
             ' The close prompt only appears when there are unsaved changes.
             If Bekle Then

@@ -150,6 +150,11 @@ Public Class TalepTests
         Assert.Equal("Can Er", frm.txtcaryetkili.Text)
         Assert.Equal("Kayıtsız", frm.txtkarttipi.Text)
         Assert.Equal("aday@ornek.com", frm.txteposta.Text)
+
+        Dim adressiz = "TAL" & Anahtar()
+        TestOrtam.Calistir("INSERT INTO CARKART(CARKOD,CARUNVAN,CARCALFLAG) VALUES(@p0,'Adressiz',1)", adressiz)
+        Enter(frm, adressiz)
+        Assert.Equal("", frm.txteposta.Text)
         frm.Close()
     End Sub
 
@@ -158,6 +163,8 @@ Public Class TalepTests
         Dim frm = Ac()
         Dim onek = "TLC" & Guid.NewGuid.ToString("N").Substring(0, 6).ToUpperInvariant
         Dim kod1 = Cari(onek:=onek), kod2 = Cari(onek:=onek)
+        ' A candidate whose code sorts first.
+        TestOrtam.Calistir("INSERT INTO SATKART(SATKOD,SATUNVAN,SATCALFLAG,SATOZELKARTNO) VALUES(@p0,'Aday',1,'')", onek & "0")
         Dim ara As String = Nothing
         Assert.NotNull(Diyalog(Of ObredexCariForms.FrmListCarKart)(Sub() Enter(frm, onek),
                                                                    Sub(l)
@@ -165,8 +172,9 @@ Public Class TalepTests
                                                                        l.Sec(0)
                                                                    End Sub))
         Assert.Equal(onek, ara)
-        Assert.Equal({kod1, kod2}.Min, frm.txtcarkod.Text)
-        Assert.Equal("Ünvan " & frm.txtcarkod.Text, frm.txtcarunvan.Text)
+        Assert.Equal(onek & "0", frm.txtcarkod.Text)
+        Assert.Equal("Aday", frm.txtcarunvan.Text)
+        Assert.Equal("Kayıtsız", frm.txtkarttipi.Text)
 
         Dim yok = "YOK" & Guid.NewGuid.ToString("N")
         Assert.NotNull(Diyalog(Of ObredexCariForms.FrmListCarKart)(Sub() Enter(frm, yok),
@@ -178,12 +186,19 @@ Public Class TalepTests
     <Fact>
     Public Sub Cari_ButonlarListeyiAcar()
         Dim frm = Ac()
-        frm.txtcarkod.Text = "ARA"
+        Dim aday = "ARA" & Anahtar()
+        TestOrtam.Calistir("INSERT INTO SATKART(SATKOD,SATUNVAN,SATCALFLAG,SATOZELKARTNO) VALUES(@p0,'Aday',1,'')", aday)
+        frm.txtcarkod.Text = aday
         For Each kutu In {frm.txtcarkod, frm.txtcarunvan, frm.txtcaryetkili}
             Dim ara As String = Nothing
             Assert.NotNull(Diyalog(Of ObredexCariForms.FrmListCarKart)(Sub() kutu.PerformClick(kutu.Properties.Buttons(0)),
-                                                                       Sub(l) ara = l.txtAra.Text))
-            Assert.Equal("ARA", ara)
+                                                                       Sub(l)
+                                                                           ara = l.txtAra.Text
+                                                                           l.Sec(0)
+                                                                       End Sub))
+            Assert.Equal(aday, ara)
+            Assert.Equal(aday, frm.txtcarkod.Text)
+            Assert.Equal("Kayıtsız", frm.txtkarttipi.Text)
         Next
         frm.Close()
     End Sub
@@ -192,10 +207,11 @@ Public Class TalepTests
     Public Sub Cari_CalismasiKapaliReddedilir_UyariGosterilipYuklenir()
         Dim frm = Ac()
         Dim kapali = Cari(calflag:=0)
+        Enter(frm, Cari())
         TestOrtam.Cevapla(DialogResult.OK)
         Enter(frm, kapali)
         Assert.Equal({"Seçmiş Olduğunuz Müşteri Çalışma Durumu Kapalı Olarak İşaretlenmiş ..."}, TestOrtam.Mesajlar)
-        Assert.Equal("", frm.txtcarunvan.Text)
+        Assert.Equal({"", "", "", ""}, {frm.txtcarkod.Text, frm.txtcarunvan.Text, frm.txtcaryetkili.Text, frm.txteposta.Text})
 
         Dim uyarili = Cari(uyari:="Vadesi geçmiş borç var")
         TestOrtam.Cevapla(DialogResult.OK)
@@ -207,7 +223,7 @@ Public Class TalepTests
 
     ' Job 3
     <Fact>
-    Public Sub TalepSekli_VarsayilanNotuYalnizBosVeyaVarsayilankenYazar_ProsesliTeklifButonunuGizler()
+    Public Sub TalepSekli_VarsayilanNotuYalnizBosVeyaVarsayilankenYazar_ProsesliTeklifButonunuGosterir()
         Dim frm = Ac()
         frm.txttaleptipi.SelectedIndex = 0
         Assert.Equal("SİPARİŞ TELEFONDAN ALINDI ÇALIŞMA YAPILIYOR.", frm.txtnot.Text)
@@ -218,8 +234,6 @@ Public Class TalepTests
         Assert.Equal("Müşteri aradı", frm.txtnot.Text)
 
         frm.txttipi.SelectedIndex = 1
-        Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Never, frm.BarButtonItem6.Visibility)
-        frm.txttipi.SelectedIndex = 0
         Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, frm.BarButtonItem6.Visibility)
         frm.Close()
     End Sub
@@ -309,6 +323,10 @@ Public Class TalepTests
                                                                 End Sub))
         Assert.Equal(Moduller.Gelir, modul)
         Assert.Equal("", kartKod)
+        For Each tikla As Action In {Sub() Cagir(frm.SimpleButton2, "OnClick", EventArgs.Empty), Sub() frm.BarButtonItem9.PerformClick()}
+            Assert.NotNull(Diyalog(Of ObredexCariForms.FrmCariKart)(tikla, Sub(k) modul = k.Modul))
+            Assert.Equal(Moduller.Satis, modul)
+        Next
 
         Dim kod = Cari()
         Enter(frm, kod)
@@ -335,8 +353,14 @@ Public Class TalepTests
 
     ' Job 7
     <Fact>
-    Public Sub Kapat_PencereyiKapatir()
+    Public Sub Kapat_PencereyiKapatir_KaydedilmemisseSorar()
         Dim frm = Ac()
+        frm.txtnot.Text = "değişti"
+        Dim kapanis As New FormClosingEventArgs(CloseReason.UserClosing, False)
+        TestOrtam.Cevapla(DialogResult.Cancel)
+        Cagir(frm, "OnFormClosing", kapanis)
+        Assert.True(kapanis.Cancel)
+        TestOrtam.Cevapla(DialogResult.OK)
         frm.BarButtonItem4.PerformClick()
         Assert.True(frm.IsDisposed)
         Assert.DoesNotContain(frm, Islemler.MdiForm.MdiChildren)
