@@ -26,6 +26,7 @@ Partial Public Class frm_teklif_takim
 
     Private Sub BarButtonItem1_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem1.ItemClick
         Try
+            GridView1.CloseEditor()
             If txttarih.Text = "" Then txttarih.Text = Now.ToString("dd.MM.yyyy")
             If txttalepno.Text = "" Then
                 Msg.Mesaj("Lütfen Takım Teklifini Prosesli/Düz Teklif İle Eşleştiriniz ...", True)
@@ -201,15 +202,12 @@ END as EVRNO"
                 SQL.Parameters.AddWithValue("@VADETAR", VTAKVADETAR)
                 SQL.Parameters.AddWithValue("@GECERLILIK", txtgecerliliksuresi.Text.Trim())
                 SQL.Parameters.AddWithValue("@TESLIMATSEKLI", txtteslimatsekli.SelectedItem.Trim())
-                ' Totals pass through Decimal and Single to a string, and any comma becomes a dot.
-                ' For example, 1234,5 is sent as "1234.5" whatever the machine's decimal
-                ' separator.
-                SQL.Parameters.AddWithValue("@MALTOP", Replace(Convert.ToSingle(CDec(txttoplam.Text)), ",", "."))
-                SQL.Parameters.AddWithValue("@KDVTOP", Replace(Convert.ToSingle(CDec(txtkdvtop.Text)), ",", "."))
-                SQL.Parameters.AddWithValue("@GENTOP", Replace(Convert.ToSingle(CDec(txtgentoplam.Text)), ",", "."))
+                SQL.Parameters.AddWithValue("@MALTOP", CDec(txttoplam.Text))
+                SQL.Parameters.AddWithValue("@KDVTOP", CDec(txtkdvtop.Text))
+                SQL.Parameters.AddWithValue("@GENTOP", CDec(txtgentoplam.Text))
                 SQL.Parameters.AddWithValue("@DOVTURU", txtdovtip.SelectedItem.ToString().Trim())
                 ' An empty exchange rate is stored as 1.
-                SQL.Parameters.AddWithValue("@DOVFIYAT", Replace(Convert.ToSingle(If(txtdovizkuru.Text = "", 1, CDec(txtdovizkuru.Text.Trim()))), ",", "."))
+                SQL.Parameters.AddWithValue("@DOVFIYAT", If(txtdovizkuru.Text = "", 1, CDec(txtdovizkuru.Text.Trim())))
                 SQL.Parameters.AddWithValue("@GUNCELLEYEN", ObredexCommon.Islemler.KulKod)
                 SQL.Parameters.AddWithValue("@FISNOT", txtnot.Text.Trim())
                 ' An empty or "0" reference means a new header. Any other value updates the header
@@ -294,12 +292,12 @@ VALUES(@REFNO,@TAR,@EVRAKNO,@CARKOD,@CARUNVAN,@KARTTIPI,
                     SQL.Parameters.AddWithValue("@KARTTIPI", txtkarttipi.Text.Trim())
                     SQL.Parameters.AddWithValue("@TAKIMADI", VTAKIMADI)
                     SQL.Parameters.AddWithValue("@ISLEM", VTAKHARISLEM)
-                    SQL.Parameters.AddWithValue("@MIKTAR", Replace(Convert.ToSingle(VTAKHARMIKTAR), ",", "."))
-                    SQL.Parameters.AddWithValue("@FIYAT", Replace(Convert.ToSingle(VTAKHARFIYAT), ",", "."))
-                    SQL.Parameters.AddWithValue("@TUTAR", Replace(Convert.ToSingle(VTAKHARTUTAR), ",", "."))
+                    SQL.Parameters.AddWithValue("@MIKTAR", VTAKHARMIKTAR)
+                    SQL.Parameters.AddWithValue("@FIYAT", VTAKHARFIYAT)
+                    SQL.Parameters.AddWithValue("@TUTAR", VTAKHARTUTAR)
                     SQL.Parameters.AddWithValue("@TERMINTAR", VTAKHARTERMINTAR)
                     SQL.Parameters.AddWithValue("@DOVTURU", txtdovtip.SelectedItem.ToString().Trim())
-                    SQL.Parameters.AddWithValue("@DOVFIYAT", Replace(Convert.ToSingle(If(txtdovizkuru.Text = "", 1, CDec(txtdovizkuru.Text.Trim()))), ",", "."))
+                    SQL.Parameters.AddWithValue("@DOVFIYAT", If(txtdovizkuru.Text = "", 1, CDec(txtdovizkuru.Text.Trim())))
                     SQL.ExecuteNonQuery()
                 Next x
 

@@ -122,7 +122,7 @@ order by a.CARKOD,a.[Tipi]"
                     Dim carliste As New FrmListCarKart(True)
                     carliste.txtAra.Text = txtcarkod.Text.Trim
                     If carliste.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                        Carigetir_teklif(carliste.Result.Item(0).CarKod, "Kayıtlı")
+                        Carigetir_teklif(carliste.Result.Item(0).CarKod, carliste.Result.Item(0).Tipi)
                     End If
                 End If
             End If
@@ -165,16 +165,18 @@ order by a.CARKOD,a.[Tipi]"
                 txtkarttipi.Text = tipi
                 cardr.Close()
                 ' Module 2 is used for "Kayıtlı" cards and 43 for all others, here and in the
-                ' address lookup. The payment box is set only when a row exists, so an earlier
-                ' value survives.
+                ' address lookup. A customer without payment, delivery or address leaves these
+                ' boxes as a new quotation has them.
                 takcmd.CommandText = "SELECT TOP  1 MUHKONTSTR FROM MUHKONTROL WHERE MUHKONTISLEM=7 AND MUHKONTITEMNO=2 AND MUHKONTMODUL='" & If(tipi = "Kayıtlı", 2, 43) & "' AND MUHKONTKOD=@carkod"
                 cardr = takcmd.ExecuteReader
+                txtodemesekli.SelectedIndex = -1
                 If cardr.Read() Then
                     txtodemesekli.Text = cardr.Item("MUHKONTSTR").ToString.Trim
                 End If
                 cardr.Close()
                 takcmd.CommandText = "Select TOP  1 MUHKONTSTR FROM MUHKONTROL WHERE MUHKONTISLEM=7 And MUHKONTITEMNO=3 And MUHKONTMODUL='" & If(tipi = "Kayıtlı", 2, 43) & "' AND MUHKONTKOD=@carkod"
                 cardr = takcmd.ExecuteReader
+                txtteslimatsekli.SelectedIndex = 0
                 If cardr.Read() Then
                     txtteslimatsekli.Text = cardr.Item("MUHKONTSTR").ToString.Trim
                 End If
@@ -182,6 +184,7 @@ order by a.CARKOD,a.[Tipi]"
                 'PRM ADRES CAGIRIR      
                 takcmd.CommandText = "select TOP 1 ADRIL,ADRILCE from ADRESLER WHERE ADRMODUL='" & If(tipi = "Kayıtlı", 2, 43) & "' AND ADRTIP=1 AND ADRKOD1=@carkod AND ADRITEMNO=1"
                 cardr = takcmd.ExecuteReader
+                txtadres.Text = ""
                 If cardr.Read() Then
                     ' The slash appears only when both parts are non-empty: "A" and "B" give
                     ' "A/B", while "A" and "" give "A".
@@ -204,8 +207,7 @@ order by a.CARKOD,a.[Tipi]"
         Try
             Dim carliste As New FrmListCarKart(True)
             If carliste.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                ' The chosen card is always looked up as "Kayıtlı", in CARKART.
-                Carigetir_teklif(carliste.Result.Item(0).CarKod, "Kayıtlı")
+                Carigetir_teklif(carliste.Result.Item(0).CarKod, carliste.Result.Item(0).Tipi)
             End If
         Catch ex As Exception
 
@@ -258,7 +260,7 @@ order by a.CARKOD,a.[Tipi]"
     End Sub
     ''' <summary>
     ''' Loads a stored quote header by refno into the form; the lines are not loaded here. An empty
-    ''' date makes CDate throw, which leaves the fields set so far filled and shows the error.
+    ''' due or delivery date stays empty.
     ''' </summary>
     Sub takim_donustur(refno As Integer)
         Try
@@ -272,9 +274,9 @@ order by a.CARKOD,a.[Tipi]"
                 txtcarkod.Text = tklrd.Item("TEKFISCARKOD").ToString.Trim
                 txttalepno.Text = tklrd.Item("TEKFISEVRAKNO").ToString.Trim
                 txttarih.Text = CDate(tklrd.Item("TEKFISTAR").ToString.Trim).ToString("dd.MM.yyyy")
-                txtvadetar.Text = CDate(tklrd.Item("TEKFISVADETAR").ToString.Trim).ToString("dd.MM.yyyy")
+                txtvadetar.Text = If(IsDBNull(tklrd.Item("TEKFISVADETAR")), "", CDate(tklrd.Item("TEKFISVADETAR").ToString.Trim).ToString("dd.MM.yyyy"))
                 txtodemesekli.SelectedItem = tklrd.Item("TEKFISODEMETIPI").ToString.Trim
-                txttermintar.Text = CDate(tklrd.Item("TEKFISTERMINTAR").ToString.Trim).ToString("dd.MM.yyyy")
+                txttermintar.Text = If(IsDBNull(tklrd.Item("TEKFISTERMINTAR")), "", CDate(tklrd.Item("TEKFISTERMINTAR").ToString.Trim).ToString("dd.MM.yyyy"))
                 txtgecerliliksuresi.Text = tklrd.Item("TEKFISGECERLILIKSURESI").ToString.Trim
                 txtteslimatsekli.SelectedItem = tklrd.Item("TEKFISTESLIMATTIPI").ToString.Trim
                 txtcarunvan.Text = tklrd.Item("TEKFISUNVAN").ToString.Trim

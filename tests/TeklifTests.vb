@@ -484,6 +484,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
     Public Sub TakimTeklifi_DuzTekliftenDonusturme()
         Dim k = Anahtar()
         Dim r = Teklif(k, unvan:="Dönüşen Ltd.")
+        TestOrtam.Calistir("UPDATE " & TAL & "TSACTEKFIS SET TEKFISVADETAR=NULL WHERE TEKFISREFNO=@p0", r)
         Dim frm = Liste()
         Odakla(frm, r)
         Assert.NotNull(Diyalog(Of frm_teklif_takim)(Sub() Tikla(frm, "BarButtonItem1"),
@@ -494,6 +495,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
                                                         Assert.Equal("Kayıtlı", t.txtkarttipi.Text)
                                                         Assert.Equal("Çek", t.txtodemesekli.Text)
                                                         Assert.Equal("20.02.2025", t.txttermintar.Text)
+                                                        Assert.Equal("", t.txtvadetar.Text)
                                                         Assert.Equal("Bursa", t.txtadres.Text)
                                                         Assert.Equal(51, Al(Of GridView)(t, "GridView1").DataRowCount)
                                                     End Sub))
@@ -519,17 +521,17 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Equal("Müşteri Teslim", frm.txtteslimatsekli.Text)
         Assert.Equal("İstanbul/Tuzla", frm.txtadres.Text)
 
-        frm.yeni_takim_teklifi()
+        TestOrtam.Calistir("INSERT INTO SIRKET..SATKART (SATKOD,SATUNVAN,SATCALFLAG) VALUES (@p0,'İkinci Ltd.',1)", k & "B")
         Assert.NotNull(Diyalog(Of FrmListCarKart)(Sub() Cagir(frm, "txtcarkod_ButtonClick", frm.txtcarkod, Nothing),
                                                   Sub(l)
                                                       l.txtAra.Text = k
                                                       l.Listele()
-                                                      l.Sec(0)
+                                                      l.Sec(1)
                                                   End Sub))
-        Assert.Equal(k, frm.txtcarkod.Text)
-        Assert.Equal("Enter Ltd.", frm.txtcarunvan.Text)
+        Assert.Equal(k & "B", frm.txtcarkod.Text)
+        Assert.Equal("Kayıtsız", frm.txtkarttipi.Text)
+        Assert.Equal({"", "Fabrika Teslim", ""}, {frm.txtodemesekli.Text, frm.txtteslimatsekli.Text, frm.txtadres.Text})
 
-        Cari(k & "B", "İkinci Ltd.")
         frm.yeni_takim_teklifi()
         frm.txtcarkod.Text = k
         Assert.NotNull(Diyalog(Of FrmListCarKart)(Sub() Cagir(frm, "txtcarkod_KeyDown", frm.txtcarkod, New KeyEventArgs(Keys.Enter)),
@@ -588,14 +590,20 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Dim gv = Al(Of GridView)(frm, "GridView1")
         gv.FocusedRowHandle = 0
         gv.SetRowCellValue(0, "TAKHARMIKTAR", 3)
+        gv.SetRowCellValue(0, "TAKHARFIYAT", 41152.26D)
+        Dim g = Al(Of DataGridView)(Al(Of GridControl)(frm, "GridControl1"), "Grid")
+        g.CurrentCell = g(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "TAKHARTAKIMADI").Index, 0)
+        g.BeginEdit(True)
+        g.Controls.OfType(Of DevExpress.XtraEditors.TextEdit).Single.Text = "Set AX"
         Tikla(frm, "BarButtonItem1")
         Assert.Equal(refNo.ToString, frm.txtrefno.Text)
         Assert.Equal(beklenen, frm.txtevrakno.Text)
-        Assert.Equal(30D, CDec(TestOrtam.Calistir("SELECT TAKFISMALTOP FROM " & TAL & "TAKFIS WHERE TAKFISREFNO=@p0", refNo)))
+        Assert.Equal(123456.78D, CDec(TestOrtam.Calistir("SELECT TAKFISMALTOP FROM " & TAL & "TAKFIS WHERE TAKFISREFNO=@p0", refNo)))
         Assert.Equal(34.5679D, CDec(TestOrtam.Calistir("SELECT TAKFISDOVFIYAT FROM " & TAL & "TAKFIS WHERE TAKFISREFNO=@p0", refNo)))
         Dim har = TestOrtam.Tablo("SELECT TAKHARTAKIMADI,TAKHARMIKTAR,TAKHARTUTAR FROM " & TAL & "TAKHAR WHERE TAKHARFISREFNO=@p0 ORDER BY TAKHARREFNO", refNo)
         Assert.Equal(2, har.Rows.Count)
-        Assert.Equal(30D, CDec(har.Rows(0)("TAKHARTUTAR")))
+        Assert.Equal(123456.78D, CDec(har.Rows(0)("TAKHARTUTAR")))
+        Assert.Equal("Set AX", har.Rows(0)("TAKHARTAKIMADI"))
         Assert.Equal(1, CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM " & TAL & "TAKFIS WHERE TAKFISCARKOD=@p0", k)))
     End Sub
 
