@@ -116,22 +116,25 @@ ORDER BY Kalinlik,Makine"
                 Next
 
                 ' The folder is CustomerFilePath\first four characters\full request number, so
-                ' "ABCD123" gives ...\ABCD\ABCD123. A request number shorter than four characters
-                ' throws, and the catch then clears all three detail grids.
-                Dim path As String = ObredexCommon.Islemler.Lantek.CustomerFilePath & "\" & lantek_jobrefno.Trim().Substring(0, 4) & "\" & lantek_jobrefno.Trim
-                GridControl4.DataSource = Islemler.klasoryukle(path)
-                txtyol.Text = path
-                ' The tag keeps the record's root folder so btnanaekran can return to it after
-                ' browsing into subfolders.
-                btnanaekran.Tag = path
+                ' "ABCD123" gives ...\ABCD\ABCD123. A missing folder (or a request number shorter
+                ' than four characters) empties only the file list, its path and home folder.
+                Try
+                    Dim path As String = ObredexCommon.Islemler.Lantek.CustomerFilePath & "\" & lantek_jobrefno.Trim().Substring(0, 4) & "\" & lantek_jobrefno.Trim
+                    GridControl4.DataSource = Islemler.klasoryukle(path)
+                    txtyol.Text = path
+                    ' The tag keeps the record's root folder so btnanaekran can return to it after
+                    ' browsing into subfolders.
+                    btnanaekran.Tag = path
+                Catch
+                    GridControl4.DataSource = "" : txtyol.Text = "" : btnanaekran.Tag = ""
+                End Try
             Else
                 GridControl2.DataSource = ""
                 GridControl3.DataSource = ""
                 GridControl4.DataSource = ""
             End If
         Catch ex As Exception
-            ' Any failure clears all three detail grids without a message, including grids this
-            ' call had already filled.
+            ' A failed query clears all three detail grids without a message.
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
             GridControl2.DataSource = ""
             GridControl3.DataSource = ""

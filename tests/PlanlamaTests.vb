@@ -72,6 +72,11 @@ Public Class PlanlamaTests
         Assert.Equal(2, l.GridView2.DataRowCount)
         Assert.Equal({"PRC-A.png", "PRC-B.png"}, Satirlar(l.GridView3, "Dosya").OrderBy(Function(s) s).ToArray)
         Assert.EndsWith(talep, l.txtyol.Text)
+        ' a missing request folder empties only the file list and its path
+        Directory.Delete(Path.Combine(ObredexCommon.Islemler.Lantek.CustomerFilePath, talep.Substring(0, 4), talep))
+        Cagir(l, "GridView1_FocusedRowObjectChanged", l.GridView1, Nothing)
+        Assert.Equal("", l.txtyol.Text)
+        Assert.Equal(2, l.GridView2.DataRowCount)
         Cagir(l, "GridControl1_DoubleClick", l.GridControl1, EventArgs.Empty)
         Assert.False(l.Visible)
         Assert.Equal(id.ToString, f.txtlantekid.Text)
