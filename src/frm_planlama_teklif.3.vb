@@ -268,8 +268,8 @@ Partial Public Class frm_planlama_teklif
             End If
             ' The folder is the customer file root, then the first four characters of the request
             ' number, then the full request number. For example, ABCD123 gives root\ABCD\ABCD123.
-            ' A request number shorter than four characters throws here, and the grid and path
-            ' keep their previous values.
+            ' A missing folder, or a request number shorter than four characters, throws here, and
+            ' the catch empties the list, the path and the home folder.
             Dim cariyol = ObredexCommon.Islemler.Lantek.CustomerFilePath & "\" & txttalepno.Text.Trim.Substring(0, 4) & "\" & txttalepno.Text.Trim
             GridControl1.DataSource = klasoryukle(cariyol)
             txtyol.Text = cariyol
@@ -277,6 +277,7 @@ Partial Public Class frm_planlama_teklif
             ' browsing into subfolders.
             btnanaekran.Tag = cariyol
         Catch ex As Exception
+            GridControl1.DataSource = "" : txtyol.Text = "" : btnanaekran.Tag = ""
         End Try
     End Sub
 
@@ -463,6 +464,7 @@ Partial Public Class frm_planlama_teklif
 
     Private Sub btnanaekran_Click(sender As Object, e As EventArgs) Handles btnanaekran.Click
         Try
+            GridControl1.DataSource = klasoryukle(btnanaekran.Tag.ToString.Trim)
             txtyol.Text = btnanaekran.Tag.ToString.Trim
 
         Catch ex As Exception

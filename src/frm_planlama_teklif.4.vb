@@ -326,12 +326,12 @@ Partial Public Class frm_planlama_teklif
                     ' The connection is closed before the picker dialog opens, so it is not held
                     ' while the user chooses. The recursive call opens its own connection.
                     If Cnn.State = ConnectionState.Open Then Cnn.Close()
-                    txtcarunvan.Text = ""
+                    txtcarunvan.Text = "" : txtkarttipi.Text = ""
                     Dim kart As New FrmListCarKart(True)
                     kart.txtAra.Text = carkod.Trim
                     If kart.ShowDialog = DialogResult.OK Then
                         ' The lookup runs again with the picked code. Cancelling leaves the title
-                        ' empty.
+                        ' and the card type empty.
                         carigetir_planlama(kart.Result(0).CarKod)
                     End If
                 End If

@@ -244,6 +244,10 @@ Public Class PlanlamaTests
         Assert.Equal("CK" & k, f.txtcarkod.Text)
         Assert.Equal("Kayıtlı", f.txtkarttipi.Text)
         Assert.Equal(1, f.GridView10.DataRowCount)    ' the notes follow the code
+        ' an unknown code whose list is cancelled empties the title and the card type
+        f.txtcarkod.Text = "YOK" & k
+        Diyalog(Of FrmListCarKart)(Sub() f.txtcarkod.SendKey(New KeyEventArgs(Keys.Enter)))
+        Assert.Equal("", f.txtcarunvan.Text & f.txtkarttipi.Text)
         f.txtcarkod.Text = ""
         Assert.Equal(0, f.GridView10.DataRowCount)
         f.Close()
@@ -300,6 +304,9 @@ Public Class PlanlamaTests
         Assert.Equal("Termin Verildi", TestOrtam.Calistir("SELECT LANTEKFISDURUM FROM " & Lan & "TSACLANTEKFIS WHERE LANTEKFISID=@p0", id))
         Assert.Equal("Termin Verildi", f.txtdurum.Text)
         Assert.False(f.BarButtonItem3.Enabled)
+        ' a save after it leaves the Lantek record as it is
+        f.BarButtonItem1.PerformClick()
+        Assert.Equal("Termin Verildi", TestOrtam.Calistir("SELECT LANTEKFISDURUM FROM " & Lan & "TSACLANTEKFIS WHERE LANTEKFISID=@p0", id))
         ' delete, answered "no" first
         TestOrtam.Cevapla(DialogResult.Cancel)
         f.BarButtonItem7.PerformClick()
@@ -390,6 +397,11 @@ Public Class PlanlamaTests
         Assert.Equal({"ic.txt"}, Satirlar(f.GridView1, "name"))
         Cagir(f, "btnanaekran_Click", f.btnanaekran, EventArgs.Empty)
         Assert.EndsWith(talep, f.txtyol.Text)
+        Assert.Equal({"alt"}, Satirlar(f.GridView1, "name"))
+        ' another request whose folder is missing: list, path and home folder are emptied
+        f.txttalepno.Text = "FY" & k
+        Assert.Equal(0, f.GridView1.DataRowCount)
+        Assert.Equal("", f.txtyol.Text & f.btnanaekran.Tag.ToString)
         ' linked quotation
         Dim planNo As String = Nothing
         f.txtrefno.Text = "55"
