@@ -233,6 +233,7 @@ AND (T1.IsOutsourcing = 0) AND (T1.MState <> 0) AND (T1.MState <> 1) "
                 txtcarunvan.Text = ""
                 txtsatkod.EditValue = ""
                 GridControl1.DataSource = ""
+                GridControl3.DataSource = ""
                 txtyol.Text = ""
                 btnanaekran.Tag = ""
             End If

@@ -87,11 +87,6 @@ Partial Public Class FrmLantekTeklif
                         File.Create(txtyol.Text.Trim + "\" + docname + ".xlsx").Dispose()
                         Process.Start(txtyol.Text.Trim + "\" + docname + ".xlsx")
                     End If
-                ' Loads the selected entry as the current folder and makes it the new txtyol path.
-                Case "btnopen"
-                    GridControl1.DataSource = Islemler.klasoryukle(seciliadi)
-                    txtyol.Text = seciliadi
-
                 Case Else
                     ' An empty extension sends the entry down the folder branch. A file with no
                     ' extension is therefore reported as not found.
@@ -111,6 +106,10 @@ Partial Public Class FrmLantekTeklif
                                         ' name that contains a path separator throws.
                                         My.Computer.FileSystem.RenameDirectory(seciliadi, newdir)
                                     End If
+                                Case "btnopen"
+                                    ' The folder is listed and becomes the txtyol path.
+                                    GridControl1.DataSource = Islemler.klasoryukle(seciliadi)
+                                    txtyol.Text = seciliadi
                             End Select
                         Else
                             Msg.Mesaj("Klasör Bulunamadı ...", True)
@@ -412,8 +411,9 @@ Partial Public Class FrmLantekTeklif
             Dim reader As SqlDataReader
             reader = FisKom.ExecuteReader
             If reader.Read Then
-                Dim frmnew As New FrmKayitBilgi(Obredex.Enums.Moduller.LantekTeklif, 0, "")
+                Dim frmnew As New FrmKayitBilgi(Obredex.Enums.Moduller.LantekTeklif, reader("LANTEKFISID"), "")
                 reader.Close()
+                frmnew.ShowDialog()
 
 
             Else

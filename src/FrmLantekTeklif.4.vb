@@ -20,7 +20,7 @@ Partial Public Class FrmLantekTeklif
         Try
 
 
-            If Islemler.Msg.Sor(Islemler.Msg.AskSave, True) = DialogResult.OK Then
+            If Islemler.Msg.Sor(Islemler.Msg.AskDelete, True) = DialogResult.OK Then
 
             Else
                 Exit Sub

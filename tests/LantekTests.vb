@@ -161,6 +161,8 @@ Public Class LantekTests
 
         Enter(teklif, "XX" & k)
         Assert.Equal("", teklif.txtcarkod.Text)
+        Assert.Equal(0, teklif.GridView3.DataRowCount)
+        Assert.False(teklif.Badge1.Visible)
         Assert.Equal("", teklif.txtyol.Text)
         Assert.Equal(0, teklif.GridView1.DataRowCount)
 
@@ -210,6 +212,7 @@ Public Class LantekTests
         Assert.Equal(Klasor(no), teklif.txtyol.Text)
         Assert.True(Directory.Exists(Klasor(no)))
         Assert.True(teklif.btnsil.Enabled AndAlso teklif.btnYazdir.Enabled AndAlso teklif.btnsacihtiyaclist.Enabled)
+        Assert.Equal(id, Diyalog(Of ObredexForms.FrmKayitBilgi)(Sub() teklif.btnkayitbil.PerformClick()).KayitNo)
         teklif.txtid.Text = ""
         Assert.False(teklif.btnsil.Enabled OrElse teklif.btnYazdir.Enabled OrElse teklif.btnsacihtiyaclist.Enabled)
         teklif.Close()
@@ -296,6 +299,14 @@ Public Class LantekTests
             teklif.GridView1.FocusedRowHandle = Satir(teklif.GridView1, "name", "Alt2")
             teklif.btndelete.PerformClick()
             Assert.False(Directory.Exists(kok & "\Alt2"))
+            ' Open on a file runs its program: here the file is a script, run as it is.
+            File.WriteAllText(kok & "\ac.sh", "#!/bin/sh" & vbLf & "touch ""$0.acildi""" & vbLf)
+            Process.Start("chmod", "+x " & Klasor(no).Replace("\", "/") & "/ac.sh").WaitForExit()
+            teklif.btnrefresh.PerformClick()
+            teklif.GridView1.FocusedRowHandle = Satir(teklif.GridView1, "name", "ac.sh")
+            teklif.btnopen.PerformClick()
+            Bekle(Function() File.Exists(kok & "\ac.sh.acildi"))
+            Assert.True(File.Exists(kok & "\ac.sh.acildi"))
 
             ' Dropped files are copied in; the watcher reloads the grid when the folder changes.
             Dim kaynak = Path.Combine(Path.GetTempPath(), "lan" & k & ".txt")
@@ -384,6 +395,7 @@ Public Class LantekTests
 
         TestOrtam.Cevapla(DialogResult.Cancel)
         teklif.btnsil.PerformClick()
+        Assert.Equal({"Kaydı Silmek İstediğinizden Emin misiniz ..."}, TestOrtam.Mesajlar)
         Assert.Equal(6, say())
         Assert.False(teklif.IsDisposed)
 
