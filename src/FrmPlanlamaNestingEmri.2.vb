@@ -25,13 +25,15 @@ Partial Public Class FrmPlanlamaNestingEmri
     ''' </summary>
     Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
         Try
+            ' Moves focus off all rows so an open cell editor posts its value before the rows are
+            ' read.
+            GridView4.FocusedRowHandle = -1
             For i = 0 To GridView4.DataRowCount - 1
                 Dim Sure As Integer = If(GridView4.GetRowCellValue(i, "NSTSURSURE").ToString.Trim = "", 0, GridView4.GetRowCellValue(i, "NSTSURSURE").ToString.Trim)
                 Dim BitTar As String = GridView4.GetRowCellValue(i, "NSTSURBITIS").ToString.Trim
 
-                ' Together with the next check, any row whose duration is empty or zero stops the
-                ' save, with or without an end date. A row with a duration but no end date passes
-                ' here but is not written by the save loop below.
+                ' A row with an end date but no duration stops the save here, and a row without an
+                ' end date stops it below, whatever its duration.
                 If Sure = 0 Then
                     If BitTar <> "" Then
                         Msg.Mesaj("Lütfen Süre Girişi Yapınız ...", True)
@@ -41,11 +43,9 @@ Partial Public Class FrmPlanlamaNestingEmri
                 End If
 
                 If BitTar = "" Then
-                    If Sure = 0 Then
-                        Msg.Mesaj("Lütfen Tarih Girişi Yapınız ...", True)
-                        GridView4.FocusedRowHandle = i
-                        Exit Sub
-                    End If
+                    Msg.Mesaj("Lütfen Tarih Girişi Yapınız ...", True)
+                    GridView4.FocusedRowHandle = i
+                    Exit Sub
                 Else
                     ' Both dates are compared as yyyyMMdd strings. These fixed-width digits sort
                     ' in date order, so an end date of today is accepted and only earlier days are
@@ -65,9 +65,6 @@ Partial Public Class FrmPlanlamaNestingEmri
             ' DataRowCount counts only the rows that pass the active filter. Clearing the filter
             ' makes every material line get saved, not just the visible ones.
             GridView2.ClearColumnsFilter()
-            ' Moves focus off all rows so an open cell editor posts its value before the rows are
-            ' read.
-            GridView4.FocusedRowHandle = -1
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
             Baglan.Open()
             Dim sqlComm As New SqlCommand

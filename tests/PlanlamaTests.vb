@@ -495,7 +495,8 @@ Public Class PlanlamaTests
     End Sub
 
     ' Job 8: order type 3: the Lantek parts, sheet needs and planned times of its request; an end
-    ' date before today stops the save, one typed into the cell is saved.
+    ' date before today stops the save, one typed into the cell (its editor still open) is saved;
+    ' a row without an end date stops the save.
     <Fact>
     Public Sub NestingEmri_Tip3LantekParcalari_GecmisBitisKaydedilmez()
         TestOrtam.Hazirla()
@@ -521,11 +522,15 @@ Public Class PlanlamaTests
         dgv.BeginEdit(True)
         Dim ed = dgv.Controls.OfType(Of DevExpress.XtraEditors.DateEdit).Single
         ed.Controls.OfType(Of TextBox).Single.Text = Today.AddDays(2).ToString("dd.MM.yyyy")
-        ed.SendKey(New KeyEventArgs(Keys.Enter))
         TestOrtam.Cevapla(DialogResult.OK)
         f.BarButtonItem1.PerformClick()
         Assert.Contains("Kayıt İşlemi Başarıyla Tamamlandı ...", TestOrtam.Mesajlar.ToArray)
         Assert.Equal(Today.AddDays(2), CDate(TestOrtam.Calistir("SELECT NSTSURBITIS FROM " & Sir & "NSTSURE WHERE NSTSURFISID=@p0", CInt(f.txtRefNo.Text))))
+        f.GridView4.SetRowCellValue(0, "NSTSURBITIS", DBNull.Value)
+        TestOrtam.Cevapla(DialogResult.OK)
+        f.BarButtonItem1.PerformClick()
+        Assert.Equal({"Lütfen Tarih Girişi Yapınız ..."}, TestOrtam.Mesajlar.ToArray)
+        Assert.Equal(1, CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM " & Sir & "NSTSURE WHERE NSTSURFISID=@p0", CInt(f.txtRefNo.Text))))
         f.Close()
     End Sub
 End Class
