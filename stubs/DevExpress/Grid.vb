@@ -180,7 +180,6 @@ Namespace DevExpress.XtraGrid
             AddHandler Grid.RowPostPaint, AddressOf Grid_RowPostPaint
             AddHandler Grid.DataError, Sub(s, e) e.ThrowException = False
             AddHandler Grid.CellBeginEdit, AddressOf Grid_CellBeginEdit
-            AddHandler Grid.CurrentCellDirtyStateChanged, AddressOf Grid_DirtyStateChanged
             AddHandler Grid.CellContentClick, AddressOf Grid_CellContentClick
             AddHandler Grid.SelectionChanged, AddressOf Grid_SelectionChanged
             AddHandler Grid.MouseDown, AddressOf Grid_MouseDown
@@ -418,13 +417,7 @@ Namespace DevExpress.XtraGrid
             End If
         End Sub
 
-        Private Sub Grid_DirtyStateChanged(sender As Object, e As EventArgs)
-            If Grid.IsCurrentCellDirty AndAlso TypeOf Grid.CurrentCell Is DataGridViewCheckBoxCell Then
-                Grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
-            End If
-        End Sub
-
-        ' Mono ticks a check box on its click without marking the cell dirty: the tick reaches the view at once.
+        ' Mono ticks a check box on its click and raises no dirty-state change for it: the tick reaches the view at once.
         Private Sub Grid_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
             If TypeOf Grid.CurrentCell Is DataGridViewCheckBoxCell Then Grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
         End Sub
