@@ -590,11 +590,14 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Dim gv = Al(Of GridView)(frm, "GridView1")
         gv.FocusedRowHandle = 0
         gv.SetRowCellValue(0, "TAKHARMIKTAR", 3)
-        gv.SetRowCellValue(0, "TAKHARFIYAT", 41152.26D)
         Dim g = Al(Of DataGridView)(Al(Of GridControl)(frm, "GridControl1"), "Grid")
         g.CurrentCell = g(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "TAKHARTAKIMADI").Index, 0)
         g.BeginEdit(True)
         g.Controls.OfType(Of DevExpress.XtraEditors.TextEdit).Single.Text = "Set AX"
+        ' The price is typed into its cell as the screen shows amounts, with the group dots.
+        g.CurrentCell = g(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "TAKHARFIYAT").Index, 0)
+        g.BeginEdit(True)
+        g.EditingControl.Text = "41.152,26"
         Tikla(frm, "BarButtonItem1")
         Assert.Equal(refNo.ToString, frm.txtrefno.Text)
         Assert.Equal(beklenen, frm.txtevrakno.Text)

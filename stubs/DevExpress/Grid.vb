@@ -289,7 +289,7 @@ Namespace DevExpress.XtraGrid
                     ElseIf TypeOf c.ColumnEdit Is RepositoryItemPictureEdit OrElse (t IsNot Nothing AndAlso GetType(Image).IsAssignableFrom(t)) Then
                         dc = New DataGridViewImageColumn() With {.ImageLayout = DataGridViewImageCellLayout.Zoom}
                     Else
-                        dc = New DataGridViewTextBoxColumn()
+                        dc = New DataGridViewTextBoxColumn() With {.CellTemplate = New NumberTextCell()}
                     End If
                     dc.Name = If(c.Name <> "", c.Name, c.FieldName)
                     dc.HeaderText = c.GetCaption()
@@ -488,6 +488,20 @@ Namespace DevExpress.XtraGrid
                 If c IsNot Nothing Then c.SetVisibleIndexCore(i) : i += 1
             Next
         End Sub
+
+        ' A number cell takes the number in the user's culture, group separators and currency symbol included.
+        Private Class NumberTextCell
+            Inherits DataGridViewTextBoxCell
+            Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle, formattedValueTypeConverter As TypeConverter, valueTypeConverter As TypeConverter) As Object
+                Dim c = If(OwningColumn Is Nothing, Nothing, TryCast(OwningColumn.Tag, GridColumn))
+                Dim t = If(c Is Nothing OrElse c.View Is Nothing, Nothing, c.View.FieldType(c.FieldName))
+                If t IsNot Nothing Then t = If(Nullable.GetUnderlyingType(t), t)
+                Dim d As Decimal
+                If t IsNot Nothing AndAlso Type.GetTypeCode(t) >= TypeCode.SByte AndAlso Type.GetTypeCode(t) <= TypeCode.Decimal AndAlso
+                   Decimal.TryParse(CStr(formattedValue), Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, d) Then Return Convert.ChangeType(d, t)
+                Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+            End Function
+        End Class
 
         ' In-place editors: columns with a repository editor (lookup, button, date...) edit through that editor.
         Private _editor As DevExpress.XtraEditors.BaseEdit
