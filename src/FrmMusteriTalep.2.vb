@@ -364,11 +364,28 @@ AND ADRKONU=1 AND ADRTIP=1 AND ADRKOD1=@CARKOD AND ADRITEMNO=1"
             If txtrefno.Text.Trim = "" Or txtrefno.Text.Trim = "0" Then
                 Exit Sub
             End If
-            If Islemler.Msg.Sor(Msg.AskDelete, False) Then
-
+            If Islemler.Msg.Sor(Msg.AskDelete, False) = DialogResult.OK Then
+                ' The request's row and the note that its save keeps as an activity go together.
+                If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
+                Baglanti.Open()
+                Dim Komut As New SqlClient.SqlCommand
+                Komut.Connection = Baglanti
+                Komut.Transaction = Baglanti.BeginTransaction
+                Komut.Parameters.AddWithValue("@REFNO", CInt(Val(txtrefno.Text)))
+                Komut.Parameters.AddWithValue("@AKTKOD", CInt(Val(txtaktkod.Text)))
+                Komut.Parameters.AddWithValue("@MODUL", AktModul)
+                Komut.Parameters.AddWithValue("@SIRANO", CInt(Val(txtaktsirano.Text)))
+                Komut.CommandText = "DELETE FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACMUSTALEP WHERE MUSTALREFNO=@REFNO
+DELETE FROM " & ObredexCommon.Islemler.Taldelor.TaldelorName & "..TEKAKT WHERE TEKAKTREFNO=@AKTKOD AND TEKAKTMODUL=@MODUL AND TEKAKTSIRANO=@SIRANO"
+                Komut.ExecuteNonQuery()
+                Komut.Transaction.Commit()
+                Baglanti.Close()
+                yeni_talep()
+                Islemler.Msg.Mesaj(Islemler.Msg.Deleted, False)
             End If
         Catch ex As Exception
-
+            If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
+            Islemler.Msg.Hata(ex)
         End Try
     End Sub
 

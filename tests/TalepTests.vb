@@ -71,6 +71,8 @@ Public Class TalepTests
 
         Dim tarih = frm.txttarih.Text
         frm.BarButtonItem2.PerformClick()
+        Dim diger = Kaydedilmis(frm)
+        frm.BarButtonItem2.PerformClick()
         Assert.Equal("", frm.txtcarkod.Text)
         Assert.NotNull(Diyalog(Of FrmListMusteriTalep)(Sub() frm.BarButtonItem5.PerformClick(),
                                                        Sub(l) ListedenSec(l, talepNo)))
@@ -88,6 +90,28 @@ Public Class TalepTests
         Assert.True(frm.chkshop.Checked)
         Assert.False(frm.chkkumlama.Checked)
         Assert.Equal("ADMIN", frm.txtekleyen.EditValue)
+
+        ' İptal: Cancel keeps the request; OK deletes it and its note, and only those, and leaves a new request.
+        Dim refNo = dt.Rows(0)("MUSTALREFNO")
+        Dim aktKod = CInt(frm.txtaktkod.Text), aktSiraNo = CInt(frm.txtaktsirano.Text)
+        TestOrtam.Cevapla(DialogResult.Cancel)
+        frm.BarButtonItem3.PerformClick()
+        Assert.Equal({"Kaydı Silmek İstediğinizden Emin misiniz ..."}, TestOrtam.Mesajlar)
+        Assert.Equal(1, CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM LANTEK..TSACMUSTALEP WHERE MUSTALREFNO=@p0", refNo)))
+        Assert.Equal(talepNo, frm.txttalepno.Text)
+        TestOrtam.Cevapla(DialogResult.OK)
+        frm.BarButtonItem3.PerformClick()
+        Assert.Equal({"Kaydı Silmek İstediğinizden Emin misiniz ...", "Kayıt Silindi ..."}, TestOrtam.Mesajlar)
+        Assert.Equal(0, CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM LANTEK..TSACMUSTALEP WHERE MUSTALREFNO=@p0", refNo)))
+        Assert.Equal(0, CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM TALDELOR..TEKAKT WHERE TEKAKTREFNO=@p0 AND TEKAKTSIRANO=@p1 AND TEKAKTMODUL=102", aktKod, aktSiraNo)))
+        Dim kalan = TestOrtam.Tablo("SELECT MUSTALREFNO FROM LANTEK..TSACMUSTALEP WHERE MUSTALCARKOD=@p0", diger)
+        Assert.Equal(1, kalan.Rows.Count)
+        Assert.Equal("Not " & diger, TestOrtam.Calistir("SELECT TEKAKTNOT FROM TALDELOR..TEKAKT WHERE TEKAKTREFNO=@p0 AND TEKAKTMODUL=102", kalan.Rows(0)(0)))
+        Assert.Equal("", frm.txtrefno.Text)
+        Assert.Equal("", frm.txtcarkod.Text)
+        ' A request never saved has nothing to delete: no question.
+        frm.BarButtonItem3.PerformClick()
+        Assert.Empty(TestOrtam.Mesajlar.Skip(2))
         frm.Close()
     End Sub
 
