@@ -110,8 +110,9 @@ Public Class TalepTests
         Assert.Equal("", frm.txtrefno.Text)
         Assert.Equal("", frm.txtcarkod.Text)
         ' A request never saved has nothing to delete: no question.
+        TestOrtam.Cevapla(DialogResult.OK)
         frm.BarButtonItem3.PerformClick()
-        Assert.Empty(TestOrtam.Mesajlar.Skip(2))
+        Assert.Empty(TestOrtam.Mesajlar)
         frm.Close()
     End Sub
 
