@@ -45,6 +45,7 @@ Public Class FrmLantekMakine
             Dim adp2 As New SqlClient.SqlDataAdapter(Command)
             Dim dt2 As New DataTable
             adp2.Fill(dt2)
+            If conn.State = ConnectionState.Open Then conn.Close()
 
             For i = 0 To dt2.Rows.Count - 1
                 Dim MakAdi As String = dt2(i)("MAKADI")
@@ -81,6 +82,7 @@ Public Class FrmLantekMakine
     End Sub
 
     Private Sub btnKaydet_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKaydet.ItemClick
+        Dim conn As SqlClient.SqlConnection = Nothing
         Try
             ' Clear the find filter so DataRowCount covers every row; rows hidden by a search
             ' would otherwise be deleted below and never reinserted.
@@ -89,7 +91,7 @@ Public Class FrmLantekMakine
             ' values are read.
             GridView1.FocusedRowHandle = -1
 
-            Dim conn As New SqlClient.SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
+            conn = New SqlClient.SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
             If conn.State = ConnectionState.Open Then conn.Close()
             conn.Open()
 
@@ -101,6 +103,9 @@ Public Class FrmLantekMakine
             Else
                 Exit Sub
             End If
+
+            Dim Tran As SqlClient.SqlTransaction = conn.BeginTransaction()
+            Command.Transaction = Tran
 
             ' The table is replaced wholesale by the grid's rows, so saved types for operations no
             ' longer listed are dropped.
@@ -116,8 +121,13 @@ Public Class FrmLantekMakine
                 Command.ExecuteNonQuery()
             Next
 
+            Tran.Commit()
+
             Msg.Mesaj(Msg.Saved, False)
         Catch ex As Exception
+            Msg.Hata(ex)
+        Finally
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
     End Sub
 
