@@ -157,6 +157,8 @@ AND (T1.IsOutsourcing = 0) AND (T1.MState <> 0) AND (T1.MState <> 1) "
 
         Catch ex As Exception
             Islemler.Msg.Hata(ex)
+        Finally
+            If lantek.State = ConnectionState.Open Then lantek.Close()
         End Try
     End Sub
     Private Sub CheckEdit1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckEdit1.CheckedChanged
