@@ -94,7 +94,7 @@ DELETE FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKPARHAR W
             Dim Frm As FrmExport = New FrmExport(PivotGridControl1, "Özet")
             Frm.ShowDialog()
         Catch ex As Exception
-
+            Islemler.Msg.Hata(ex)
         End Try
 
     End Sub
@@ -121,6 +121,7 @@ DELETE FROM " & ObredexCommon.Islemler.Lantek.LantekName & "..TSACLANTEKPARHAR W
             Dim Liste As FrmListDizaynTip = New FrmListDizaynTip(Enums.Design.Moduller.FrmLantekTeklif, txtid.EditValue.ToString, "", "")
             Liste.ShowDialog()
         Catch ex As Exception
+            Islemler.Msg.Hata(ex)
         End Try
     End Sub
 
