@@ -67,7 +67,7 @@ Partial Public Class FrmListTeklifDuz
             DockPanel3.Visibility = DevExpress.XtraBars.Docking.DockVisibility.Hidden
 
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 
