@@ -15,14 +15,14 @@ Partial Public Class FrmListTeklifDuz
             Dim frm As New frm_teklif_takim
             frm.yeni_takim_teklifi()
             ' The focused row's TEKFISREFNO is read as text, trimmed and converted with CInt, so "
-            ' 1024 " becomes 1024. With no focused row this throws, and no dialog opens.
+            ' 1024 " becomes 1024. With no focused row this throws: the error is shown, no dialog opens.
             frm.takim_donustur(CInt(GridView1.GetFocusedRowCellValue("TEKFISREFNO").ToString().Trim()))
 
             frm.ShowDialog()
             Exit Sub
 
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 
