@@ -58,11 +58,12 @@ Partial Public Class FrmPlanlamaNestingEmri
             Baglan.Open()
             Dim sCmd As New SqlCommand
             sCmd.Connection = Baglan
-            ' Only the command text is set here; this query is never executed, so secOperasyon
-            ' stays empty.
+            ' This query fills DtTable, whose first column supplies the secOperasyon
+            ' items.
             sCmd.CommandText = "SELECT URTROTAKOD,URTROTAACIKLAMA,URTROTAKISAKOD FROM " & ObredexCommon.Islemler.SirketName & "..URTROTA WITH(NOLOCK)"
             Dim Adaptor As New SqlDataAdapter(sCmd)
             Dim DtTable As New DataTable
+            Adaptor.Fill(DtTable)
             secOperasyon.Items.Clear()
             secOperasyon.DataSource = DtTable
             For i = 0 To DtTable.Rows.Count - 1
@@ -158,6 +159,8 @@ WHERE PLNSUREREFNO IN (SELECT TOP 1 PLNTEKREFNO FROM " & ObredexCommon.Islemler.
         Catch ex As Exception
             Msg.Hata(ex)
             Exit Sub
+        Finally
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
         End Try
     End Sub
     ''' <summary>
