@@ -61,7 +61,13 @@ Module Islemler
                 ' If one icon fails, the generic icon is used instead, so the rest of the listing
                 ' still loads.
                 Try
-                    yol2 = GetShellIcon(d.FullName).ToBitmap
+                    Using ico As Icon = GetShellIcon(d.FullName)
+                        Try
+                            yol2 = ico.ToBitmap
+                        Finally
+                            DestroyIcon(ico.Handle)
+                        End Try
+                    End Using
                 Catch ex As Exception
                     yol2 = My.Resources.new_16x16
                 End Try
@@ -124,6 +130,10 @@ Module Islemler
 
     <DllImport("Shell32.dll", EntryPoint:="SHGetFileInfo", CharSet:=CharSet.Auto, SetLastError:=True)>
     Private Function SHGetFileInfo(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef path As String, ByVal attributes As Integer, ByRef info As SHFILEINFO, ByVal infoSize As Integer, ByVal flags As Integer) As IntPtr
+    End Function
+
+    <DllImport("user32.dll", SetLastError:=True)>
+    Private Function DestroyIcon(ByVal hIcon As IntPtr) As Boolean
     End Function
 #End Region
 
@@ -293,6 +303,9 @@ Module Islemler
             End If
             Return makadi_
         Catch ex As Exception
+            If Baglanti.State = ConnectionState.Open Then
+                Baglanti.Close()
+            End If
             Throw ex
         End Try
     End Function
