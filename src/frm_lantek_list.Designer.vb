@@ -351,7 +351,7 @@ Partial Class frm_lantek_list
         Me.GridColumn7.Caption = "Tarih"
         Me.GridColumn7.FieldName = "LANTEKFISTAR"
         Me.GridColumn7.Name = "GridColumn7"
-        Me.GridColumn7.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "Tarih", "{0:n0}")})
+        Me.GridColumn7.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "LANTEKFISTAR", "{0:n0}")})
         Me.GridColumn7.Visible = True
         Me.GridColumn7.VisibleIndex = 1
         '
@@ -530,7 +530,7 @@ Partial Class frm_lantek_list
         Me.GridColumn1.ColumnEdit = Me.RepositoryItemLookUpEdit1
         Me.GridColumn1.FieldName = "Makine"
         Me.GridColumn1.Name = "GridColumn1"
-        Me.GridColumn1.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "Islem", "{0:n0}")})
+        Me.GridColumn1.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "Makine", "{0:n0}")})
         Me.GridColumn1.Visible = True
         Me.GridColumn1.VisibleIndex = 1
         '
