@@ -44,12 +44,18 @@ Partial Public Class frm_planlama_teklif
             ' The wait form is shown before the list form is built, so it covers that form's
             ' loading time, and it closes once the dialog returns.
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowDefaultWaitForm("Lütfen Bekleyiniz", "Yükleniyor ...")
-            Dim frmx As New frm_lantek_list(Me)
-            frmx.ShowDialog()
+            Using frmx As New frm_lantek_list(Me)
+                frmx.ShowDialog()
+            End Using
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseDefaultWaitForm()
 
         Catch ex As Exception
-
+            ' The wait form may already be closed here, so a failure to close it is ignored.
+            Try
+                DevExpress.XtraSplashScreen.SplashScreenManager.CloseDefaultWaitForm()
+            Catch ex1 As Exception
+            End Try
+            Msg.Hata(ex)
         End Try
 
     End Sub
@@ -120,6 +126,7 @@ Partial Public Class frm_planlama_teklif
             End If
             If e.KeyCode = Keys.Multiply AndAlso e.Control Then
                 If GridView2.FocusedColumn.FieldName = "PLNTEKSURE" Then Exit Sub
+                If GridView2.FocusedRowHandle <= 0 Then Exit Sub
                 ' Copies the value from the row directly above into the focused cell, so a row can
                 ' repeat the previous row's entry. The PLNTEKSURE column is left out of this
                 ' shortcut.
