@@ -90,8 +90,10 @@ Partial Public Class frm_planlama_teklif
             txtrefno.Text = Tablo.Rows(0).Item("PLNTEKREFNO").ToString.Trim
             txtdurum.Text = Tablo.Rows(0).Item("PLNTEKDURUM").ToString.Trim
             txtolusturan.Text = Tablo.Rows(0).Item("PLNTEKEKLEYEN").ToString.Trim
-            ' If a date does not parse, that box keeps its earlier text. If the second date fails,
+            ' If the creation date does not parse, that box keeps its earlier text. The update box
+            ' is emptied first, so it stays empty when its date fails. If the second date fails,
             ' only the first one is set.
+            txtguncellemetar.Text = ""
             Try
                 txtolusturmatar.Text = CDate(Tablo.Rows(0).Item("PLNTEKEKLEMETAR").ToString.Trim).ToString("dd.MM.yyyy HH:mm:ss")
                 txtguncellemetar.Text = CDate(Tablo.Rows(0).Item("PLNTEKGUNCELLEMETAR").ToString.Trim).ToString("dd.MM.yyyy HH:mm:ss")
@@ -179,6 +181,8 @@ Partial Public Class frm_planlama_teklif
             bekle = False
         Catch ex As Exception
             Msg.Hata(ex)
+        Finally
+            Cnn.Dispose()
         End Try
     End Sub
 
