@@ -651,7 +651,7 @@ Partial Class FrmLantekTeklif
         Me.GridColumn8.FieldName = "DIS_JobRef"
         Me.GridColumn8.MinWidth = 23
         Me.GridColumn8.Name = "GridColumn8"
-        Me.GridColumn8.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "Job_name", "{0}")})
+        Me.GridColumn8.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "DIS_JobRef", "{0}")})
         Me.GridColumn8.Visible = True
         Me.GridColumn8.VisibleIndex = 0
         Me.GridColumn8.Width = 87
@@ -1355,7 +1355,7 @@ Partial Class FrmLantekTeklif
         Me.GridColumn46.FieldName = "Makine"
         Me.GridColumn46.MinWidth = 23
         Me.GridColumn46.Name = "GridColumn46"
-        Me.GridColumn46.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "Islem", "{0:n0}")})
+        Me.GridColumn46.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "Makine", "{0:n0}")})
         Me.GridColumn46.Visible = True
         Me.GridColumn46.VisibleIndex = 0
         Me.GridColumn46.Width = 87
