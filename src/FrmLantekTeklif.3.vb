@@ -222,7 +222,7 @@ Partial Public Class FrmLantekTeklif
             Dim frmexp As New FrmExport(GridView3, "Teknik Notlar")
             frmexp.ShowDialog()
         Catch ex As Exception
-
+            Islemler.Msg.Hata(ex)
         End Try
     End Sub
 

@@ -223,7 +223,7 @@ Partial Public Class FrmPlanlamaNestingEmri
             Dim Frm As New ObredexForms.FrmExport(GridView2, DockPanel4.Text)
             Frm.ShowDialog()
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
     Private Sub secRecKod_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles secRecKod.ButtonClick

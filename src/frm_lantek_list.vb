@@ -215,6 +215,7 @@ ORDER BY LANTEKFISTAR DESC"
             Dim frm As New ObredexForms.FrmExport(GridView1, "Lantek Teklif Listesi")
             frm.ShowDialog()
         Catch ex As Exception
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -545,6 +546,7 @@ group by Kalite,LANTEKHARTALEPNO,JobRef,Kalınlık,LANTEKHARFISID,Uzunluk,Geniş
             Dim frm As New ObredexForms.FrmExport(GridView1, "Proje Teklif Listesi")
             frm.ShowDialog()
         Catch ex As Exception
+            Msg.Hata(ex)
         End Try
     End Sub
 

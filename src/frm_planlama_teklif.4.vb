@@ -353,10 +353,11 @@ Partial Public Class frm_planlama_teklif
     Private Sub GroupControl1_CustomButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs) _
         Handles GroupControl1.CustomButtonClick
         Try
-            ' Exports the part rows grid under the given title. Errors are swallowed.
+            ' Exports the part rows grid under the given title. Errors are shown.
             Dim frm As New FrmExport(GridView2, "Planlama Teklifi")
             frm.ShowDialog()
         Catch ex As Exception
+            Msg.Hata(ex)
         End Try
     End Sub
 

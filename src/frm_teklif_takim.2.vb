@@ -130,7 +130,7 @@ Partial Public Class frm_teklif_takim
                 exprt.ShowDialog()
             End If
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 
