@@ -201,6 +201,10 @@ Public Class PlanlamaTests
         g.BarButtonItem1.PerformClick()
         Assert.Equal(2, CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM " & Lan & "TSACPLNTEK WHERE PLNTEKREFNO=@p0", refno)))
         Assert.Equal(1, CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM " & Lan & "TSACPLNSURE WHERE PLNSUREREFNO=@p0", refno)))
+        ' a plan never updated, opened next, shows no update date
+        Assert.NotEqual("", g.txtguncellemetar.Text)
+        g.Eski_planlama_teklif(PlanKaydi(id, "Oluşturuldu", 0))
+        Assert.Equal("", g.txtguncellemetar.Text)
         g.Close()
     End Sub
 
@@ -278,7 +282,10 @@ Public Class PlanlamaTests
         f.GridView2.FocusedColumn = f.GridColumn4
         Cagir(f, "GridControl2_EditorKeyDown", f.GridControl2, New KeyEventArgs(Keys.Multiply Or Keys.Control))
         Assert.Equal("S235", f.GridView2.GetRowCellValue(1, "PLNTEKKALITE").ToString)
+        ' the first row has none above it: its cell keeps its value
         f.GridView2.FocusedRowHandle = 0
+        Cagir(f, "GridControl2_EditorKeyDown", f.GridControl2, New KeyEventArgs(Keys.Multiply Or Keys.Control))
+        Assert.Equal("S235", f.GridView2.GetRowCellValue(0, "PLNTEKKALITE").ToString)
         Cagir(f, "GridControl2_EditorKeyDown", f.GridControl2, New KeyEventArgs(Keys.Delete Or Keys.Control))
         Assert.Equal(n, f.GridView2.DataRowCount)
         Assert.Equal("S235", f.GridView2.GetRowCellValue(0, "PLNTEKKALITE").ToString)
