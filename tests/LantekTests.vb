@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-' Lantek screens (issue 7): FrmLantekMenu, FrmLantekTeklif, FrmLantekTeklifListesi,
+' Lantek screens: FrmLantekMenu, FrmLantekTeklif, FrmLantekTeklifListesi,
 ' FrmListLantekIhtiyac, FrmLantekMakine and Islemler.MakinaAcikGetir. The Lantek host is not
 ' rebuilt: each test puts its nests, parts and operations into Lantek's tables as the host would.
 Public Class LantekTests
@@ -86,7 +86,7 @@ Public Class LantekTests
         Return id
     End Function
 
-    ' Job 1: ticked nests become a quotation with their parts, the summary, JobRef and the names.
+    ' Ticked nests become a quotation with their parts, the summary, JobRef and the names.
     <Fact>
     Public Sub Menu_IsaretliNestlerTeklifOlur()
         TestOrtam.Cevapla(DialogResult.OK)
@@ -112,7 +112,7 @@ Public Class LantekTests
         teklif.Close()
     End Sub
 
-    ' Job 1: with no nest ticked the error is reported and the quotation stays empty.
+    ' With no nest ticked the error is reported and the quotation stays empty.
     <Fact>
     Public Sub Menu_NestIsaretlenmedenHataBildirilir()
         TestOrtam.Cevapla(DialogResult.OK)
@@ -123,7 +123,7 @@ Public Class LantekTests
         teklif.Close()
     End Sub
 
-    ' Job 2: "Iskarta Ekle" moves the reject weight between HURDA and ISKARTA and back.
+    ' "Iskarta Ekle" moves the reject weight between HURDA and ISKARTA and back.
     <Fact>
     Public Sub IskartaEkle_HurdaIleIskartaArasindaTasir()
         TestOrtam.Cevapla(DialogResult.OK)
@@ -138,7 +138,7 @@ Public Class LantekTests
         teklif.Close()
     End Sub
 
-    ' Job 3: a request number with Enter fills the customer, notes and the request folder (made when
+    ' A request number with Enter fills the customer, notes and the request folder (made when
     ' missing, folders listed first); an unknown number clears them; clearing disables the request button.
     <Fact>
     Public Sub TalepNo_EnterIleMusteriNotlarVeKlasorGelir()
@@ -175,7 +175,7 @@ Public Class LantekTests
         teklif.Close()
     End Sub
 
-    ' Job 3: the request number's button opens the request list.
+    ' The request number's button opens the request list.
     <Fact>
     Public Sub TalepNo_ButonuTalepListesiniAcar()
         TestOrtam.Hazirla()
@@ -185,7 +185,7 @@ Public Class LantekTests
         teklif.Close()
     End Sub
 
-    ' Job 4: a saved quotation opens through New FrmLantekTeklif(id) with all its parts.
+    ' A saved quotation opens through New FrmLantekTeklif(id) with all its parts.
     <Fact>
     Public Sub EskiTeklif_IdIleAcilir()
         TestOrtam.Cevapla(DialogResult.OK)
@@ -218,7 +218,7 @@ Public Class LantekTests
         teklif.Close()
     End Sub
 
-    ' Job 4: "Teklif Listesi" lists the saved quotations; a pick loads one and closes the list.
+    ' "Teklif Listesi" lists the saved quotations; a pick loads one and closes the list.
     <Fact>
     Public Sub TeklifListesi_SecilenTeklifYuklenir()
         TestOrtam.Cevapla(DialogResult.OK)
@@ -240,7 +240,7 @@ Public Class LantekTests
         teklif.Close()
     End Sub
 
-    ' Job 5: the folder menu, the home button and files dropped on the grid.
+    ' The folder menu, the home button and files dropped on the grid.
     <Fact>
     Public Sub KlasorMenusu_DosyaVeKlasorIslemleri()
         TestOrtam.Cevapla(DialogResult.OK)
@@ -322,7 +322,7 @@ Public Class LantekTests
         teklif.Close()
     End Sub
 
-    ' Job 5: a file with no extension goes down the folder branch and is reported as not found.
+    ' A file with no extension goes down the folder branch and is reported as not found.
     <Fact>
     Public Sub KlasorMenusu_UzantisizDosyaKlasorSayilir()
         TestOrtam.Cevapla(DialogResult.OK)
@@ -339,7 +339,7 @@ Public Class LantekTests
         teklif.Close()
     End Sub
 
-    ' Job 6: technical notes: Yenile, Yeni, Düzenle, Dışa Ver and the badge.
+    ' Technical notes: Yenile, Yeni, Düzenle, Dışa Ver and the badge.
     <Fact>
     Public Sub TeknikNotlar_YenileYeniDuzenleDisaVer()
         TestOrtam.Cevapla(DialogResult.OK)
@@ -382,7 +382,7 @@ Public Class LantekTests
         teklif.Close()
     End Sub
 
-    ' Job 7: "Sil" asks, then deletes the quotation and the request's waiting line in one transaction.
+    ' "Sil" asks, then deletes the quotation and the request's waiting line in one transaction.
     <Fact>
     Public Sub Sil_SorupTeklifiVeBekleyenTalepSatiriniSiler()
         Dim k = Anahtar()
@@ -472,7 +472,7 @@ Public Class LantekTests
         bos.Close()
     End Sub
 
-    ' Job 8: "Yazdır" opens the print designs for the loaded quotation, or says there is none.
+    ' "Yazdır" opens the print designs for the loaded quotation, or says there is none.
     <Fact>
     Public Sub Yazdir_YukluTeklifIcinDizaynListesiAcar()
         TestOrtam.Cevapla(DialogResult.OK)
@@ -490,7 +490,7 @@ Public Class LantekTests
         teklif.Close()
     End Sub
 
-    ' Job 8: the pivot's "Excel'e Ver" exports the summary; "Sac İhtiyacı" sums the sheets needed.
+    ' The pivot's "Excel'e Ver" exports the summary; "Sac İhtiyacı" sums the sheets needed.
     <Fact>
     Public Sub OzetDisaVer_VeSacIhtiyaci()
         TestOrtam.Cevapla(DialogResult.OK)
@@ -520,7 +520,7 @@ Public Class LantekTests
         teklif.Close()
     End Sub
 
-    ' Job 9: "Talep Fişini Görüntüle" shows the request; "Yeni Talep" opens a new one.
+    ' "Talep Fişini Görüntüle" shows the request; "Yeni Talep" opens a new one.
     <Fact>
     Public Sub Talep_GoruntuleVeYeniTalep()
         TestOrtam.Cevapla(DialogResult.OK)
@@ -537,7 +537,7 @@ Public Class LantekTests
         teklif.Close()
     End Sub
 
-    ' Job 10: Lantek's operations with their saved machine types; Kaydet replaces the table after
+    ' Lantek's operations with their saved machine types; Kaydet replaces the table after
     ' the question; a double-click returns the operation; Kapat closes.
     <Fact>
     Public Sub LantekMakine_TipleriListelerKaydederSecer()
@@ -577,7 +577,7 @@ Public Class LantekTests
         Assert.Equal({"W2" & k}, secim.Result)
     End Sub
 
-    ' Job 11: MakinaAcikGetir gives the saved type, or the name itself when there is none.
+    ' MakinaAcikGetir gives the saved type, or the name itself when there is none.
     <Fact>
     Public Sub MakinaAcikGetir_KayitliTipVeyaAdinKendisi()
         TestOrtam.Hazirla()

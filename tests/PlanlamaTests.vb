@@ -1,6 +1,6 @@
 Imports ObredexCariForms
 
-' Issue 8: frm_planlama_teklif, frm_planlama_teklif_list, frm_lantek_list, FrmPlanlamaNestingEmri.
+' Planning screens: frm_planlama_teklif, frm_planlama_teklif_list, frm_lantek_list, FrmPlanlamaNestingEmri.
 Public Class PlanlamaTests
     Const Lan As String = "LANTEK.."
     Const Sir As String = "SIRKET.."
@@ -34,7 +34,7 @@ Public Class PlanlamaTests
         Return Enumerable.Range(0, v.DataRowCount).Select(Function(i) Convert.ToString(v.GetRowCellValue(i, alan))).ToArray
     End Function
 
-    ' Job 1: a new plan (asked first while unsaved) has blank lines and one zero-time row per machine type.
+    ' A new plan (asked first while unsaved) has blank lines and one zero-time row per machine type.
     <Fact>
     Public Sub YeniPlan_BosSatirlarVeSifirSureliMakineTipleri()
         Dim f = YeniPlan()
@@ -56,7 +56,7 @@ Public Class PlanlamaTests
         f.Close()
     End Sub
 
-    ' Job 2: the Lantek list filters, shows parts/drawings/folder, and a double-click copies it into the plan.
+    ' The Lantek list filters, shows parts/drawings/folder, and a double-click copies it into the plan.
     <Fact>
     Public Sub LantekListesi_SuzerVeCiftTiklamaPlanaKopyalar()
         Dim k = Anahtar(), talep = "TL" & k, car = "C" & k
@@ -94,7 +94,7 @@ Public Class PlanlamaTests
         f.Close()
     End Sub
 
-    ' Job 2: "Normal Teklif" parts are grouped, Delete clears a filter box, and no parts means nothing to copy.
+    ' "Normal Teklif" parts are grouped, Delete clears a filter box, and no parts means nothing to copy.
     <Fact>
     Public Sub LantekListesi_NormalTeklifGruplanir_ParcasizKayitKopyalanmaz()
         Dim k = Anahtar()
@@ -121,7 +121,7 @@ Public Class PlanlamaTests
         l.Close() : f.Close()
     End Sub
 
-    ' Job 2: the list's other "create" button copies the focused record like the double-click.
+    ' The list's other "create" button copies the focused record like the double-click.
     <Fact>
     Public Sub LantekListesi_TeklifFisiOlusturButonuKopyalar()
         Dim k = Anahtar(), talep = "TK" & k
@@ -137,7 +137,7 @@ Public Class PlanlamaTests
         f.Close()
     End Sub
 
-    ' Job 3: save (new handler), then open through frm_planlama_teklif_list.
+    ' Save (new handler), then open through frm_planlama_teklif_list.
     <Fact>
     Public Sub Kaydet_ListedenAcilincaHerSeyGeriGelir()
         Dim k = Anahtar(), talep = "TS" & k, car = "C" & k
@@ -208,7 +208,7 @@ Public Class PlanlamaTests
         g.Close()
     End Sub
 
-    ' Job 3 (error path): a plan without lines is not saved.
+    ' Error path: a plan without lines is not saved.
     <Fact>
     Public Sub Kaydet_SatirsizPlanKaydedilmez()
         Dim f = YeniPlan()
@@ -220,7 +220,7 @@ Public Class PlanlamaTests
         f.Close()
     End Sub
 
-    ' Job 4: customer by code: CARKART (Kayıtlı), SATKART (Kayıtsız), else the customer list.
+    ' Customer by code: CARKART (Kayıtlı), SATKART (Kayıtsız), else the customer list.
     <Fact>
     Public Sub MusteriKodu_KayitliKayitsizVeListe()
         Dim k = Anahtar()
@@ -257,7 +257,7 @@ Public Class PlanlamaTests
         f.Close()
     End Sub
 
-    ' Job 5: amount = time x price; Degistir dates lines with an operation; Ctrl+Insert/Delete/*.
+    ' Amount = time x price; Degistir dates lines with an operation; Ctrl+Insert/Delete/*.
     <Fact>
     Public Sub SureTutari_TerminDegistir_VeSatirTuslari()
         Dim f = YeniPlan()
@@ -299,7 +299,7 @@ Public Class PlanlamaTests
         Return refno
     End Function
 
-    ' Job 6: give the deadline (status on plan and Lantek record, in one transaction) and delete.
+    ' Give the deadline (status on plan and Lantek record, in one transaction) and delete.
     <Fact>
     Public Sub TerminVer_VeSil()
         Dim id = LantekKaydi("TT" & Anahtar(), "", "Proje Teklifi", False)
@@ -328,7 +328,7 @@ Public Class PlanlamaTests
         f.Close()
     End Sub
 
-    ' Job 6: lock checks: a plan with a quotation can't be changed, one sent to sales can't be
+    ' Lock checks: a plan with a quotation can't be changed, one sent to sales can't be
     ' deleted, and a Lantek record still used by another plan keeps its status.
     <Fact>
     Public Sub TerminVeSil_KilitKontrolleri()
@@ -360,7 +360,7 @@ Public Class PlanlamaTests
         f.Close()
     End Sub
 
-    ' Job 7: notes, linked quotation, drawing preview, folder browsing, print and export.
+    ' Notes, linked quotation, drawing preview, folder browsing, print and export.
     <Fact>
     Public Sub NotlarTeklifCizimKlasorYazdirVeAktar()
         Dim k = Anahtar(), car = "CN" & k
@@ -448,7 +448,7 @@ Public Class PlanlamaTests
         f.Close()
     End Sub
 
-    ' Job 7 (close): Kapat asks while unsaved, stays open on "no".
+    ' Close: Kapat asks while unsaved, stays open on "no".
     <Fact>
     Public Sub Kapat_KayitsizIseSorar()
         Dim f = YeniPlan()
@@ -461,7 +461,7 @@ Public Class PlanlamaTests
         Assert.True(f.IsDisposed OrElse Not f.Visible)
     End Sub
 
-    ' Job 8: order of another type: each line's recipe, its lines and times; save writes NSTFIS,
+    ' Order of another type: each line's recipe, its lines and times; save writes NSTFIS,
     ' NSTHAR, NSTSURE, the request line and the recipe code back to SIPHAR.
     <Fact>
     Public Sub NestingEmri_ReceteliSiparisKaydedilir()
@@ -501,7 +501,7 @@ Public Class PlanlamaTests
         f.Close()
     End Sub
 
-    ' Job 8: order type 3: the Lantek parts, sheet needs and planned times of its request; an end
+    ' Order type 3: the Lantek parts, sheet needs and planned times of its request; an end
     ' date before today stops the save, one typed into the cell (its editor still open) is saved;
     ' a row without an end date stops the save.
     <Fact>

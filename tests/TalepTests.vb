@@ -1,6 +1,6 @@
 Imports ObredexCommon.Obredex.Enums
 
-' Customer requests (issue 6): FrmMusteriTalep, FrmListMusteriTalep and the request mail.
+' Customer requests: FrmMusteriTalep, FrmListMusteriTalep and the request mail.
 Public Class TalepTests
 
     ' Opens "Müşteri Talebi" from the main window's menu and presses Yeni, as a user does.
@@ -45,7 +45,6 @@ Public Class TalepTests
         Cagir(l, "GridControl1_DoubleClick", l.GridControl1, EventArgs.Empty)
     End Sub
 
-    ' Job 1
     <Fact>
     Public Sub Yeni_Kaydet_SonraTalepListesindenTumAlanlarlaGeriAcilir()
         Dim frm = Ac()
@@ -156,7 +155,6 @@ Public Class TalepTests
         frm.Close()
     End Sub
 
-    ' Job 2
     <Fact>
     Public Sub Cari_EnterTekEslesmeAlanlariDoldurur_KayitsizKartDa()
         Dim frm = Ac()
@@ -246,7 +244,6 @@ Public Class TalepTests
         frm.Close()
     End Sub
 
-    ' Job 3
     <Fact>
     Public Sub TalepSekli_VarsayilanNotuYalnizBosVeyaVarsayilankenYazar_ProsesliTeklifButonunuGosterir()
         Dim frm = Ac()
@@ -263,7 +260,6 @@ Public Class TalepTests
         frm.Close()
     End Sub
 
-    ' Job 4
     <Fact>
     Public Sub TeklifOlustur_KayitliTaleptenTeklifAcar_KayitsizkenReddeder()
         Dim frm = Ac()
@@ -294,7 +290,6 @@ Public Class TalepTests
         frm.Close()
     End Sub
 
-    ' Job 5
     <Fact>
     Public Sub MailGonder_ImzaliMailSunucuyaUlasir_KayitsizVeImzasizReddedilir()
         Dim eski = ObredexCommon.Islemler.KulInfo
@@ -336,7 +331,6 @@ Public Class TalepTests
         End Try
     End Sub
 
-    ' Job 6
     <Fact>
     Public Sub MusteriKartlari_YeniVeSeciliMusteriCariKartlaAcilir()
         Dim frm = Ac()
@@ -376,7 +370,6 @@ Public Class TalepTests
         frm.Close()
     End Sub
 
-    ' Job 7
     <Fact>
     Public Sub Kapat_PencereyiKapatir_KaydedilmemisseSorar()
         Dim frm = Ac()

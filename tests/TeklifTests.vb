@@ -8,7 +8,7 @@ Imports ObredexCariForms
 Imports ObredexCommon.Obredex.Enums
 Imports ObredexCrmForms
 
-' Quotations (issue 5): the quotation list, the plain/process quotation, the set quotation and its
+' Quotations: the quotation list, the plain/process quotation, the set quotation and its
 ' list, the price-per-kg and cost quotations. The screens are Turkish and read dates and amounts
 ' the Turkish way, so each test runs in tr-TR as the users' machines do.
 Public Class TeklifTests
@@ -77,7 +77,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
     End Function
 #End Region
 
-    ' Job 1: status from the latest activity, row colours, 1900 dates blank, Yenile reloads.
+    ' Status from the latest activity, row colours, 1900 dates blank, Yenile reloads.
     <Fact>
     Public Sub Liste_DurumSonAktivitedenRenkler1900BosYenileYeniKaydiGetirir()
         Dim k = Anahtar()
@@ -110,7 +110,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.True(Satir(gv, "TEKFISREFNO", sonra) >= 0)
     End Sub
 
-    ' Job 2: the focused quotation's module-101 activities, then the focused activity's participants.
+    ' The focused quotation's module-101 activities, then the focused activity's participants.
     <Fact>
     Public Sub TeklifOdaklaninca_AktiviteGecmisiVeKatilimcilarGelir()
         Dim r = Teklif(Anahtar())
@@ -134,7 +134,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Equal({"ADMIN", "SATIS1"}, Enumerable.Range(0, gv4.DataRowCount).Select(Function(i) gv4.GetRowCellValue(i, "TEKAKTILGSATKOD").ToString.Trim).OrderBy(Function(x) x).ToArray)
     End Sub
 
-    ' Job 3: open the quotation (button, double-click), pick in dialog mode, Escape closes.
+    ' Open the quotation (button, double-click), pick in dialog mode, Escape closes.
     <Fact>
     Public Sub TeklifAcma_PencerededDialogdaVeEscapeIleKapatma()
         Dim k = Anahtar()
@@ -169,7 +169,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.True(frm.IsDisposed)
     End Sub
 
-    ' Job 4: new plain / process quotation for the focused row's customer, or empty with no row.
+    ' New plain / process quotation for the focused row's customer, or empty with no row.
     <Fact>
     Public Sub YeniDuzVeProsesliTeklif_OdaktakiMusteriIleYaDaBos()
         Dim k = Anahtar()
@@ -334,7 +334,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         frm.Dispose()
     End Sub
 
-    ' Job 5: add an activity to the focused quotation and open one by double-click, through FrmAktivite.
+    ' Add an activity to the focused quotation and open one by double-click, through FrmAktivite.
     <Fact>
     Public Sub Aktivite_SecimYoksaUyarir_EklenirVeCiftTiklaAcilir()
         Dim r = Teklif(Anahtar())
@@ -370,7 +370,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Equal("sipariş onaylandı", TestOrtam.Calistir("SELECT TEKAKTNOT FROM " & TAL & "TEKAKT WHERE TEKAKTREFNO=@p0 AND TEKAKTSIRANO=1", r))
     End Sub
 
-    ' Job 6: the customer card opens in the Firma module for card type 1, in the Cari module otherwise;
+    ' The customer card opens in the Firma module for card type 1, in the Cari module otherwise;
     ' the module alone picks the table, so a registered code under card type 2 is not found.
     <Fact>
     Public Sub MusteriKarti_KartTipineGoreFirmaYaDaCari()
@@ -407,7 +407,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Contains("Cari Kart Bulunamadı: " & k1, TestOrtam.Mesajlar)
     End Sub
 
-    ' Job 7: export the list, the grid tools on GroupControl1, the dock layout under users/.
+    ' Export the list, the grid tools on GroupControl1, the dock layout under users/.
     <Fact>
     Public Sub DisaAktarma_GridAraclari_DockDuzeniKaydi()
         Dim k = Anahtar()
@@ -440,7 +440,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Contains("DockPanel2", File.ReadAllText(duzen))
     End Sub
 
-    ' Job 8: a new set quotation has 51 empty lines, also when made again on the shown screen; line amounts and totals with 20% VAT.
+    ' A new set quotation has 51 empty lines, also when made again on the shown screen; line amounts and totals with 20% VAT.
     <Fact>
     Public Sub TakimTeklifi_Yeni51SatirTutarVeKdvliToplam()
         Dim frm As New frm_teklif_takim
@@ -465,7 +465,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Equal(285D, CDec(frm.txtgentoplam.Text))
     End Sub
 
-    ' Job 8: picking a currency takes its rate from DovizKurlari; TL hides the rate.
+    ' Picking a currency takes its rate from DovizKurlari; TL hides the rate.
     <Fact>
     Public Sub TakimTeklifi_DovizKuruDovizKurlarindan()
         TestOrtam.Calistir("INSERT INTO SIRKET..DOVIZKUR (DOVKURKOD,DOVKURADI,DOVKURTAR,DOVKURALIS,DOVKURSATIS) VALUES ('USD','Dolar',@p0,34,34.56789)", Date.Today)
@@ -479,7 +479,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.False(frm.txtdovizkuru.Visible)
     End Sub
 
-    ' Job 8: BarButtonItem1 on the list turns the focused plain quotation into a new set quotation.
+    ' BarButtonItem1 on the list turns the focused plain quotation into a new set quotation.
     <Fact>
     Public Sub TakimTeklifi_DuzTekliftenDonusturme()
         Dim k = Anahtar()
@@ -501,7 +501,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
                                                     End Sub))
     End Sub
 
-    ' Job 8: the customer by code with Enter (payment, delivery, address) or by the list button.
+    ' The customer by code with Enter (payment, delivery, address) or by the list button.
     <Fact>
     Public Sub TakimTeklifi_MusteriKoduEnterIleVeListeDugmesiyle()
         Dim k = Anahtar()
@@ -560,7 +560,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Return frm
     End Function
 
-    ' Job 8: save (F2) numbers TAK-nnnnnn, keeps the lock row, writes header and lines; a second save updates.
+    ' Save (F2) numbers TAK-nnnnnn, keeps the lock row, writes header and lines; a second save updates.
     <Fact>
     Public Sub TakimTeklifi_KaydetNumaraVerirSonraGunceller()
         Dim k = Anahtar()
@@ -610,7 +610,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Equal(1, CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM " & TAL & "TAKFIS WHERE TAKFISCARKOD=@p0", k)))
     End Sub
 
-    ' Job 8: the save's checks stop before writing: no matched quotation, a closed customer, a
+    ' The save's checks stop before writing: no matched quotation, a closed customer, a
     ' quotation of another customer, and "no" to the question.
     <Fact>
     Public Sub TakimTeklifi_KaydetKontrolleriYazmadanDurur()
@@ -641,7 +641,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Assert.Equal(0, sayi())
     End Sub
 
-    ' Job 8: "Teklif Listesi" lists saved set quotations; the pick loads it into the form and closes.
+    ' "Teklif Listesi" lists saved set quotations; the pick loads it into the form and closes.
     <Fact>
     Public Sub TakimTeklifListesi_SecilenTeklifFormaYuklenir()
         Dim k = Anahtar()
@@ -671,7 +671,7 @@ VALUES ('2025-01-10','LST-' + @p1,'Kayıtlı',@p0,'Liste Ltd.','TKL-' + @p0,'202
         Assert.Equal(180D, CDec(frm.txtgentoplam.Text))
     End Sub
 
-    ' Job 8: customer cards (new candidate, new customer, this customer), export of the lines, close with the question.
+    ' Customer cards (new candidate, new customer, this customer), export of the lines, close with the question.
     <Fact>
     Public Sub TakimTeklifi_MusteriKartlariDisaAktarmaVeKapatmaSorusu()
         Dim k = Anahtar()
@@ -707,7 +707,7 @@ VALUES ('2025-01-10','LST-' + @p1,'Kayıtlı',@p0,'Liste Ltd.','TKL-' + @p0,'202
         Assert.True(frm.IsDisposed)
     End Sub
 
-    ' Job 9: the price-per-kg and cost quotations open from the start's menu with their controls.
+    ' The price-per-kg and cost quotations open from the start's menu with their controls.
     <Fact>
     Public Sub AgirlikVeMaliyetTeklifi_BaslangictanTumKontrolleriyleAcilir()
         Dim ana = CType(Islemler.MdiForm, FrmAna)
