@@ -275,7 +275,6 @@ AND (T1.IsOutsourcing = 0) AND (T1.MState <> 0) AND (T1.MState <> 1) "
             ' Negative handles are group or new-item rows, which get no number.
             If e.Info.IsRowIndicator And e.RowHandle >= 0 Then
                 e.Info.DisplayText = (e.RowHandle + 1).ToString
-                Dim iConstantLowPrice As Boolean = False
                 e.Appearance.TextOptions.HAlignment = HorzAlignment.Near
             End If
 

@@ -34,7 +34,6 @@ Partial Public Class frm_teklif_takim
             ' Row handles are zero-based and shown from 1. Negative handles, such as the new-item
             ' row, keep their default text.
             e.Info.DisplayText = (e.RowHandle + 1).ToString()
-            Dim ununapp As Boolean = False
 
 
 
