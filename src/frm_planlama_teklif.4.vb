@@ -144,7 +144,7 @@ Partial Public Class frm_planlama_teklif
                 Else
                     ' lantek is shared with other code, so its state is checked instead of
                     ' assumed.
-                    If lantek.State = 1 Then lantek.Close()
+                    If lantek.State = ConnectionState.Open Then lantek.Close()
                     lantek.Open()
                     Komut.Connection = lantek
                     Komut.CommandText = "select ImagePath,'' as Dosya,Kalinlik,Islem,Matref,Adet from " & vbCrLf &
@@ -155,7 +155,7 @@ Partial Public Class frm_planlama_teklif
                     adaptor123.Fill(tablo123)
 
                     GridControl3.DataSource = tablo123
-                    If lantek.State = 1 Then lantek.Close()
+                    If lantek.State = ConnectionState.Open Then lantek.Close()
 
                     ' Dosya is set to the last segment after a backslash. For example,
                     ' "C:\Parts\A12.dxf" gives "A12.dxf". A path ending in a backslash gives "".
