@@ -84,7 +84,7 @@ Module Islemler
     End Function
 #End Region
 
-#Region "Dosya ShellisConsolidator Icon Getir"
+#Region "Dosya Shell Icon Getir"
     Public Function GetShellIcon(ByVal path As String) As Icon
         Dim shellInfo As New SHFILEINFO
         Dim cbFileInfo = Marshal.SizeOf(shellInfo)
