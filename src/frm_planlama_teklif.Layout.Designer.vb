@@ -1,5 +1,5 @@
 ' Designer body of frm_planlama_teklif: the pieces in frm_planlama_teklif.vb, .designer.vb and
-' .2.Designer.vb only declare its fields. Controls no code uses (dock panels 1 and 3, BarSubItem1,
+' .Fields.Designer.vb only declare its fields. Controls no code uses (dock panels 1 and 3, BarSubItem1,
 ' PanelControl2, RepositoryItemButtonEdit1, RepositoryItemLookUpEdit1, RepositoryItemTextEdit2,
 ' GridColumn35) are left unset.
 Partial Class frm_planlama_teklif
