@@ -1,4 +1,0 @@
-Partial Class frm_teklif_maliyet
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,6 +1,0 @@
-Imports DevExpress.XtraGrid.Columns
-
-Partial Class frm_teklif_maliyet
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frm_teklif_takim
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
