@@ -155,7 +155,6 @@ WHERE PLNSUREREFNO IN (SELECT TOP 1 PLNTEKREFNO FROM " & ObredexCommon.Islemler.
             ' binding.
             GridControl3.DataSource = OprList 'Operasyon Grid
             OperasyonGroup()
-            If Baglan.State = ConnectionState.Open Then Baglan.Close()
         Catch ex As Exception
             Msg.Hata(ex)
             Exit Sub
