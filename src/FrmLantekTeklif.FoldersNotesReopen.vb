@@ -460,11 +460,16 @@ Partial Public Class FrmLantekTeklif
         End Try
     End Sub
 
-    Private Sub txtyol_DragEnter(sender As Object, e As Windows.Forms.DragEventArgs) Handles GridControl1.DragEnter
+    Private Sub GridControl1_DragEnter(sender As Object, e As Windows.Forms.DragEventArgs) Handles GridControl1.DragEnter
+        ' The drop is allowed only when KeyState is exactly 1, the left mouse button with no
+        ' modifier keys. With Ctrl, Shift or Alt held, nothing is copied.
+        If e.KeyState.ToString.Trim = 1 Then e.Effect = DragDropEffects.Copy
+    End Sub
+
+    Private Sub txtyol_DragDrop(sender As Object, e As Windows.Forms.DragEventArgs) Handles GridControl1.DragDrop
         Try
-            ' Copying runs only when KeyState is exactly 1, the left mouse button with no modifier
-            ' keys. With Ctrl, Shift or Alt held, nothing is copied.
-            If e.KeyState.ToString.Trim = 1 Then
+            ' Files are copied on the drop, once, and only when the entry allowed it.
+            If e.Effect = DragDropEffects.Copy Then
                 Try
 
                     ' For drag data that is not a file list, GetData returns Nothing and the loop

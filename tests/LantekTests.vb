@@ -308,11 +308,14 @@ Public Class LantekTests
             Bekle(Function() File.Exists(kok & "\ac.sh.acildi"))
             Assert.True(File.Exists(kok & "\ac.sh.acildi"))
 
-            ' Dropped files are copied in; the watcher reloads the grid when the folder changes.
+            ' Dropped files are copied in on the drop, not on entering; the watcher reloads the
+            ' grid when the folder changes.
             Dim kaynak = Path.Combine(Path.GetTempPath(), "lan" & k & ".txt")
             File.WriteAllText(kaynak, "kaynak")
-            Dim veri As New DataObject(DataFormats.FileDrop, New String() {kaynak})
-            Olay(teklif.GridControl1, "OnDragEnter", New DragEventArgs(veri, 1, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+            Dim surukle As New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {kaynak}), 1, 0, 0, DragDropEffects.Copy, DragDropEffects.None)
+            Olay(teklif.GridControl1, "OnDragEnter", surukle)
+            Assert.False(File.Exists(kok & "\lan" & k & ".txt"))
+            Olay(teklif.GridControl1, "OnDragDrop", surukle)
             Assert.Equal("kaynak", File.ReadAllText(kok & "\lan" & k & ".txt"))
             Bekle(Function() Adlar(teklif.GridView1).Contains("lan" & k & ".txt"))
             Assert.Contains("lan" & k & ".txt", Adlar(teklif.GridView1))
