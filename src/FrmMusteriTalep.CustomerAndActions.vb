@@ -54,12 +54,12 @@ where (CARKOD + CARUNVAN) LIKE '%' + @ARA + '%'"
                 dr.Close()
 
                 If Say = 1 Then
-                    ' This lookup has no SATOZELKARTNO filter and takes the first row ordered by
-                    ' code, then type, so ties go to the lowest code.
+                    ' This lookup keeps the count's SATOZELKARTNO filter, so it loads the card that
+                    ' was counted.
                     Komut.CommandText = "select top 1 * from (
 select CARKOD,CARUNVAN,'Kayıtlı' as 'Tipi' from CARKART
 UNION ALL 
-SELECT SATKOD,SATUNVAN,'Kayıtsız' FROM SATKART)a
+SELECT SATKOD,SATUNVAN,'Kayıtsız' FROM SATKART WHERE SATOZELKARTNO='')a
 where (CARKOD + CARUNVAN) LIKE '%' + @ARA + '%'
 order by a.CARKOD,a.[Tipi]"
                     Dim dr2 As SqlClient.SqlDataReader = Komut.ExecuteReader

@@ -178,6 +178,13 @@ Public Class TalepTests
         TestOrtam.Calistir("INSERT INTO CARKART(CARKOD,CARUNVAN,CARCALFLAG) VALUES(@p0,'Adressiz',1)", adressiz)
         Enter(frm, adressiz)
         Assert.Equal("", frm.txteposta.Text)
+
+        ' a special card with a lower code is left out of the count, and so of the lookup
+        Dim k = Anahtar()
+        TestOrtam.Calistir("INSERT INTO CARKART(CARKOD,CARUNVAN,CARCALFLAG) VALUES(@p0,'Zeta',1)", "TZ" & k)
+        TestOrtam.Calistir("INSERT INTO SATKART(SATKOD,SATUNVAN,SATCALFLAG,SATOZELKARTNO) VALUES(@p0,'Özel',1,'OZ')", "TA" & k)
+        Enter(frm, k)
+        Assert.Equal("TZ" & k, frm.txtcarkod.Text)
         frm.Close()
     End Sub
 
