@@ -77,7 +77,7 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
     End Function
 #End Region
 
-    ' Status from the latest activity, row colours, 1900 dates blank, Yenile reloads.
+    ' Status from the latest activity, row colours, 1900 dates blank, VAT in TL, Yenile reloads.
     <Fact>
     Public Sub Liste_DurumSonAktivitedenRenkler1900BosYenileYeniKaydiGetirir()
         Dim k = Anahtar()
@@ -88,6 +88,8 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Dim haz = Teklif(k)
         Aktivite(haz, 1, "Oluşturuldu")
         Dim bek = Teklif(k)
+        Dim dov = Teklif(k)
+        TestOrtam.Calistir("UPDATE " & TAL & "TSACTEKFIS SET TEKFISFIYTIP='Fireli',TEKFISDOVKOD='USD',TEKFISDOVKURU=30,TEKFISTOPKDV2=2 WHERE TEKFISREFNO=@p0", dov)
 
         Dim frm = Liste()
         Dim gv = Al(Of GridView)(frm, "GridView1")
@@ -103,6 +105,8 @@ SELECT SCOPE_IDENTITY()", tip, Now, If(evrakNo, "TKL-" & carkod), kartTipi, cark
         Dim talepKolon = gv.Columns.ColumnByFieldName("TEKFISTALEPTAR")
         Assert.Equal("", gv.GetRowCellDisplayText(Satir(gv, "TEKFISREFNO", kaz), talepKolon))
         Assert.Equal("05.03.2024", gv.GetRowCellDisplayText(Satir(gv, "TEKFISREFNO", kay), talepKolon))
+        ' a foreign-currency quote of the other price type shows its VAT in TL, as its totals
+        Assert.Equal(60D, CDec(gv.GetRowCellValue(Satir(gv, "TEKFISREFNO", dov), "TEKFISTOPKDV")))
 
         Dim sonra = Teklif(k)
         Assert.True(Satir(gv, "TEKFISREFNO", sonra) < 0)
