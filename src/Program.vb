@@ -38,7 +38,8 @@ Public Class FrmAna
     Private Sub Ekle(baslik As String, ekran As Func(Of Form))
         Menuler.Items.Add(baslik, Nothing, Sub()
                                             Dim frm = ekran()
-                                            If frm Is Nothing Then Exit Sub
+                                            ' A screen that closed itself while it was built is not shown.
+                                            If frm Is Nothing OrElse frm.IsDisposed Then Exit Sub
                                             frm.MdiParent = Me
                                             frm.Show()
                                         End Sub)

@@ -49,5 +49,15 @@ Public Class BaslangicTests
                                    End Sub)
         Assert.Contains("Sipariş Bulunamadı ...", TestOrtam.Mesajlar)
         Assert.Equal(sayi, ana.MdiChildren.Length)
+        ' an order of type 3 whose request has no project quotation says so, and nothing opens
+        Dim sip = CInt(TestOrtam.Calistir("INSERT INTO SIRKET..SIPFIS(SIPFISTAR,SIPFISTIPI,SIPFISTERMINTAR,SIPFISACIKLAMA1) VALUES(@p0,3,@p0,@p1)" & vbCrLf & "SELECT SCOPE_IDENTITY()", Today, "NQ" & TestOrtam.Anahtar()))
+        TestOrtam.Calistir("INSERT INTO SIRKET..SIPHAR(SIPHARREFNO,SIPHARSIRANO,SIPHARSTKKOD,SIPHARMIKTAR) VALUES(@p0,1,'X',1)", sip)
+        TestOrtam.Diyalog(Of Form)(Sub() ana.Menuler.Items(8).PerformClick(),
+                                   Sub(d)
+                                       d.Controls.OfType(Of TextBox).Single.Text = sip.ToString
+                                       d.AcceptButton.PerformClick()
+                                   End Sub)
+        Assert.Contains("Proje Teklifi Oluşturulmamış ...", TestOrtam.Mesajlar)
+        Assert.Equal(sayi, ana.MdiChildren.Length)
     End Sub
 End Class
