@@ -29,7 +29,7 @@ Partial Public Class FrmPlanlamaNestingEmri
             ' read.
             GridView4.FocusedRowHandle = -1
             For i = 0 To GridView4.DataRowCount - 1
-                Dim Sure As Integer = If(GridView4.GetRowCellValue(i, "NSTSURSURE").ToString.Trim = "", 0, GridView4.GetRowCellValue(i, "NSTSURSURE").ToString.Trim)
+                Dim Sure As Decimal = If(GridView4.GetRowCellValue(i, "NSTSURSURE").ToString.Trim = "", 0, GridView4.GetRowCellValue(i, "NSTSURSURE").ToString.Trim)
                 Dim BitTar As String = GridView4.GetRowCellValue(i, "NSTSURBITIS").ToString.Trim
 
                 ' A row with an end date but no duration stops the save here, and a row without an
@@ -108,9 +108,9 @@ Partial Public Class FrmPlanlamaNestingEmri
                 Else
                     ' Lines are deleted and then reinserted in full. Because this runs inside the
                     ' transaction, a later failure rolls the deletion back too.
-                    sqlComm.CommandText = "DELETE FROM " & Lantek.LantekName & "..NSTHAR WHERE NSTHARFISID='" & RefNo & "'"
+                    sqlComm.CommandText = "DELETE FROM " & SirketName & "..NSTHAR WHERE NSTHARFISID='" & RefNo & "'"
                     sqlComm.ExecuteNonQuery()
-                    sqlComm.CommandText = "DELETE FROM " & Lantek.LantekName & "..NSTSURE WHERE NSTSURFISID='" & RefNo & "'"
+                    sqlComm.CommandText = "DELETE FROM " & SirketName & "..NSTSURE WHERE NSTSURFISID='" & RefNo & "'"
                     sqlComm.ExecuteNonQuery()
                 End If
 

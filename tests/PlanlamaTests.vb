@@ -490,9 +490,11 @@ Public Class PlanlamaTests
         Assert.Equal(1, CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM " & Sir & "NSTSURE WHERE NSTSURFISID=@p0", nst)))
         Assert.Equal(1, CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM " & Lan & "TSACMUSTALHAR WHERE MUSTALHARNO=@p0", talep)))
         Assert.Equal(rec, TestOrtam.Calistir("SELECT SIPHAROZELKOD FROM " & Sir & "SIPHAR WHERE SIPHARREFNO=@p0", sip))
-        ' saving again replaces the lines
+        ' saving again replaces the lines; a duration below one half is still a duration
+        f.GridView4.SetRowCellValue(0, "NSTSURSURE", 0.4D)
         f.BarButtonItem1.PerformClick()
         Assert.Equal(1, CInt(TestOrtam.Calistir("SELECT COUNT(*) FROM " & Sir & "NSTHAR WHERE NSTHARFISID=@p0", nst)))
+        Assert.Equal(0.4D, CDec(TestOrtam.Calistir("SELECT NSTSURSURE FROM " & Sir & "NSTSURE WHERE NSTSURFISID=@p0", nst)))
         ' closing asks; "no" keeps it open
         TestOrtam.Cevapla(DialogResult.Cancel)
         f.BarButtonItem2.PerformClick()
