@@ -111,6 +111,9 @@ Partial Public Class frm_planlama_teklif
                 If con.State = ConnectionState.Open Then
                     con.Close()
                 End If
+                ' No marker file and no reload for a deadline that was not given: the error is
+                ' shown below.
+                Throw
             End Try
             If My.Computer.FileSystem.DirectoryExists(".\sending\planlama") Then
             Else
@@ -128,7 +131,7 @@ Partial Public Class frm_planlama_teklif
             ' integer.
             Eski_planlama_teklif(CInt(txtrefno.Text.Trim))
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 

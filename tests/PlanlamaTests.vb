@@ -305,6 +305,9 @@ Public Class PlanlamaTests
         Dim id = LantekKaydi("TT" & Anahtar(), "", "Proje Teklifi", False)
         Dim refno = PlanKaydi(id, "Oluşturuldu", 0)
         Dim f = YeniPlan()
+        ' a plan never saved has no deadline to give: its error is shown
+        f.BarButtonItem3.PerformClick()
+        Assert.Single(TestOrtam.Mesajlar)
         f.Eski_planlama_teklif(refno)
         f.BarButtonItem3.PerformClick()
         Assert.Equal("Termin Verildi", TestOrtam.Calistir("SELECT PLNTEKDURUM FROM " & Lan & "TSACPLNTEK WHERE PLNTEKREFNO=@p0", refno))
