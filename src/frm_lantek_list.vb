@@ -334,8 +334,7 @@ where TeklifNo=@refno"
                     frm.GridView2.SetRowCellValue(i, "PLNTEKMIKTAR3", GridView2.GetRowCellValue(i, "BrutAgirlik").ToString.Trim())
                     Dim SURE As String = GridView2.GetRowCellValue(i, "SURE").ToString.Trim()
                     ' SURE is parsed with CDate and written as "HH:mm:ss". A value CDate cannot
-                    ' parse throws out of the loop, and the copy stops silently because the outer
-                    ' catch is empty.
+                    ' parse throws out of the loop, and the copy stops with the error shown.
                     frm.GridView2.SetRowCellValue(i, "PLNTEKSURE", CDate(GridView2.GetRowCellValue(i, "SURE").ToString.Trim()).ToString("HH:mm:ss"))
                     frm.GridView2.SetRowCellValue(i, "PLNTEKPARCANO", GridView2.GetRowCellValue(i, "PrdRefNo").ToString.Trim())
 
@@ -410,6 +409,7 @@ group by Kalite,LANTEKHARTALEPNO,JobRef,Kalınlık,LANTEKHARFISID,Uzunluk,Geniş
                 frm.GridView2.FocusedRowHandle = 0
                 Me.Close()
             Catch ex As Exception
+                Msg.Hata(ex)
             End Try
         Catch ex As Exception
 

@@ -134,7 +134,16 @@ Public Class PlanlamaTests
         l.BarButtonItem1.PerformClick()
         Assert.Equal(id.ToString, f.txtlantekid.Text)
         Assert.Contains("PRC-B", Satirlar(f.GridView2, "PLNTEKPARCANO"))
-        f.Close()
+        ' a part without a time stops the copy, and the error is shown
+        TestOrtam.Calistir("UPDATE " & Lan & "TSACLANTEKPARHAR SET SURE=NULL WHERE LANTEKPARHARFISID=@p0", LantekKaydi("TU" & k, "", "Proje Teklifi"))
+        Dim m As New frm_lantek_list(f)
+        m.Show()
+        m.txtteklifno.Text = "TU" & k
+        Cagir(m, "GridView1_FocusedRowObjectChanged", m.GridView1, Nothing)
+        TestOrtam.Cevapla(DialogResult.OK)
+        m.BarButtonItem1.PerformClick()
+        Assert.Single(TestOrtam.Mesajlar)
+        m.Close() : f.Close()
     End Sub
 
     ' Save (new handler), then open through frm_planlama_teklif_list.
