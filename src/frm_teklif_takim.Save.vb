@@ -153,6 +153,7 @@ Partial Public Class frm_teklif_takim
             Dim trn As SqlClient.SqlTransaction
             trn = Baglanti.BeginTransaction()
             SQL.Transaction = trn
+            Dim VTAKFISREFNO As String = txtrefno.Text
             Try
                 ' These LOCKTABLE statements run inside the transaction, so the rows the DELETE
                 ' touches stay locked until commit or rollback. Another save running the same
@@ -318,6 +319,9 @@ VALUES(@REFNO,@TAR,@EVRAKNO,@CARKOD,@CARUNVAN,@KARTTIPI,
                     trn.Rollback()
                 Catch ex2 As Exception
                 End Try
+                ' A header inserted by this save was rolled back, so its number leaves the screen
+                ' and the next save inserts it again.
+                txtrefno.Text = VTAKFISREFNO
                 If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
                 Msg.Hata(ex)
             End Try
