@@ -36,28 +36,25 @@ Public Class BaslangicTests
         ana.Menuler.Items(6).PerformClick()
         Assert.IsType(Of FrmLantekMakine)(ana.MdiChildren.Last)
         ana.MdiChildren.Last.Close()
-        ' the set quotation opens as a new one; an order that doesn't exist opens nothing
+        ' the set quotation opens as a new one
         ana.Menuler.Items(1).PerformClick()
         Assert.Equal(51, CType(ana.MdiChildren.Last, frm_teklif_takim).GridView1.DataRowCount)
         ana.MdiChildren.Last.Close()
-        TestOrtam.Cevapla(DialogResult.OK)
-        Dim sayi = ana.MdiChildren.Length
-        TestOrtam.Diyalog(Of Form)(Sub() ana.Menuler.Items(8).PerformClick(),
-                                   Sub(d)
-                                       d.Controls.OfType(Of TextBox).Single.Text = "987654321"
-                                       d.AcceptButton.PerformClick()
-                                   End Sub)
-        Assert.Contains("Sipariş Bulunamadı ...", TestOrtam.Mesajlar)
-        Assert.Equal(sayi, ana.MdiChildren.Length)
-        ' an order of type 3 whose request has no project quotation says so, and nothing opens
+        ' an order that doesn't exist, and one of type 3 whose request has no project quotation,
+        ' say so, and nothing opens
         Dim sip = CInt(TestOrtam.Calistir("INSERT INTO SIRKET..SIPFIS(SIPFISTAR,SIPFISTIPI,SIPFISTERMINTAR,SIPFISACIKLAMA1) VALUES(@p0,3,@p0,@p1)" & vbCrLf & "SELECT SCOPE_IDENTITY()", Today, "NQ" & TestOrtam.Anahtar()))
         TestOrtam.Calistir("INSERT INTO SIRKET..SIPHAR(SIPHARREFNO,SIPHARSIRANO,SIPHARSTKKOD,SIPHARMIKTAR) VALUES(@p0,1,'X',1)", sip)
-        TestOrtam.Diyalog(Of Form)(Sub() ana.Menuler.Items(8).PerformClick(),
-                                   Sub(d)
-                                       d.Controls.OfType(Of TextBox).Single.Text = sip.ToString
-                                       d.AcceptButton.PerformClick()
-                                   End Sub)
-        Assert.Contains("Proje Teklifi Oluşturulmamış ...", TestOrtam.Mesajlar)
-        Assert.Equal(sayi, ana.MdiChildren.Length)
+        TestOrtam.Cevapla(DialogResult.OK)
+        Dim sayi = ana.MdiChildren.Length
+        For Each siparis In {({"987654321", "Sipariş Bulunamadı ..."}), ({sip.ToString, "Proje Teklifi Oluşturulmamış ..."})}
+            Dim no = siparis(0)
+            TestOrtam.Diyalog(Of Form)(Sub() ana.Menuler.Items(8).PerformClick(),
+                                       Sub(d)
+                                           d.Controls.OfType(Of TextBox).Single.Text = no
+                                           d.AcceptButton.PerformClick()
+                                       End Sub)
+            Assert.Contains(siparis(1), TestOrtam.Mesajlar)
+            Assert.Equal(sayi, ana.MdiChildren.Length)
+        Next
     End Sub
 End Class
